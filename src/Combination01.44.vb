@@ -1,0 +1,2749 @@
+Partial Public Class Combination01
+    Inherits System.Windows.Forms.Form
+
+    Public Sub showText19_4(ByVal tickets As Int16)
+
+
+        ' ReDim without Preserve puts a new array in Frm1.ResultGenArray, so every ticket from an
+        ' earlier call is discarded before the first row below is written. Anything still holding
+        ' a reference to the old array keeps seeing the old tickets. Indexes run from 0 to tickets
+        ' + 1 and from 0 to 7. Only rows 1 to 330 and columns 1 to 6 are written here, so row 0,
+        ' column 0, column 7 and any row above 330 keep the element type's default value. Code
+        ' that walks the array has to start at 1 and skip those cells. The count of 330 is fixed
+        ' below and does not follow the argument: tickets must be at least 329 so that row 330
+        ' fits. With tickets = 329 the upper bound is exactly 330. With tickets = 330 it is 331,
+        ' and row 331 stays at its default. With tickets below 329, the write to the first row
+        ' past the bound throws IndexOutOfRangeException after the lower rows are already filled.
+        ' tickets + 1 is evaluated as Integer, because the literal 1 widens the Int16, so even
+        ' tickets = 32767 does not overflow the sum.
+        ReDim Frm1.ResultGenArray(tickets + 1, 7)
+
+
+        ' Rows 1 to 106 are the only tickets that contain position 1, so Result(1) appears in
+        ' exactly 106 of the 330 tickets. Within that run, rows 1 to 26 are the 26 tickets whose
+        ' two lowest positions are 1 and 2. Row order follows the position lists from left to
+        ' right, lowest first, which is why a ticket can be found by its first two positions.
+        Frm1.ResultGenArray(1, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(1, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(1, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(1, 4) = Frm1.Result(4)
+        Frm1.ResultGenArray(1, 5) = Frm1.Result(6)
+        Frm1.ResultGenArray(1, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(2, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(2, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(2, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(2, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(2, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(2, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(3, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(3, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(3, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(3, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(3, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(3, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(4, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(4, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(4, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(4, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(4, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(4, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(5, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(5, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(5, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(5, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(5, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(5, 6) = Frm1.Result(11)
+
+
+        Frm1.ResultGenArray(6, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(6, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(6, 3) = Frm1.Result(3)
+        Frm1.ResultGenArray(6, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(6, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(6, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(7, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(7, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(7, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(7, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(7, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(7, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(8, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(8, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(8, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(8, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(8, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(8, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(9, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(9, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(9, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(9, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(9, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(9, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(10, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(10, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(10, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(10, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(10, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(10, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(11, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(11, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(11, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(11, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(11, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(11, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(12, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(12, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(12, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(12, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(12, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(12, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(13, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(13, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(13, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(13, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(13, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(13, 6) = Frm1.Result(9)
+
+
+        Frm1.ResultGenArray(14, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(14, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(14, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(14, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(14, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(14, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(15, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(15, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(15, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(15, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(15, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(15, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(16, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(16, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(16, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(16, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(16, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(16, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(17, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(17, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(17, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(17, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(17, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(17, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(18, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(18, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(18, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(18, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(18, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(18, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(19, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(19, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(19, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(19, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(19, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(19, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(20, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(20, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(20, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(20, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(20, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(20, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(21, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(21, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(21, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(21, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(21, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(21, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(22, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(22, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(22, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(22, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(22, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(22, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(23, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(23, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(23, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(23, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(23, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(23, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(24, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(24, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(24, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(24, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(24, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(24, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(25, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(25, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(25, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(25, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(25, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(25, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(26, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(26, 2) = Frm1.Result(2)
+        Frm1.ResultGenArray(26, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(26, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(26, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(26, 6) = Frm1.Result(17)
+
+
+        ' Rows 27 to 50 are the 24 tickets whose two lowest positions are 1 and 3. The run for 1
+        ' and 2 ends at row 26.
+        Frm1.ResultGenArray(27, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(27, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(27, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(27, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(27, 5) = Frm1.Result(7)
+        Frm1.ResultGenArray(27, 6) = Frm1.Result(10)
+
+
+        Frm1.ResultGenArray(28, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(28, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(28, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(28, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(28, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(28, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(29, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(29, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(29, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(29, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(29, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(29, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(30, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(30, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(30, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(30, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(30, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(30, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(31, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(31, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(31, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(31, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(31, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(31, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(32, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(32, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(32, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(32, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(32, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(32, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(33, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(33, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(33, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(33, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(33, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(33, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(34, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(34, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(34, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(34, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(34, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(34, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(35, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(35, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(35, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(35, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(35, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(35, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(36, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(36, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(36, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(36, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(36, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(36, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(37, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(37, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(37, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(37, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(37, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(37, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(38, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(38, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(38, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(38, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(38, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(38, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(39, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(39, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(39, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(39, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(39, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(39, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(40, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(40, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(40, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(40, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(40, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(40, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(41, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(41, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(41, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(41, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(41, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(41, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(42, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(42, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(42, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(42, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(42, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(42, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(43, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(43, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(43, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(43, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(43, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(43, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(44, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(44, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(44, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(44, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(44, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(44, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(45, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(45, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(45, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(45, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(45, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(45, 6) = Frm1.Result(12)
+
+
+        Frm1.ResultGenArray(46, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(46, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(46, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(46, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(46, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(46, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(47, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(47, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(47, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(47, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(47, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(47, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(48, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(48, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(48, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(48, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(48, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(48, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(49, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(49, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(49, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(49, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(49, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(49, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(50, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(50, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(50, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(50, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(50, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(50, 6) = Frm1.Result(18)
+
+
+        ' Rows 51 to 68 are the 18 tickets whose two lowest positions are 1 and 4.
+        Frm1.ResultGenArray(51, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(51, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(51, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(51, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(51, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(51, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(52, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(52, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(52, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(52, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(52, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(52, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(53, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(53, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(53, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(53, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(53, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(53, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(54, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(54, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(54, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(54, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(54, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(54, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(55, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(55, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(55, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(55, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(55, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(55, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(56, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(56, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(56, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(56, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(56, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(56, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(57, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(57, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(57, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(57, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(57, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(57, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(58, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(58, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(58, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(58, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(58, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(58, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(59, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(59, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(59, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(59, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(59, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(59, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(60, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(60, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(60, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(60, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(60, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(60, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(61, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(61, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(61, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(61, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(61, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(61, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(62, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(62, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(62, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(62, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(62, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(62, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(63, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(63, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(63, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(63, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(63, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(63, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(64, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(64, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(64, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(64, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(64, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(64, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(65, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(65, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(65, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(65, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(65, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(65, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(66, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(66, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(66, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(66, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(66, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(66, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(67, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(67, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(67, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(67, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(67, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(67, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(68, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(68, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(68, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(68, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(68, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(68, 6) = Frm1.Result(18)
+
+
+        ' Rows 69 to 82 are the 14 tickets whose two lowest positions are 1 and 5.
+        Frm1.ResultGenArray(69, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(69, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(69, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(69, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(69, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(69, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(70, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(70, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(70, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(70, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(70, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(70, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(71, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(71, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(71, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(71, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(71, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(71, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(72, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(72, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(72, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(72, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(72, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(72, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(73, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(73, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(73, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(73, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(73, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(73, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(74, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(74, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(74, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(74, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(74, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(74, 6) = Frm1.Result(12)
+
+
+        ' Row 75 shares positions 1, 5, 7, 8 and 9 with row 74 and differs only in column 6, where
+        ' it uses 14 instead of 12. Near-matches like this are separate tickets, and removing
+        ' either one drops the combinations that only it holds.
+        Frm1.ResultGenArray(75, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(75, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(75, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(75, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(75, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(75, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(76, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(76, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(76, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(76, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(76, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(76, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(77, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(77, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(77, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(77, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(77, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(77, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(78, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(78, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(78, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(78, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(78, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(78, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(79, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(79, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(79, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(79, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(79, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(79, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(80, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(80, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(80, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(80, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(80, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(80, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(81, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(81, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(81, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(81, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(81, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(81, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(82, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(82, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(82, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(82, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(82, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(82, 6) = Frm1.Result(17)
+
+
+        ' Rows 83 to 91 are the 9 tickets whose two lowest positions are 1 and 6.
+        Frm1.ResultGenArray(83, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(83, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(83, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(83, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(83, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(83, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(84, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(84, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(84, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(84, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(84, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(84, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(85, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(85, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(85, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(85, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(85, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(85, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(86, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(86, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(86, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(86, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(86, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(86, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(87, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(87, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(87, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(87, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(87, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(87, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(88, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(88, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(88, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(88, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(88, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(88, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(89, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(89, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(89, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(89, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(89, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(89, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(90, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(90, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(90, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(90, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(90, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(90, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(91, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(91, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(91, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(91, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(91, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(91, 6) = Frm1.Result(19)
+
+
+        ' Rows 92 to 96 are the 5 tickets whose two lowest positions are 1 and 7.
+        Frm1.ResultGenArray(92, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(92, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(92, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(92, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(92, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(92, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(93, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(93, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(93, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(93, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(93, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(93, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(94, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(94, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(94, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(94, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(94, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(94, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(95, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(95, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(95, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(95, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(95, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(95, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(96, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(96, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(96, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(96, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(96, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(96, 6) = Frm1.Result(14)
+
+
+        ' Rows 97 to 99 are the 3 tickets whose two lowest positions are 1 and 8.
+        Frm1.ResultGenArray(97, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(97, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(97, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(97, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(97, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(97, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(98, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(98, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(98, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(98, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(98, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(98, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(99, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(99, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(99, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(99, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(99, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(99, 6) = Frm1.Result(19)
+
+
+        ' Rows 100 and 101 are the 2 tickets whose two lowest positions are 1 and 9.
+        Frm1.ResultGenArray(100, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(100, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(100, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(100, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(100, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(100, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(101, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(101, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(101, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(101, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(101, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(101, 6) = Frm1.Result(16)
+
+
+        ' Rows 102 to 104 are the 3 tickets whose two lowest positions are 1 and 10.
+        Frm1.ResultGenArray(102, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(102, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(102, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(102, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(102, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(102, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(103, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(103, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(103, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(103, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(103, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(103, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(104, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(104, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(104, 3) = Frm1.Result(16)
+        Frm1.ResultGenArray(104, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(104, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(104, 6) = Frm1.Result(19)
+
+
+        ' Rows 105 and 106 close the position 1 run. Their two lowest positions are 1 and 11, and
+        ' no ticket pairs position 1 with anything higher as its second position.
+        Frm1.ResultGenArray(105, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(105, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(105, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(105, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(105, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(105, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(106, 1) = Frm1.Result(1)
+        Frm1.ResultGenArray(106, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(106, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(106, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(106, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(106, 6) = Frm1.Result(18)
+
+
+        ' Rows 107 to 174 are the 68 tickets that start at position 2, and none of them uses
+        ' position 1. Together with rows 1 to 26, position 2 appears in 26 + 68 = 94 tickets. Rows
+        ' 107 to 126 are the 20 whose two lowest positions are 2 and 3.
+        Frm1.ResultGenArray(107, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(107, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(107, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(107, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(107, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(107, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(108, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(108, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(108, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(108, 4) = Frm1.Result(5)
+        Frm1.ResultGenArray(108, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(108, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(109, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(109, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(109, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(109, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(109, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(109, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(110, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(110, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(110, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(110, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(110, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(110, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(111, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(111, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(111, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(111, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(111, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(111, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(112, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(112, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(112, 3) = Frm1.Result(4)
+        Frm1.ResultGenArray(112, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(112, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(112, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(113, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(113, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(113, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(113, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(113, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(113, 6) = Frm1.Result(10)
+
+
+        Frm1.ResultGenArray(114, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(114, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(114, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(114, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(114, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(114, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(115, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(115, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(115, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(115, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(115, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(115, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(116, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(116, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(116, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(116, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(116, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(116, 6) = Frm1.Result(12)
+
+
+        Frm1.ResultGenArray(117, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(117, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(117, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(117, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(117, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(117, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(118, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(118, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(118, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(118, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(118, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(118, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(119, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(119, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(119, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(119, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(119, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(119, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(120, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(120, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(120, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(120, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(120, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(120, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(121, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(121, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(121, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(121, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(121, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(121, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(122, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(122, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(122, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(122, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(122, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(122, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(123, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(123, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(123, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(123, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(123, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(123, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(124, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(124, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(124, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(124, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(124, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(124, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(125, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(125, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(125, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(125, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(125, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(125, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(126, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(126, 2) = Frm1.Result(3)
+        Frm1.ResultGenArray(126, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(126, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(126, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(126, 6) = Frm1.Result(18)
+
+
+        ' Rows 127 to 140 are the 14 tickets whose two lowest positions are 2 and 4.
+        Frm1.ResultGenArray(127, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(127, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(127, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(127, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(127, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(127, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(128, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(128, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(128, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(128, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(128, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(128, 6) = Frm1.Result(12)
+
+
+        Frm1.ResultGenArray(129, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(129, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(129, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(129, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(129, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(129, 6) = Frm1.Result(14)
+
+
+        ' Row 130 shares positions 2, 4, 5, 9 and 13 with row 129 and differs only in column 6,
+        ' where it uses 19 instead of 14.
+        Frm1.ResultGenArray(130, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(130, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(130, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(130, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(130, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(130, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(131, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(131, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(131, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(131, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(131, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(131, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(132, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(132, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(132, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(132, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(132, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(132, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(133, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(133, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(133, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(133, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(133, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(133, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(134, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(134, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(134, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(134, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(134, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(134, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(135, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(135, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(135, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(135, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(135, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(135, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(136, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(136, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(136, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(136, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(136, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(136, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(137, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(137, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(137, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(137, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(137, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(137, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(138, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(138, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(138, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(138, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(138, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(138, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(139, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(139, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(139, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(139, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(139, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(139, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(140, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(140, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(140, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(140, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(140, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(140, 6) = Frm1.Result(19)
+
+
+        ' Rows 141 to 151 are the 11 tickets whose two lowest positions are 2 and 5.
+        Frm1.ResultGenArray(141, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(141, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(141, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(141, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(141, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(141, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(142, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(142, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(142, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(142, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(142, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(142, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(143, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(143, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(143, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(143, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(143, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(143, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(144, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(144, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(144, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(144, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(144, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(144, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(145, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(145, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(145, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(145, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(145, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(145, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(146, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(146, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(146, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(146, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(146, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(146, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(147, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(147, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(147, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(147, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(147, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(147, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(148, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(148, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(148, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(148, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(148, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(148, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(149, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(149, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(149, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(149, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(149, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(149, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(150, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(150, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(150, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(150, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(150, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(150, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(151, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(151, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(151, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(151, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(151, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(151, 6) = Frm1.Result(19)
+
+
+        ' Rows 152 to 158 are the 7 tickets whose two lowest positions are 2 and 6.
+        Frm1.ResultGenArray(152, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(152, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(152, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(152, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(152, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(152, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(153, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(153, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(153, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(153, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(153, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(153, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(154, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(154, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(154, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(154, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(154, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(154, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(155, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(155, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(155, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(155, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(155, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(155, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(156, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(156, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(156, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(156, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(156, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(156, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(157, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(157, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(157, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(157, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(157, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(157, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(158, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(158, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(158, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(158, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(158, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(158, 6) = Frm1.Result(19)
+
+
+        ' Rows 159 to 165 are the 7 tickets whose two lowest positions are 2 and 7.
+        Frm1.ResultGenArray(159, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(159, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(159, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(159, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(159, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(159, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(160, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(160, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(160, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(160, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(160, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(160, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(161, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(161, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(161, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(161, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(161, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(161, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(162, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(162, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(162, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(162, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(162, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(162, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(163, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(163, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(163, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(163, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(163, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(163, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(164, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(164, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(164, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(164, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(164, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(164, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(165, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(165, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(165, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(165, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(165, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(165, 6) = Frm1.Result(17)
+
+
+        ' Rows 166 to 170 are the 5 tickets whose two lowest positions are 2 and 8.
+        Frm1.ResultGenArray(166, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(166, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(166, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(166, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(166, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(166, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(167, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(167, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(167, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(167, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(167, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(167, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(168, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(168, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(168, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(168, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(168, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(168, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(169, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(169, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(169, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(169, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(169, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(169, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(170, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(170, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(170, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(170, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(170, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(170, 6) = Frm1.Result(17)
+
+
+        ' Rows 171 and 172 are the 2 tickets whose two lowest positions are 2 and 9.
+        Frm1.ResultGenArray(171, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(171, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(171, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(171, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(171, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(171, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(172, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(172, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(172, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(172, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(172, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(172, 6) = Frm1.Result(19)
+
+
+        ' Rows 173 and 174 close the position 2 run with 2 and 11 as the two lowest positions. No
+        ' ticket has 2 and 10 as its first two positions.
+        Frm1.ResultGenArray(173, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(173, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(173, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(173, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(173, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(173, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(174, 1) = Frm1.Result(2)
+        Frm1.ResultGenArray(174, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(174, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(174, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(174, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(174, 6) = Frm1.Result(19)
+
+
+        ' Rows 175 to 230 are the 56 tickets that start at position 3, and none uses position 1 or
+        ' 2. Rows 175 to 192 are the 18 whose two lowest positions are 3 and 4. Counting rows 1 to
+        ' 6, 27 to 50, 107 to 126 and this run, position 3 appears in 6 + 24 + 20 + 56 = 106
+        ' tickets.
+        Frm1.ResultGenArray(175, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(175, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(175, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(175, 4) = Frm1.Result(6)
+        Frm1.ResultGenArray(175, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(175, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(176, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(176, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(176, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(176, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(176, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(176, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(177, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(177, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(177, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(177, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(177, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(177, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(178, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(178, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(178, 3) = Frm1.Result(5)
+        Frm1.ResultGenArray(178, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(178, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(178, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(179, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(179, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(179, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(179, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(179, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(179, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(180, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(180, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(180, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(180, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(180, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(180, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(181, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(181, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(181, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(181, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(181, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(181, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(182, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(182, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(182, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(182, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(182, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(182, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(183, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(183, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(183, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(183, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(183, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(183, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(184, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(184, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(184, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(184, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(184, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(184, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(185, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(185, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(185, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(185, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(185, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(185, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(186, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(186, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(186, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(186, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(186, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(186, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(187, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(187, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(187, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(187, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(187, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(187, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(188, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(188, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(188, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(188, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(188, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(188, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(189, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(189, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(189, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(189, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(189, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(189, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(190, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(190, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(190, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(190, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(190, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(190, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(191, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(191, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(191, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(191, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(191, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(191, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(192, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(192, 2) = Frm1.Result(4)
+        Frm1.ResultGenArray(192, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(192, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(192, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(192, 6) = Frm1.Result(19)
+
+
+        ' Rows 193 to 206 are the 14 tickets whose two lowest positions are 3 and 5.
+        Frm1.ResultGenArray(193, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(193, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(193, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(193, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(193, 5) = Frm1.Result(8)
+        Frm1.ResultGenArray(193, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(194, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(194, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(194, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(194, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(194, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(194, 6) = Frm1.Result(12)
+
+
+        Frm1.ResultGenArray(195, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(195, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(195, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(195, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(195, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(195, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(196, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(196, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(196, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(196, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(196, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(196, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(197, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(197, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(197, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(197, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(197, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(197, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(198, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(198, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(198, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(198, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(198, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(198, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(199, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(199, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(199, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(199, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(199, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(199, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(200, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(200, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(200, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(200, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(200, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(200, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(201, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(201, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(201, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(201, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(201, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(201, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(202, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(202, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(202, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(202, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(202, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(202, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(203, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(203, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(203, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(203, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(203, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(203, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(204, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(204, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(204, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(204, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(204, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(204, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(205, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(205, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(205, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(205, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(205, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(205, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(206, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(206, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(206, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(206, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(206, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(206, 6) = Frm1.Result(19)
+
+
+        ' Rows 207 to 216 are the 10 tickets whose two lowest positions are 3 and 6.
+        Frm1.ResultGenArray(207, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(207, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(207, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(207, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(207, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(207, 6) = Frm1.Result(11)
+
+
+        Frm1.ResultGenArray(208, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(208, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(208, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(208, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(208, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(208, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(209, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(209, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(209, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(209, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(209, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(209, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(210, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(210, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(210, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(210, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(210, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(210, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(211, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(211, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(211, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(211, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(211, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(211, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(212, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(212, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(212, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(212, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(212, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(212, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(213, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(213, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(213, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(213, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(213, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(213, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(214, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(214, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(214, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(214, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(214, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(214, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(215, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(215, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(215, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(215, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(215, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(215, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(216, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(216, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(216, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(216, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(216, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(216, 6) = Frm1.Result(19)
+
+
+        ' Rows 217 to 220 are the 4 tickets whose two lowest positions are 3 and 7.
+        Frm1.ResultGenArray(217, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(217, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(217, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(217, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(217, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(217, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(218, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(218, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(218, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(218, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(218, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(218, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(219, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(219, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(219, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(219, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(219, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(219, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(220, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(220, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(220, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(220, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(220, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(220, 6) = Frm1.Result(19)
+
+
+        ' Rows 221 to 226 are the 6 tickets whose two lowest positions are 3 and 8.
+        Frm1.ResultGenArray(221, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(221, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(221, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(221, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(221, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(221, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(222, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(222, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(222, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(222, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(222, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(222, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(223, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(223, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(223, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(223, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(223, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(223, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(224, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(224, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(224, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(224, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(224, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(224, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(225, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(225, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(225, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(225, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(225, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(225, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(226, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(226, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(226, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(226, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(226, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(226, 6) = Frm1.Result(17)
+
+
+        ' Rows 227 to 229 are the 3 tickets whose two lowest positions are 3 and 9.
+        Frm1.ResultGenArray(227, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(227, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(227, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(227, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(227, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(227, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(228, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(228, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(228, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(228, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(228, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(228, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(229, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(229, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(229, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(229, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(229, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(229, 6) = Frm1.Result(18)
+
+
+        ' Row 230 is the only ticket whose two lowest positions are 3 and 10, and it closes the
+        ' position 3 run.
+        Frm1.ResultGenArray(230, 1) = Frm1.Result(3)
+        Frm1.ResultGenArray(230, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(230, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(230, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(230, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(230, 6) = Frm1.Result(18)
+
+
+        ' Rows 231 to 268 are the 38 tickets that start at position 4, and none uses positions 1
+        ' to 3. Rows 231 to 244 are the 14 whose two lowest positions are 4 and 5.
+        Frm1.ResultGenArray(231, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(231, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(231, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(231, 4) = Frm1.Result(7)
+        Frm1.ResultGenArray(231, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(231, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(232, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(232, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(232, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(232, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(232, 5) = Frm1.Result(9)
+        Frm1.ResultGenArray(232, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(233, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(233, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(233, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(233, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(233, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(233, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(234, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(234, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(234, 3) = Frm1.Result(6)
+        Frm1.ResultGenArray(234, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(234, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(234, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(235, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(235, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(235, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(235, 4) = Frm1.Result(8)
+        Frm1.ResultGenArray(235, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(235, 6) = Frm1.Result(11)
+
+
+        Frm1.ResultGenArray(236, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(236, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(236, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(236, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(236, 5) = Frm1.Result(10)
+        Frm1.ResultGenArray(236, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(237, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(237, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(237, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(237, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(237, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(237, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(238, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(238, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(238, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(238, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(238, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(238, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(239, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(239, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(239, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(239, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(239, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(239, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(240, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(240, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(240, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(240, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(240, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(240, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(241, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(241, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(241, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(241, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(241, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(241, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(242, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(242, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(242, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(242, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(242, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(242, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(243, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(243, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(243, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(243, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(243, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(243, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(244, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(244, 2) = Frm1.Result(5)
+        Frm1.ResultGenArray(244, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(244, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(244, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(244, 6) = Frm1.Result(18)
+
+
+        ' Rows 245 to 254 are the 10 tickets whose two lowest positions are 4 and 6.
+        Frm1.ResultGenArray(245, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(245, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(245, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(245, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(245, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(245, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(246, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(246, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(246, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(246, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(246, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(246, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(247, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(247, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(247, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(247, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(247, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(247, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(248, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(248, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(248, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(248, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(248, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(248, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(249, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(249, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(249, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(249, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(249, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(249, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(250, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(250, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(250, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(250, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(250, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(250, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(251, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(251, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(251, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(251, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(251, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(251, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(252, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(252, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(252, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(252, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(252, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(252, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(253, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(253, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(253, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(253, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(253, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(253, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(254, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(254, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(254, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(254, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(254, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(254, 6) = Frm1.Result(19)
+
+
+        ' Rows 255 to 258 are the 4 tickets whose two lowest positions are 4 and 7.
+        Frm1.ResultGenArray(255, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(255, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(255, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(255, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(255, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(255, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(256, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(256, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(256, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(256, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(256, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(256, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(257, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(257, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(257, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(257, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(257, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(257, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(258, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(258, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(258, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(258, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(258, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(258, 6) = Frm1.Result(17)
+
+
+        ' Rows 259 to 261 are the 3 tickets whose two lowest positions are 4 and 8.
+        Frm1.ResultGenArray(259, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(259, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(259, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(259, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(259, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(259, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(260, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(260, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(260, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(260, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(260, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(260, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(261, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(261, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(261, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(261, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(261, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(261, 6) = Frm1.Result(18)
+
+
+        ' Row 262 is the only ticket whose two lowest positions are 4 and 9.
+        Frm1.ResultGenArray(262, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(262, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(262, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(262, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(262, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(262, 6) = Frm1.Result(18)
+
+
+        ' Rows 263 to 265 are the 3 tickets whose two lowest positions are 4 and 10.
+        Frm1.ResultGenArray(263, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(263, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(263, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(263, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(263, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(263, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(264, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(264, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(264, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(264, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(264, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(264, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(265, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(265, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(265, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(265, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(265, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(265, 6) = Frm1.Result(19)
+
+
+        ' Rows 266 and 267 are the 2 tickets whose two lowest positions are 4 and 12. No ticket
+        ' has 4 and 11 as its first two positions.
+        Frm1.ResultGenArray(266, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(266, 2) = Frm1.Result(12)
+        Frm1.ResultGenArray(266, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(266, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(266, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(266, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(267, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(267, 2) = Frm1.Result(12)
+        Frm1.ResultGenArray(267, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(267, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(267, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(267, 6) = Frm1.Result(19)
+
+
+        ' Row 268 is the only ticket whose two lowest positions are 4 and 14, and it closes the
+        ' position 4 run.
+        Frm1.ResultGenArray(268, 1) = Frm1.Result(4)
+        Frm1.ResultGenArray(268, 2) = Frm1.Result(14)
+        Frm1.ResultGenArray(268, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(268, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(268, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(268, 6) = Frm1.Result(19)
+
+
+        ' Rows 269 to 292 are the 24 tickets that start at position 5. Rows 269 to 276 are the 8
+        ' whose two lowest positions are 5 and 6.
+        Frm1.ResultGenArray(269, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(269, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(269, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(269, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(269, 5) = Frm1.Result(11)
+        Frm1.ResultGenArray(269, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(270, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(270, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(270, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(270, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(270, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(270, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(271, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(271, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(271, 3) = Frm1.Result(7)
+        Frm1.ResultGenArray(271, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(271, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(271, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(272, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(272, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(272, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(272, 4) = Frm1.Result(9)
+        Frm1.ResultGenArray(272, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(272, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(273, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(273, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(273, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(273, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(273, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(273, 6) = Frm1.Result(13)
+
+
+        Frm1.ResultGenArray(274, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(274, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(274, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(274, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(274, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(274, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(275, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(275, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(275, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(275, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(275, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(275, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(276, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(276, 2) = Frm1.Result(6)
+        Frm1.ResultGenArray(276, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(276, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(276, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(276, 6) = Frm1.Result(19)
+
+
+        ' Rows 277 to 280 are the 4 tickets whose two lowest positions are 5 and 7.
+        Frm1.ResultGenArray(277, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(277, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(277, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(277, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(277, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(277, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(278, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(278, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(278, 3) = Frm1.Result(8)
+        Frm1.ResultGenArray(278, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(278, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(278, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(279, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(279, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(279, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(279, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(279, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(279, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(280, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(280, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(280, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(280, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(280, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(280, 6) = Frm1.Result(18)
+
+
+        ' Rows 281 to 285 are the 5 tickets whose two lowest positions are 5 and 8.
+        Frm1.ResultGenArray(281, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(281, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(281, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(281, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(281, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(281, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(282, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(282, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(282, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(282, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(282, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(282, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(283, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(283, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(283, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(283, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(283, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(283, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(284, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(284, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(284, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(284, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(284, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(284, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(285, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(285, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(285, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(285, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(285, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(285, 6) = Frm1.Result(19)
+
+
+        ' Rows 286 to 290 are the 5 tickets whose two lowest positions are 5 and 9.
+        Frm1.ResultGenArray(286, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(286, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(286, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(286, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(286, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(286, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(287, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(287, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(287, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(287, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(287, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(287, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(288, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(288, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(288, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(288, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(288, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(288, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(289, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(289, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(289, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(289, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(289, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(289, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(290, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(290, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(290, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(290, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(290, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(290, 6) = Frm1.Result(18)
+
+
+        ' Rows 291 and 292 are the 2 tickets whose two lowest positions are 5 and 10, and they
+        ' close the position 5 run.
+        Frm1.ResultGenArray(291, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(291, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(291, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(291, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(291, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(291, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(292, 1) = Frm1.Result(5)
+        Frm1.ResultGenArray(292, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(292, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(292, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(292, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(292, 6) = Frm1.Result(19)
+
+
+        ' Rows 293 to 308 are the 16 tickets that start at position 6. Rows 293 to 297 are the 5
+        ' whose two lowest positions are 6 and 7.
+        Frm1.ResultGenArray(293, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(293, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(293, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(293, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(293, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(293, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(294, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(294, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(294, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(294, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(294, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(294, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(295, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(295, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(295, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(295, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(295, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(295, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(296, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(296, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(296, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(296, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(296, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(296, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(297, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(297, 2) = Frm1.Result(7)
+        Frm1.ResultGenArray(297, 3) = Frm1.Result(15)
+        Frm1.ResultGenArray(297, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(297, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(297, 6) = Frm1.Result(18)
+
+
+        ' Rows 298 to 302 are the 5 tickets whose two lowest positions are 6 and 8.
+        Frm1.ResultGenArray(298, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(298, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(298, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(298, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(298, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(298, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(299, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(299, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(299, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(299, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(299, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(299, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(300, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(300, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(300, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(300, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(300, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(300, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(301, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(301, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(301, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(301, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(301, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(301, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(302, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(302, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(302, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(302, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(302, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(302, 6) = Frm1.Result(19)
+
+
+        ' Row 303 is the only ticket whose two lowest positions are 6 and 9.
+        Frm1.ResultGenArray(303, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(303, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(303, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(303, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(303, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(303, 6) = Frm1.Result(18)
+
+
+        ' Rows 304 to 306 are the 3 tickets whose two lowest positions are 6 and 10.
+        Frm1.ResultGenArray(304, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(304, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(304, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(304, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(304, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(304, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(305, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(305, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(305, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(305, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(305, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(305, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(306, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(306, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(306, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(306, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(306, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(306, 6) = Frm1.Result(18)
+
+
+        ' Row 307 is the only ticket whose two lowest positions are 6 and 11.
+        Frm1.ResultGenArray(307, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(307, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(307, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(307, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(307, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(307, 6) = Frm1.Result(19)
+
+
+        ' Row 308 is the only ticket whose two lowest positions are 6 and 12, and it closes the
+        ' position 6 run.
+        Frm1.ResultGenArray(308, 1) = Frm1.Result(6)
+        Frm1.ResultGenArray(308, 2) = Frm1.Result(12)
+        Frm1.ResultGenArray(308, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(308, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(308, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(308, 6) = Frm1.Result(19)
+
+
+        ' Rows 309 to 321 are the 13 tickets that start at position 7. Rows 309 to 314 are the 6
+        ' whose two lowest positions are 7 and 8.
+        Frm1.ResultGenArray(309, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(309, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(309, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(309, 4) = Frm1.Result(10)
+        Frm1.ResultGenArray(309, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(309, 6) = Frm1.Result(15)
+
+
+        Frm1.ResultGenArray(310, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(310, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(310, 3) = Frm1.Result(9)
+        Frm1.ResultGenArray(310, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(310, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(310, 6) = Frm1.Result(17)
+
+
+        Frm1.ResultGenArray(311, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(311, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(311, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(311, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(311, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(311, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(312, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(312, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(312, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(312, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(312, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(312, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(313, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(313, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(313, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(313, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(313, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(313, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(314, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(314, 2) = Frm1.Result(8)
+        Frm1.ResultGenArray(314, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(314, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(314, 5) = Frm1.Result(15)
+        Frm1.ResultGenArray(314, 6) = Frm1.Result(19)
+
+
+        ' Rows 315 to 319 are the 5 tickets whose two lowest positions are 7 and 9.
+        Frm1.ResultGenArray(315, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(315, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(315, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(315, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(315, 5) = Frm1.Result(12)
+        Frm1.ResultGenArray(315, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(316, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(316, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(316, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(316, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(316, 5) = Frm1.Result(14)
+        Frm1.ResultGenArray(316, 6) = Frm1.Result(16)
+
+
+        Frm1.ResultGenArray(317, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(317, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(317, 3) = Frm1.Result(11)
+        Frm1.ResultGenArray(317, 4) = Frm1.Result(17)
+        Frm1.ResultGenArray(317, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(317, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(318, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(318, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(318, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(318, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(318, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(318, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(319, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(319, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(319, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(319, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(319, 5) = Frm1.Result(18)
+        Frm1.ResultGenArray(319, 6) = Frm1.Result(19)
+
+
+        ' Row 320 is the only ticket whose two lowest positions are 7 and 10.
+        Frm1.ResultGenArray(320, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(320, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(320, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(320, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(320, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(320, 6) = Frm1.Result(17)
+
+
+        ' Row 321 is the only ticket whose two lowest positions are 7 and 12, and it closes the
+        ' position 7 run.
+        Frm1.ResultGenArray(321, 1) = Frm1.Result(7)
+        Frm1.ResultGenArray(321, 2) = Frm1.Result(12)
+        Frm1.ResultGenArray(321, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(321, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(321, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(321, 6) = Frm1.Result(17)
+
+
+        ' Rows 322 to 326 are the 5 tickets that start at position 8. Rows 322 to 324 pair it with
+        ' position 9.
+        Frm1.ResultGenArray(322, 1) = Frm1.Result(8)
+        Frm1.ResultGenArray(322, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(322, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(322, 4) = Frm1.Result(11)
+        Frm1.ResultGenArray(322, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(322, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(323, 1) = Frm1.Result(8)
+        Frm1.ResultGenArray(323, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(323, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(323, 4) = Frm1.Result(12)
+        Frm1.ResultGenArray(323, 5) = Frm1.Result(13)
+        Frm1.ResultGenArray(323, 6) = Frm1.Result(14)
+
+
+        Frm1.ResultGenArray(324, 1) = Frm1.Result(8)
+        Frm1.ResultGenArray(324, 2) = Frm1.Result(9)
+        Frm1.ResultGenArray(324, 3) = Frm1.Result(10)
+        Frm1.ResultGenArray(324, 4) = Frm1.Result(13)
+        Frm1.ResultGenArray(324, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(324, 6) = Frm1.Result(17)
+
+
+        ' Rows 325 and 326 are the 2 tickets whose two lowest positions are 8 and 11, and they
+        ' close the position 8 run.
+        Frm1.ResultGenArray(325, 1) = Frm1.Result(8)
+        Frm1.ResultGenArray(325, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(325, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(325, 4) = Frm1.Result(14)
+        Frm1.ResultGenArray(325, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(325, 6) = Frm1.Result(18)
+
+
+        Frm1.ResultGenArray(326, 1) = Frm1.Result(8)
+        Frm1.ResultGenArray(326, 2) = Frm1.Result(11)
+        Frm1.ResultGenArray(326, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(326, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(326, 5) = Frm1.Result(16)
+        Frm1.ResultGenArray(326, 6) = Frm1.Result(18)
+
+
+        ' Rows 327 and 328 are the only tickets that start at position 9, and both continue with
+        ' position 10. No ticket starts at position 10, so the next run begins at position 11.
+        Frm1.ResultGenArray(327, 1) = Frm1.Result(9)
+        Frm1.ResultGenArray(327, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(327, 3) = Frm1.Result(12)
+        Frm1.ResultGenArray(327, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(327, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(327, 6) = Frm1.Result(19)
+
+
+        Frm1.ResultGenArray(328, 1) = Frm1.Result(9)
+        Frm1.ResultGenArray(328, 2) = Frm1.Result(10)
+        Frm1.ResultGenArray(328, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(328, 4) = Frm1.Result(15)
+        Frm1.ResultGenArray(328, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(328, 6) = Frm1.Result(19)
+
+
+        ' Rows 329 and 330 are the only tickets that start at position 11, and they are the last
+        ' rows written. No ticket starts at any position above 11. Row 330 is also the highest
+        ' index the ReDim above must reach.
+        Frm1.ResultGenArray(329, 1) = Frm1.Result(11)
+        Frm1.ResultGenArray(329, 2) = Frm1.Result(12)
+        Frm1.ResultGenArray(329, 3) = Frm1.Result(13)
+        Frm1.ResultGenArray(329, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(329, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(329, 6) = Frm1.Result(19)
+
+
+        ' Row 330 shares positions 11, 13, 16, 17 and 19 with row 329 and differs only in column
+        ' 3, where it uses 14 instead of 12.
+        Frm1.ResultGenArray(330, 1) = Frm1.Result(11)
+        Frm1.ResultGenArray(330, 2) = Frm1.Result(13)
+        Frm1.ResultGenArray(330, 3) = Frm1.Result(14)
+        Frm1.ResultGenArray(330, 4) = Frm1.Result(16)
+        Frm1.ResultGenArray(330, 5) = Frm1.Result(17)
+        Frm1.ResultGenArray(330, 6) = Frm1.Result(19)
+
+
+    End Sub
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmFilter
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpHeadTailStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnHeadTailStatistic As System.Windows.Forms.Button
+    Friend WithEvents btnFirstChance As System.Windows.Forms.Button
+    Friend WithEvents grpFirstChance As System.Windows.Forms.GroupBox
+    Friend WithEvents nudRepeatLastStatistic As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grp2PartSumDiffStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btn2PartSumDiffStatistic As System.Windows.Forms.Button
+    Friend WithEvents grp2PartSumDiff As System.Windows.Forms.GroupBox
+    Friend WithEvents opt2PartSumDiff1 As System.Windows.Forms.RadioButton
+    Friend WithEvents opt2PartSumDiff0 As System.Windows.Forms.RadioButton
+    Friend WithEvents nud2PartSumDiffMin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpLargeSmall As System.Windows.Forms.GroupBox
+    Friend WithEvents optLargeSmall1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optLargeSmall0 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpLargeSmallStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnLargeSmallStatistic As System.Windows.Forms.Button
+    Friend WithEvents optLargeSmall2 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpDiffLastDigitCountStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDiffLastDigitCountStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpDiffLastDigitCount As System.Windows.Forms.GroupBox
+    Friend WithEvents optDiffLastDigitCount3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffLastDigitCount6 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffLastDigitCount5 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffLastDigitCount0 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffLastDigitCount4 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpDiffSecondDigitCountStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDiffSecondDigitCountStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpDiffSecondDigitCount As System.Windows.Forms.GroupBox
+    Friend WithEvents optDiffSecondDigitCount3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffSecondDigitCount2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffSecondDigitCount5 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffSecondDigitCount0 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDiffSecondDigitCount4 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpFilterSetting As System.Windows.Forms.GroupBox
+    Friend WithEvents optFilterSetting3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting6 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting5 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting7 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting10 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting9 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFilterSetting8 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpSuccessiveTwo As System.Windows.Forms.GroupBox
+    Friend WithEvents optSuccessiveTwo3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSuccessiveTwo2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSuccessiveTwo0 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpSuccessiveTwoStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSuccessiveTwoStatistic As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmFilter
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents optSuccessiveTwo1 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpSuccessiveThreeStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSuccessiveThreeStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpSuccessiveThree As System.Windows.Forms.GroupBox
+    Friend WithEvents optSuccessiveThree1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSuccessiveThree2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSuccessiveThree0 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpSuccessiveTwoThreeStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSuccessiveTwoThreeStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpSuccessiveTwoThree As System.Windows.Forms.GroupBox
+    Friend WithEvents optSuccessiveTwoThree1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSuccessiveTwoThree0 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpDistributionStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDistributionStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpDistribution As System.Windows.Forms.GroupBox
+    Friend WithEvents optDistribution4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDistribution6 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDistribution5 As System.Windows.Forms.RadioButton
+    Friend WithEvents optDistribution0 As System.Windows.Forms.RadioButton
+    Friend WithEvents nudDistributionMean As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpSumEvenOddStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSumEvenOddStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpSumEvenOdd As System.Windows.Forms.GroupBox
+    Friend WithEvents optSumEvenOdd2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSumEvenOdd1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optSumEvenOdd0 As System.Windows.Forms.RadioButton
+    Friend WithEvents btnLargeSmallStatistic2 As System.Windows.Forms.Button
+    Friend WithEvents btnSumEvenOddStatistic2 As System.Windows.Forms.Button
+    Friend WithEvents grpRepeatHeadTail As System.Windows.Forms.GroupBox
+    Friend WithEvents optRepeatHeadTail1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optRepeatHeadTail0 As System.Windows.Forms.RadioButton
+    Friend WithEvents nudRepeatHeadTailDraw As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpRepeatHeadTailStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRepeatHeadTailStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpRepeat2PartSumDiffStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRepeat2PartSumDiffStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpRepeat2PartSumDiff As System.Windows.Forms.GroupBox
+    Friend WithEvents optRepeat2PartSumDiff1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optRepeat2PartSumDiff0 As System.Windows.Forms.RadioButton
+    Friend WithEvents nudRepeat2PartSumDiffDraw As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpRepeatSumStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRepeatSumStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpRepeatSum As System.Windows.Forms.GroupBox
+    Friend WithEvents optRepeatSum1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optRepeatSum0 As System.Windows.Forms.RadioButton
+    Friend WithEvents nudRepeatSumDraw As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grpRepeatThreePartDiffSumStatistic As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRepeatThreePartDiffSumStatistic As System.Windows.Forms.Button
+    Friend WithEvents grpRepeatThreePartDiffSum As System.Windows.Forms.GroupBox
+    Friend WithEvents optRepeatThreePartDiffSum1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optRepeatThreePartDiffSum0 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmRepeat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents lbl2_42 As System.Windows.Forms.Label
+    Friend WithEvents grp2_36 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl2_36 As System.Windows.Forms.Label
+    Friend WithEvents grp2_40 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl2_40 As System.Windows.Forms.Label
+    Friend WithEvents grp2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl2Same As System.Windows.Forms.Label
+    Friend WithEvents pbr2 As System.Windows.Forms.ProgressBar
+    Public WithEvents lbl2SamePercent As System.Windows.Forms.Label
+    Friend WithEvents grp1_49 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_49 As System.Windows.Forms.Label
+    Friend WithEvents grp1_47 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_47 As System.Windows.Forms.Label
+    Friend WithEvents grp1_45 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_45 As System.Windows.Forms.Label
+    Friend WithEvents grp1_42 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_42 As System.Windows.Forms.Label
+    Friend WithEvents grp1_36 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_36 As System.Windows.Forms.Label
+    Friend WithEvents grp1_40 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1_40 As System.Windows.Forms.Label
+    Friend WithEvents grp1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl1Same As System.Windows.Forms.Label
+    Friend WithEvents pbr1 As System.Windows.Forms.ProgressBar
+    Public WithEvents lbl1SamePercent As System.Windows.Forms.Label
+    Friend WithEvents grp0_49 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_49 As System.Windows.Forms.Label
+    Friend WithEvents grp0 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0Same As System.Windows.Forms.Label
+    Public WithEvents lbl0SamePercent As System.Windows.Forms.Label
+    Friend WithEvents pbr0 As System.Windows.Forms.ProgressBar
+    Friend WithEvents grp0_47 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_47 As System.Windows.Forms.Label
+    Friend WithEvents grp0_36 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_36 As System.Windows.Forms.Label
+    Friend WithEvents grp0_40 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_40 As System.Windows.Forms.Label
+    Friend WithEvents grp0_42 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_42 As System.Windows.Forms.Label
+    Friend WithEvents grp0_45 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl0_45 As System.Windows.Forms.Label
+    Friend WithEvents grpExit As System.Windows.Forms.GroupBox
+    Friend WithEvents bgwSuccessiveStatistic As System.ComponentModel.BackgroundWorker
+    Friend WithEvents rtbStatistic As System.Windows.Forms.RichTextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmSeperateGraph
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl47_9 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_8 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_10 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_4 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_0 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_6 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_2 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_13 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_11 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_12 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_3 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_7 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_14 As System.Windows.Forms.Label
+    Friend WithEvents lbl47_5 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_4 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_0 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_6 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_2 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_9 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_8 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_10 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_13 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_11 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_12 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_3 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_7 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_14 As System.Windows.Forms.Label
+    Friend WithEvents lbl48_5 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_4 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_13 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_11 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_12 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_3 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_0 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_6 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_2 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_14 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_9 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_7 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_8 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_10 As System.Windows.Forms.Label
+    Friend WithEvents lbl49_5 As System.Windows.Forms.Label
+    Friend WithEvents btnNone1 As System.Windows.Forms.Button
+    Friend WithEvents btnGroup4 As System.Windows.Forms.Button
+End Class

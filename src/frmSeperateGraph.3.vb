@@ -1,0 +1,4 @@
+Partial Public Class frmSeperateGraph
+    Inherits System.Windows.Forms.Form
+
+End Class

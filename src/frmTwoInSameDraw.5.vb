@@ -1,0 +1,4 @@
+Partial Public Class frmTwoInSameDraw
+    Inherits System.Windows.Forms.Form
+
+End Class

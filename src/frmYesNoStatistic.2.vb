@@ -1,0 +1,5 @@
+Partial Public Class frmYesNoStatistic
+    Inherits System.Windows.Forms.Form
+
+
+End Class
