@@ -9,7 +9,7 @@ Partial Public Class frmMark6
 	''' VB bounds are inclusive, so this holds indices 0 to 7 by 0 to 8 (8 rows of 9 entries).
 	''' </summary>
 	Dim lastDrawArray(7, 8) As Byte
-	Dim ResultGenArray(1, 7) As Byte
+	Public ResultGenArray(1, 7) As Byte
 	Dim currentResultGenPage As Short = 1
 	Dim totalResultGenPage As Short = 1
 	''' <summary>
@@ -23,17 +23,17 @@ Partial Public Class frmMark6
 	''' Upper bound 50 gives indices 0 to 50, so any ball number from 1 to 49 can be used directly
 	''' as an index.
 	''' </summary>
-	Dim Result(50) As Byte
-	Dim BallsArray(50) As Boolean
+	Public Result(50) As Byte
+	Public BallsArray(50) As Boolean
 	Dim FullResultArray(50) As Boolean
 	Dim Result1(8) As Byte
 	Dim cancelGeneration As Boolean = False
-	Dim nextDrawMonth As Short = 0
-	Dim nextDrawDay As Short = 0
+	Public nextDrawMonth As Short = 0
+	Public nextDrawDay As Short = 0
 	Dim lastDrawYear As Short = 0
 	Dim lastDrawNumber As Short = 0
 	Dim updateNews As String = " "
-	Dim BankerArray(6) As Byte
+	Public BankerArray(6) As Byte
 	Dim winArray(1, 8) As Short
 	Dim winDetailArray(1) As String
 	Dim currentResultCheckPage As Short = 1
@@ -55,9 +55,9 @@ Partial Public Class frmMark6
 	Dim seventhPrize As Integer = 40
 	Dim probabilityArray(50, 2) As Double
 	Dim probabilitySpecialArray(50, 2) As Double
-	Dim enableProxyValue As String = "n"
-	Dim proxyHostValue As String = ""
-	Dim proxyPortValue As Integer = 0
+	Public enableProxyValue As String = "n"
+	Public proxyHostValue As String = ""
+	Public proxyPortValue As Integer = 0
 	Dim activeFilter As Short = 1
 	Dim filterCurrent As New filter_Structure
 	Dim cr As New classRecords

@@ -2,26 +2,7 @@ Option Strict Off
 Option Explicit On
 Partial Public Class frmRepeat
     Inherits System.Windows.Forms.Form
-    Dim Frm1 As frmMark6, Frm2 As frmFilter, startTime As Date, lastCount As Double, lastCalculateSec As Short, time As Double
-    Public compareType As String
 
-    Public WithEvents imgS1 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS2 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS3 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS4 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS5 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS6 As System.Windows.Forms.PictureBox
-    Public WithEvents imgS7 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR4 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR5 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR2 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR3 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR1 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR7 As System.Windows.Forms.PictureBox
-    Public WithEvents imgR6 As System.Windows.Forms.PictureBox
-    Friend WithEvents lblProgress As System.Windows.Forms.Label
-    Friend WithEvents cmdPause As System.Windows.Forms.Button
-    Friend WithEvents cmdCancel As System.Windows.Forms.Button
 
     Public Sub Instance1(ByVal frm As frmMark6)
         Frm1 = frm

@@ -3,15 +3,6 @@ Imports Microsoft.VisualBasic.ControlChars
 Partial Public Class frmRepeat
     Inherits System.Windows.Forms.Form
 
-    Private cancelGeneration As Boolean
-    Private statisticArray(,) As Long
-    Private ResultPassArray(,) As Short
-
-    Private numberDraw As Short
-    Private maxText As String
-    Private periodCount As Byte
-    Friend WithEvents grpA As System.Windows.Forms.GroupBox
-    Friend WithEvents grpB As System.Windows.Forms.GroupBox
 
 
     ''' <summary>

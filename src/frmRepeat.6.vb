@@ -1,7 +1,6 @@
 Partial Public Class frmRepeat
     Inherits System.Windows.Forms.Form
 
-    Dim wcSuccessiveStatistic As classSuccessiveStatistic
 
     ''' <summary>
     ''' BackgroundWorker raises ProgressChanged on the thread that created it, so controls can be

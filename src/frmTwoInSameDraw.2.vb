@@ -19,108 +19,108 @@ Public twoInSameDrawArray(50, 50) As Short
    ''' The markers are WithEvents, so any Handles clause on them follows the object. Assigning a
    ''' different PictureBox to one of these fields moves its handlers to the new object.
    ''' </summary>
-   Public Overridable WithEvents img25 As PictureBox
-   Public Overridable WithEvents img22 As PictureBox
-   Public Overridable WithEvents img21 As PictureBox
-   Public Overridable WithEvents img17 As PictureBox
-   Public Overridable WithEvents img18 As PictureBox
-   Public Overridable WithEvents img23 As PictureBox
-   Public Overridable WithEvents img33 As PictureBox
-   Public Overridable WithEvents img34 As PictureBox
-Public Overridable WithEvents img24 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img35 As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img19 As PictureBox
-   Public Overridable WithEvents img38 As PictureBox
-Public Overridable WithEvents img39 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img40 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img37 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img13 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img14 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img15 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img16 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img20 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img36 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img12 As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img28 As PictureBox
-Public Overridable WithEvents img29 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img6 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img30 As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img42 As PictureBox
-   Public Overridable WithEvents img27 As PictureBox
-Public Overridable WithEvents img41 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img26 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img5 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img11 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img8 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img32 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img31 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img9 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img4 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img3 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img10 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img2 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img7 As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img48 As PictureBox
-   Public Overridable WithEvents img43 As PictureBox
-Public Overridable WithEvents img49 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img44 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img45 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img46 As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img47 As System.Windows.Forms.PictureBox
+   Public WithEvents img25 As PictureBox
+   Public WithEvents img22 As PictureBox
+   Public WithEvents img21 As PictureBox
+   Public WithEvents img17 As PictureBox
+   Public WithEvents img18 As PictureBox
+   Public WithEvents img23 As PictureBox
+   Public WithEvents img33 As PictureBox
+   Public WithEvents img34 As PictureBox
+Public WithEvents img24 As System.Windows.Forms.PictureBox
+Public WithEvents img35 As System.Windows.Forms.PictureBox
+   Public WithEvents img19 As PictureBox
+   Public WithEvents img38 As PictureBox
+Public WithEvents img39 As System.Windows.Forms.PictureBox
+Public WithEvents img40 As System.Windows.Forms.PictureBox
+Public WithEvents img37 As System.Windows.Forms.PictureBox
+Public WithEvents img13 As System.Windows.Forms.PictureBox
+Public WithEvents img14 As System.Windows.Forms.PictureBox
+Public WithEvents img15 As System.Windows.Forms.PictureBox
+Public WithEvents img16 As System.Windows.Forms.PictureBox
+Public WithEvents img20 As System.Windows.Forms.PictureBox
+Public WithEvents img36 As System.Windows.Forms.PictureBox
+Public WithEvents img12 As System.Windows.Forms.PictureBox
+   Public WithEvents img28 As PictureBox
+Public WithEvents img29 As System.Windows.Forms.PictureBox
+Public WithEvents img6 As System.Windows.Forms.PictureBox
+Public WithEvents img30 As System.Windows.Forms.PictureBox
+   Public WithEvents img42 As PictureBox
+   Public WithEvents img27 As PictureBox
+Public WithEvents img41 As System.Windows.Forms.PictureBox
+Public WithEvents img26 As System.Windows.Forms.PictureBox
+Public WithEvents img5 As System.Windows.Forms.PictureBox
+Public WithEvents img11 As System.Windows.Forms.PictureBox
+Public WithEvents img8 As System.Windows.Forms.PictureBox
+Public WithEvents img32 As System.Windows.Forms.PictureBox
+Public WithEvents img31 As System.Windows.Forms.PictureBox
+Public WithEvents img9 As System.Windows.Forms.PictureBox
+Public WithEvents img4 As System.Windows.Forms.PictureBox
+Public WithEvents img3 As System.Windows.Forms.PictureBox
+Public WithEvents img10 As System.Windows.Forms.PictureBox
+Public WithEvents img2 As System.Windows.Forms.PictureBox
+Public WithEvents img7 As System.Windows.Forms.PictureBox
+   Public WithEvents img48 As PictureBox
+   Public WithEvents img43 As PictureBox
+Public WithEvents img49 As System.Windows.Forms.PictureBox
+Public WithEvents img44 As System.Windows.Forms.PictureBox
+Public WithEvents img45 As System.Windows.Forms.PictureBox
+Public WithEvents img46 As System.Windows.Forms.PictureBox
+Public WithEvents img47 As System.Windows.Forms.PictureBox
 ''' <summary>
 ''' The _left, _bottom and _right fields are separate controls from the plain imgN fields that
 ''' share a number. Code that updates one must update the other itself.
 ''' </summary>
-Public Overridable WithEvents img1_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img2_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img3_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img4_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img5_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img6_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img7_left As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img15_left As PictureBox
-   Public Overridable WithEvents img11_left As PictureBox
-Public Overridable WithEvents img8_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img9_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img23_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img10_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img24_left As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img19_left As PictureBox
-   Public Overridable WithEvents img25_left As PictureBox
-   Public Overridable WithEvents img13_left As PictureBox
-Public Overridable WithEvents img22_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img16_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img21_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img20_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img12_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img17_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img18_left As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img14_left As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img27_bottom As PictureBox
-   Public Overridable WithEvents img28_bottom As PictureBox
-Public Overridable WithEvents img49_right As System.Windows.Forms.PictureBox
+Public WithEvents img1_left As System.Windows.Forms.PictureBox
+Public WithEvents img2_left As System.Windows.Forms.PictureBox
+Public WithEvents img3_left As System.Windows.Forms.PictureBox
+Public WithEvents img4_left As System.Windows.Forms.PictureBox
+Public WithEvents img5_left As System.Windows.Forms.PictureBox
+Public WithEvents img6_left As System.Windows.Forms.PictureBox
+Public WithEvents img7_left As System.Windows.Forms.PictureBox
+   Public WithEvents img15_left As PictureBox
+   Public WithEvents img11_left As PictureBox
+Public WithEvents img8_left As System.Windows.Forms.PictureBox
+Public WithEvents img9_left As System.Windows.Forms.PictureBox
+Public WithEvents img23_left As System.Windows.Forms.PictureBox
+Public WithEvents img10_left As System.Windows.Forms.PictureBox
+Public WithEvents img24_left As System.Windows.Forms.PictureBox
+   Public WithEvents img19_left As PictureBox
+   Public WithEvents img25_left As PictureBox
+   Public WithEvents img13_left As PictureBox
+Public WithEvents img22_left As System.Windows.Forms.PictureBox
+Public WithEvents img16_left As System.Windows.Forms.PictureBox
+Public WithEvents img21_left As System.Windows.Forms.PictureBox
+Public WithEvents img20_left As System.Windows.Forms.PictureBox
+Public WithEvents img12_left As System.Windows.Forms.PictureBox
+Public WithEvents img17_left As System.Windows.Forms.PictureBox
+Public WithEvents img18_left As System.Windows.Forms.PictureBox
+Public WithEvents img14_left As System.Windows.Forms.PictureBox
+   Public WithEvents img27_bottom As PictureBox
+   Public WithEvents img28_bottom As PictureBox
+Public WithEvents img49_right As System.Windows.Forms.PictureBox
 ''' <summary>
 ''' This is the only RadioButton among the marker fields.
 ''' </summary>
-Public Overridable WithEvents opt49 As System.Windows.Forms.RadioButton
-   Public Overridable WithEvents img29_bottom As PictureBox
-   Public Overridable WithEvents img30_bottom As PictureBox
-   Public Overridable WithEvents img37_bottom As PictureBox
-   Public Overridable WithEvents img32_bottom As PictureBox
-Public Overridable WithEvents img31_bottom As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img33_bottom As PictureBox
-   Public Overridable WithEvents img34_bottom As PictureBox
-   Public Overridable WithEvents img38_bottom As PictureBox
-   Public Overridable WithEvents img39_bottom As PictureBox
-   Public Overridable WithEvents img35_bottom As PictureBox
-Public Overridable WithEvents img40_bottom As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img36_bottom As PictureBox
-Public Overridable WithEvents img42_bottom As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img47_bottom As PictureBox
-Public Overridable WithEvents img43_bottom As System.Windows.Forms.PictureBox
-Public Overridable WithEvents img44_bottom As System.Windows.Forms.PictureBox
-   Public Overridable WithEvents img45_bottom As PictureBox
-   Public Overridable WithEvents img46_bottom As PictureBox
+Public WithEvents opt49 As System.Windows.Forms.RadioButton
+   Public WithEvents img29_bottom As PictureBox
+   Public WithEvents img30_bottom As PictureBox
+   Public WithEvents img37_bottom As PictureBox
+   Public WithEvents img32_bottom As PictureBox
+Public WithEvents img31_bottom As System.Windows.Forms.PictureBox
+   Public WithEvents img33_bottom As PictureBox
+   Public WithEvents img34_bottom As PictureBox
+   Public WithEvents img38_bottom As PictureBox
+   Public WithEvents img39_bottom As PictureBox
+   Public WithEvents img35_bottom As PictureBox
+Public WithEvents img40_bottom As System.Windows.Forms.PictureBox
+   Public WithEvents img36_bottom As PictureBox
+Public WithEvents img42_bottom As System.Windows.Forms.PictureBox
+   Public WithEvents img47_bottom As PictureBox
+Public WithEvents img43_bottom As System.Windows.Forms.PictureBox
+Public WithEvents img44_bottom As System.Windows.Forms.PictureBox
+   Public WithEvents img45_bottom As PictureBox
+   Public WithEvents img46_bottom As PictureBox
 #Region "Windows Form Designer generated code "
 ''' <summary>
 ''' InitializeComponent must run before any code touches the image or option fields, because
