@@ -497,4 +497,23 @@ Partial Public Class Combination01
         Frm1.ResultGenArray(7, 5) = Frm1.Result(8)
         Frm1.ResultGenArray(7, 6) = Frm1.Result(9)
     End Sub
+
+    ''' <summary>
+    ''' The pieces that write bare ResultGenArray and Result mean the arrays of the form handed
+    ''' to Instance; ReDim goes through the setter.
+    ''' </summary>
+    Private Property ResultGenArray() As Byte(,)
+        Get
+            Return Frm1.ResultGenArray
+        End Get
+        Set(ByVal value As Byte(,))
+            Frm1.ResultGenArray = value
+        End Set
+    End Property
+
+    Private ReadOnly Property Result() As Byte()
+        Get
+            Return Frm1.Result
+        End Get
+    End Property
 End Class

@@ -314,4 +314,23 @@ Partial Public Class Combination02
         Frm1.ResultGenArray(26, 5) = Frm1.Result(18)
         Frm1.ResultGenArray(26, 6) = Frm1.Result(19)
     End Sub
+
+    ''' <summary>
+    ''' The pieces that write bare ResultGenArray and Result mean the arrays of the form handed
+    ''' to Instance; ReDim goes through the setter.
+    ''' </summary>
+    Private Property ResultGenArray() As Byte(,)
+        Get
+            Return Frm1.ResultGenArray
+        End Get
+        Set(ByVal value As Byte(,))
+            Frm1.ResultGenArray = value
+        End Set
+    End Property
+
+    Private ReadOnly Property Result() As Byte()
+        Get
+            Return Frm1.Result
+        End Get
+    End Property
 End Class

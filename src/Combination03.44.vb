@@ -978,7 +978,7 @@ Partial Public Class Combination03
         Frm1.ResultGenArray(156, 5) = Frm1.Result(30)
         Frm1.ResultGenArray(156, 6) = Frm1.Result(33)
         Frm1.ResultGenArray(157, 1) = Frm1.Result(17)
-        Frm1.ResultGenArray(157, 2) = Frm1.Result(21)
+        Frm1.ResultGenArray(157, 2) = Frm1.Result(22)
         Frm1.ResultGenArray(157, 3) = Frm1.Result(30)
         Frm1.ResultGenArray(157, 4) = Frm1.Result(33)
         Frm1.ResultGenArray(157, 5) = Frm1.Result(35)

@@ -15,4 +15,46 @@ Partial Public Class Combination04
         Frm1 = frm
     End Sub
 
+
+    ''' <summary>
+    ''' 49 picks, style 2: if 6 of them are drawn, at least one ticket matches 4 or more.
+    ''' The set is computed here and written in 2 parts.
+    ''' </summary>
+    Public Sub showText49_2_1(ByVal tickets As Integer)
+        ReDim Frm1.ResultGenArray(tickets + 1, 7)
+        FillCover(Frm1, 49, 4, 6, 1, 2)
+    End Sub
+
+    Public Sub showText49_2_2(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 4, 6, 2, 2)
+    End Sub
+
+    ''' <summary>
+    ''' 49 picks, style 3: if 6 of them are drawn, at least one ticket matches 5 or more.
+    ''' The set is computed here and written in 51 parts.
+    ''' </summary>
+    Public Sub showText49_3_1(ByVal tickets As Integer)
+        ReDim Frm1.ResultGenArray(tickets + 1, 7)
+        FillCover(Frm1, 49, 5, 6, 1, 51)
+    End Sub
+
+    Public Sub showText49_3_2(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 2, 51)
+    End Sub
+
+    Public Sub showText49_3_3(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 3, 51)
+    End Sub
+
+    Public Sub showText49_3_4(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 4, 51)
+    End Sub
+
+    Public Sub showText49_3_5(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 5, 51)
+    End Sub
+
+    Public Sub showText49_3_6(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 6, 51)
+    End Sub
 End Class

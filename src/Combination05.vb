@@ -40,4 +40,32 @@ Partial Public Class Combination05
 Public Sub Instance(ByVal frm As frmMark6)
 	Frm1 = frm
 End Sub
+
+    Public Sub showText49_3_7(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 7, 51)
+    End Sub
+
+    Public Sub showText49_3_8(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 8, 51)
+    End Sub
+
+    Public Sub showText49_3_9(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 9, 51)
+    End Sub
+
+    Public Sub showText49_3_10(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 10, 51)
+    End Sub
+
+    Public Sub showText49_3_11(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 11, 51)
+    End Sub
+
+    Public Sub showText49_3_12(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 12, 51)
+    End Sub
+
+    Public Sub showText49_3_13(ByVal tickets As Integer)
+        FillCover(Frm1, 49, 5, 6, 13, 51)
+    End Sub
 End Class
