@@ -107,4 +107,79 @@ Partial Public Class classRecords
     Sub loadPassPrize1999(ByRef inputArray As System.Array)
     End Sub
 
+    Sub loadPassPrize2000(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2001(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2002(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2003(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2004(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2005(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2006(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2007(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2008(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2009(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2010(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2011(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2012(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2013(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2014(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2015(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2016(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2017(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2018(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2019(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2021(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2022(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2023(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2024(ByRef inputArray As System.Array)
+    End Sub
+
+    Sub loadPassPrize2025(ByRef inputArray As System.Array)
+    End Sub
+
 End Class
