@@ -283,4 +283,92 @@ Partial Public Class frmFilter
         optRepeatSpecial0.Checked = True
         nudRepeatSpecialDraw.Value = 1
     End Sub
+    ''' <summary>
+    ''' Writes all ten presets back under the same value names readFilter reads, and makes the
+    ''' preset on screen the active one, which frmMark6 reads before each generation.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim cur As Byte
+        Dim RegSoftwareSmartMark6 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\SmartMark6\Filters", True)
+        For cur = 1 To 10
+            With filterSettings(cur)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSuccessive", .filterSuccessiveValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterColor", .filterColorValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterColorRed", .filterColorRedValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterColorGreen", .filterColorGreenValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterColorBlue", .filterColorBlueValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterEvenOdd", .filterEvenOddValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterMultiple", .filterMultipleValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterEvenOddCount", .filterEvenOddCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterPrimeCount", .filterPrimeCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterLastDigit", .filterLastDigitValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterLastDigitCount", .filterLastDigitCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSecondDigitCount", .filterSecondDigitCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSecondDigit", .filterSecondDigitValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatLast", .filterRepeatLastValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatAllRecord", .filterRepeatAllRecordValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSum", .filterSumValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSumMin", CStr(.filterSumMinValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSumMax", CStr(.filterSumMaxValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterHeadTail", .filterHeadTailValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterHeadTailMin", CStr(.filterHeadTailMinValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterHeadTailMax", CStr(.filterHeadTailMaxValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filter2PartSumDiff", .filter2PartSumDiffValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filter2PartSumDiffMin", CStr(.filter2PartSumDiffMinValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filter2PartSumDiffMax", CStr(.filter2PartSumDiffMaxValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterLargeSmall", .filterLargeSmallValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterDiffLastDigitCount", .filterDiffLastDigitCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterDiffSecondDigitCount", .filterDiffSecondDigitCountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSuccessiveColor", .filterSuccessiveColorValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSuccessiveTwo", .filterSuccessiveTwoValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSuccessiveThree", .filterSuccessiveThreeValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSuccessiveTwoThree", .filterSuccessiveTwoThreeValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSeparate", .filterSeparateValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSeparateMin", CStr(.filterSeparateMinValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSeparateMax", CStr(.filterSeparateMaxValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterDistribution", .filterDistributionValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterDistributionMean", CStr(.filterDistributionMeanValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSumEvenOdd", .filterSumEvenOddValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSeparateMost", .filterSeparateMostValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatHeadTail", .filterRepeatHeadTailValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatHeadTailDraw", CStr(.filterRepeatHeadTailDrawValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeat2PartSumDiff", .filterRepeat2PartSumDiffValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeat2PartSumDiffDraw", CStr(.filterRepeat2PartSumDiffDrawValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSum", .filterRepeatSumValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSumDraw", CStr(.filterRepeatSumDrawValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterThreePartDiffSum", .filterThreePartDiffSumValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterThreePartDiffSumMin", CStr(.filterThreePartDiffSumMinValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterThreePartDiffSumMax", CStr(.filterThreePartDiffSumMaxValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatThreePartDiffSum", .filterRepeatThreePartDiffSumValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatThreePartDiffSumDraw", CStr(.filterRepeatThreePartDiffSumDrawValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterTeam12Count", .filterTeam12CountValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSumLastDigit", .filterRepeatSumLastDigitValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSumLastDigitDraw", CStr(.filterRepeatSumLastDigitDrawValue))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterNextDrawMonth", .filterNextDrawMonthValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterNextDrawDay", .filterNextDrawDayValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterNextDrawDate", .filterNextDrawDateValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount0", CStr(.filterSideNumberCount0))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount1", CStr(.filterSideNumberCount1))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount2", CStr(.filterSideNumberCount2))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount3", CStr(.filterSideNumberCount3))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount4", CStr(.filterSideNumberCount4))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount5", CStr(.filterSideNumberCount5))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterSideNumberCount6", CStr(.filterSideNumberCount6))
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSpecial", .filterRepeatSpecialValue)
+                RegSoftwareSmartMark6.SetValue("(" & Format(cur, "00") & ")filterRepeatSpecialDraw", CStr(.filterRepeatSpecialDrawValue))
+            End With
+        Next
+        RegSoftwareSmartMark6.SetValue("activeFilter", CStr(currentFilter))
+        RegSoftwareSmartMark6.Close()
+        Me.Close()
+    End Sub
+    Private Sub btnReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReset.Click
+        resetFilter()
+    End Sub
+    ''' <summary>
+    ''' Closes without writing, so the registry keeps the presets as they were.
+    ''' </summary>
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
 End Class

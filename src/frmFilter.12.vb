@@ -6,6 +6,41 @@ Partial Public Class frmFilter
 
 #Region "DL102" '//過濾器
     '過濾器設定
+    Private Sub optFilterSetting1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting1.CheckedChanged
+        If optFilterSetting1.Checked Then
+            currentFilter = 1
+            switchFilter(1)
+        End If
+    End Sub
+
+    Private Sub optFilterSetting2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting2.CheckedChanged
+        If optFilterSetting2.Checked Then
+            currentFilter = 2
+            switchFilter(2)
+        End If
+    End Sub
+
+    Private Sub optFilterSetting3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting3.CheckedChanged
+        If optFilterSetting3.Checked Then
+            currentFilter = 3
+            switchFilter(3)
+        End If
+    End Sub
+
+    Private Sub optFilterSetting4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting4.CheckedChanged
+        If optFilterSetting4.Checked Then
+            currentFilter = 4
+            switchFilter(4)
+        End If
+    End Sub
+
+    Private Sub optFilterSetting5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting5.CheckedChanged
+        If optFilterSetting5.Checked Then
+            currentFilter = 5
+            switchFilter(5)
+        End If
+    End Sub
+
     Private Sub optFilterSetting6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optFilterSetting6.CheckedChanged
         ' currentFilter is set before switchFilter runs. Any option or range handler raised while
         ' switchFilter works writes through filterSettings(currentFilter), so it lands in slot 6

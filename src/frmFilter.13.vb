@@ -21,22 +21,22 @@ Partial Public Class frmFilter
     ''' own buttons write, so this group writes "0" and "2" to "6" but never "1". Code that reads
     ''' the setting must expect exactly that set.
     ''' </summary>
-    Private Sub optSuccessiveColor0_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor0_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor0.CheckedChanged
         If optSuccessiveColor0.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "0"
     End Sub
-    Private Sub optSuccessiveColor2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor2.CheckedChanged
         If optSuccessiveColor2.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "2"
     End Sub
-    Private Sub optSuccessiveColor3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor3.CheckedChanged
         If optSuccessiveColor3.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "3"
     End Sub
-    Private Sub optSuccessiveColor4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor4.CheckedChanged
         If optSuccessiveColor4.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "4"
     End Sub
-    Private Sub optSuccessiveColor5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor5.CheckedChanged
         If optSuccessiveColor5.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "5"
     End Sub
-    Private Sub optSuccessiveColor6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optSuccessiveColor6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optSuccessiveColor6.CheckedChanged
         If optSuccessiveColor6.Checked Then filterSettings(currentFilter).filterSuccessiveColorValue = "6"
     End Sub
     ''' <summary>
@@ -403,5 +403,166 @@ Partial Public Class frmFilter
     End Sub
     Private Sub btnRepeatSpecialStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRepeatSpecialStatistic.Click
         Me.calculateABStatistic("這期數內有重複特別號碼嗎?", btnRepeatSpecialStatistic)
+    End Sub
+
+    ''' <summary>
+    ''' The three statistic windows below take the question as compareType and the button to
+    ''' enable again when they close. calculateStatistic opens frmRepeat, calculateABStatistic
+    ''' frmYesNoStatistic and calculate50Statistic frmHeadTail.
+    ''' </summary>
+    Private Sub calculateStatistic(ByVal s As String, ByVal b As Button)
+        Dim frmStatisticObj As New frmRepeat
+        b.Enabled = False
+        frmStatisticObj.compareType = s
+        frmStatisticObj.buttonToResume = b
+        frmStatisticObj.Instance1(Frm1)
+        frmStatisticObj.Instance2(Me)
+        frmStatisticObj.Show()
+    End Sub
+    Private Sub calculateABStatistic(ByVal s As String, ByVal b As Button)
+        Dim frmStatisticObj As New frmYesNoStatistic
+        b.Enabled = False
+        frmStatisticObj.compareType = s
+        frmStatisticObj.buttonToResume = b
+        frmStatisticObj.Instance1(Frm1)
+        frmStatisticObj.Instance2(Me)
+        frmStatisticObj.Show()
+    End Sub
+    Private Sub calculate50Statistic(ByVal s As String, ByVal b As Button)
+        Dim frmStatisticObj As New frmHeadTail
+        b.Enabled = False
+        frmStatisticObj.compareType = s
+        frmStatisticObj.buttonToResume = b
+        frmStatisticObj.Instance1(Frm1)
+        frmStatisticObj.Instance2(Me)
+        frmStatisticObj.Show()
+    End Sub
+    Private Sub btnSuccessiveStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSuccessiveStatistic.Click
+        Me.calculateStatistic("有6個連續號碼出現過嗎?", btnSuccessiveStatistic)
+    End Sub
+    Private Sub btnMultipleStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMultipleStatistic.Click
+        Me.calculateStatistic("有6個連續倍數出現過嗎?", btnMultipleStatistic)
+    End Sub
+    Private Sub btnEvenOddStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEvenOddStatistic.Click
+        Me.calculateStatistic("有6個連續雙或單出現過嗎?", btnEvenOddStatistic)
+    End Sub
+    Private Sub btnLastDigitStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLastDigitStatistic.Click
+        Me.calculateStatistic("有5個連續相同個位出現過嗎?", btnLastDigitStatistic)
+    End Sub
+    Private Sub btnSecondDigitStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSecondDigitStatistic.Click
+        Me.calculateStatistic("有6個連續相同十位出現過嗎?", btnSecondDigitStatistic)
+    End Sub
+    Private Sub btnSuccessiveColorStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSuccessiveColorStatistic.Click
+        Me.calculateStatistic("有6個連續相同顏色出現過嗎?", btnSuccessiveColorStatistic)
+    End Sub
+    Private Sub btnSuccessiveTwoStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSuccessiveTwoStatistic.Click
+        Me.calculateStatistic("有3對二連出現過嗎?", btnSuccessiveTwoStatistic)
+    End Sub
+    Private Sub btnSuccessiveThreeStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSuccessiveThreeStatistic.Click
+        Me.calculateStatistic("有2對三連出現過嗎?", btnSuccessiveThreeStatistic)
+    End Sub
+    Private Sub btnSuccessiveTwoThreeStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSuccessiveTwoThreeStatistic.Click
+        Me.calculateStatistic("有1對二連+三連出現過嗎?", btnSuccessiveTwoThreeStatistic)
+    End Sub
+    Private Sub btnPrimeCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrimeCountStatistic.Click
+        Me.calculateStatistic("有6個質數同時出現過嗎?", btnPrimeCountStatistic)
+    End Sub
+    Private Sub btnEvenOddCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEvenOddCountStatistic.Click
+        Me.calculateStatistic("有6個雙或單同時出現過嗎?", btnEvenOddCountStatistic)
+    End Sub
+    Private Sub btnLastDigitCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLastDigitCountStatistic.Click
+        Me.calculateStatistic("有5個相同個位同時出現過嗎?", btnLastDigitCountStatistic)
+    End Sub
+    Private Sub btnSecondDigitCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSecondDigitCountStatistic.Click
+        Me.calculateStatistic("有6個相同十位同時出現過嗎?", btnSecondDigitCountStatistic)
+    End Sub
+    Private Sub btnDiffLastDigitCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDiffLastDigitCountStatistic.Click
+        Me.calculateStatistic("有6個不同個位同時出現過嗎?", btnDiffLastDigitCountStatistic)
+    End Sub
+    Private Sub btnDiffSecondDigitCountStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDiffSecondDigitCountStatistic.Click
+        Me.calculateStatistic("有5個不同十位同時出現過嗎?", btnDiffSecondDigitCountStatistic)
+    End Sub
+    Private Sub btnColorStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColorStatistic.Click
+        Me.calculateStatistic("有1隻顏色波出現過嗎?", btnColorStatistic)
+    End Sub
+    Private Sub btnColorRedStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColorRedStatistic.Click
+        Me.calculateStatistic("有6個紅色波出現過嗎?", btnColorRedStatistic)
+    End Sub
+    Private Sub btnColorGreenStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColorGreenStatistic.Click
+        Me.calculateStatistic("有6個綠色波出現過嗎?", btnColorGreenStatistic)
+    End Sub
+    Private Sub btnColorBlueStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColorBlueStatistic.Click
+        Me.calculateStatistic("有6個藍色波出現過嗎?", btnColorBlueStatistic)
+    End Sub
+    ''' <summary>
+    ''' The question carries the draw count at character 6, where frmRepeat reads it back.
+    ''' </summary>
+    Private Sub nudRepeatLastStatistic_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudRepeatLastStatistic.ValueChanged
+        btnRepeatLastStatistic.Text = "有重複6個近" & nudRepeatLastStatistic.Value & "期號碼嗎?"
+    End Sub
+    Private Sub btnRepeatLastStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRepeatLastStatistic.Click
+        Me.calculateStatistic("有重複6個近" & nudRepeatLastStatistic.Value & "期號碼嗎?", btnRepeatLastStatistic)
+    End Sub
+    Private Sub btnRepeatAllRecordStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRepeatAllRecordStatistic.Click
+        Me.calculateStatistic("頭獎結果有重複過嗎?", btnRepeatAllRecordStatistic)
+    End Sub
+    Private Sub btnDistributionStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDistributionStatistic.Click
+        Me.calculateStatistic("相隔期數大過分隔位中過6個號碼嗎?", btnDistributionStatistic)
+    End Sub
+    Private Sub btnSeparateStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSeparateStatistic.Click
+        Me.calculateStatistic("這相隔期數內中過6個號碼嗎?", btnSeparateStatistic)
+    End Sub
+    Private Sub btnHeadTailStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHeadTailStatistic.Click
+        Me.calculate50Statistic("有頭尾號碼相距5出現過嗎?", btnHeadTailStatistic)
+    End Sub
+    Private Sub btnFirstChance_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFirstChance.Click
+        Me.calculateABStatistic("這個過濾器設定以往中頭獎的機會?", btnFirstChance)
+    End Sub
+    Private Sub btnLargeSmallStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLargeSmallStatistic.Click
+        Me.calculateABStatistic("總和大小統計", btnLargeSmallStatistic)
+    End Sub
+    Private Sub btnSumEvenOddStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSumEvenOddStatistic.Click
+        Me.calculateABStatistic("總和雙單統計", btnSumEvenOddStatistic)
+    End Sub
+    Private Sub btnSeparateMostStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSeparateMostStatistic.Click
+        Me.calculateABStatistic("相隔最耐的號碼開出統計", btnSeparateMostStatistic)
+    End Sub
+    ''' <summary>
+    ''' The run statistics of sums open frm15Statistic, which also hands the button back on close.
+    ''' </summary>
+    Private Sub btnLargeSmallStatistic2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLargeSmallStatistic2.Click
+        Dim frm15StatisticObj As New frm15Statistic
+        btnLargeSmallStatistic2.Enabled = False
+        frm15StatisticObj.compareType = "連續總和大小統計"
+        frm15StatisticObj.buttonToResume = btnLargeSmallStatistic2
+        frm15StatisticObj.Instance1(Frm1)
+        frm15StatisticObj.Instance2(Me)
+        frm15StatisticObj.Show()
+    End Sub
+    Private Sub btnSumEvenOddStatistic2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSumEvenOddStatistic2.Click
+        Dim frm15StatisticObj As New frm15Statistic
+        btnSumEvenOddStatistic2.Enabled = False
+        frm15StatisticObj.compareType = "連續總和雙單統計"
+        frm15StatisticObj.buttonToResume = btnSumEvenOddStatistic2
+        frm15StatisticObj.Instance1(Frm1)
+        frm15StatisticObj.Instance2(Me)
+        frm15StatisticObj.Show()
+    End Sub
+    ''' <summary>
+    ''' frmSumStatistic and frm2PartSumDiff enable these two buttons again themselves on close.
+    ''' </summary>
+    Private Sub btnSumStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSumStatistic.Click
+        Dim frmSumStatisticObj As New frmSumStatistic
+        btnSumStatistic.Enabled = False
+        frmSumStatisticObj.Instance1(Frm1)
+        frmSumStatisticObj.Instance2(Me)
+        frmSumStatisticObj.Show()
+    End Sub
+    Private Sub btn2PartSumDiffStatistic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn2PartSumDiffStatistic.Click
+        Dim frm2PartSumDiffObj As New frm2PartSumDiff
+        btn2PartSumDiffStatistic.Enabled = False
+        frm2PartSumDiffObj.Instance1(Frm1)
+        frm2PartSumDiffObj.Instance2(Me)
+        frm2PartSumDiffObj.Show()
     End Sub
 End Class

@@ -53,4 +53,75 @@ Partial Public Class frmFilter
 
     End Sub
 
+    ''' <summary>
+    ''' Steps the hovered button through the 24, 22, 20 and 18 pixel lists of the main window, at
+    ''' one fixed index per button: 8 for Save, 0 for Cancel, 7 for Reset and 10 for First Chance.
+    ''' </summary>
+    Private Sub tmrButton_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrButton.Tick
+        Dim b As Button = btnSave
+        Dim i As Integer = 8
+        Select Case animationButtonSelect
+            Case 2
+                b = btnCancel
+                i = 0
+            Case 3
+                b = btnReset
+                i = 7
+            Case 4
+                b = btnFirstChance
+                i = 10
+        End Select
+        Select Case animationButtonCount
+            Case 1
+                b.Image = Frm1.ImageListButton24.Images.Item(i)
+            Case 2
+                b.Image = Frm1.ImageListButton22.Images.Item(i)
+            Case 3
+                b.Image = Frm1.ImageListButton20.Images.Item(i)
+            Case 4
+                b.Image = Frm1.ImageListButton18.Images.Item(i)
+        End Select
+        If animationButtonCount < 4 Then
+            animationButtonCount += 1
+        Else
+            animationButtonCount = 1
+        End If
+    End Sub
+    Private Sub btnSave_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.MouseEnter
+        animationButtonCount = 1
+        animationButtonSelect = 1
+        tmrButton.Enabled = True
+    End Sub
+    Private Sub btnSave_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.MouseLeave
+        tmrButton.Enabled = False
+        btnSave.Image = Frm1.ImageListButton24.Images.Item(8)
+    End Sub
+    Private Sub btnCancel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.MouseEnter
+        animationButtonCount = 1
+        animationButtonSelect = 2
+        tmrButton.Enabled = True
+    End Sub
+    Private Sub btnCancel_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.MouseLeave
+        tmrButton.Enabled = False
+        btnCancel.Image = Frm1.ImageListButton24.Images.Item(0)
+    End Sub
+    Private Sub btnReset_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReset.MouseEnter
+        animationButtonCount = 1
+        animationButtonSelect = 3
+        tmrButton.Enabled = True
+    End Sub
+    Private Sub btnReset_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReset.MouseLeave
+        tmrButton.Enabled = False
+        btnReset.Image = Frm1.ImageListButton24.Images.Item(7)
+    End Sub
+    Private Sub btnFirstChance_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFirstChance.MouseEnter
+        animationButtonCount = 1
+        animationButtonSelect = 4
+        tmrButton.Enabled = True
+    End Sub
+    Private Sub btnFirstChance_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFirstChance.MouseLeave
+        tmrButton.Enabled = False
+        btnFirstChance.Image = Frm1.ImageListButton24.Images.Item(10)
+    End Sub
+
 End Class
