@@ -21,6 +21,8 @@ Partial Public Class Combination01
     End Sub
 
     Public Sub Instance2(ByVal frm As frmSmart)
+        'Instance for frmSmart: its sets are made in the main window it works through
+        Frm1 = frm.Mark6
     End Sub
 
     ''' <summary>

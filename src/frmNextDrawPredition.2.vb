@@ -27,6 +27,7 @@ Partial Public Class frmNextDrawPredition
         End If
 
         '初期化
+        ReDim ResultPassArray(157, 8), probabilityArray(50, 2), probabilitySpecialArray(50, 2), BallsArray(50)
         resetForm()
         Me.Show()
 

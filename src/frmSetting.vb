@@ -59,12 +59,12 @@ Public Class frmSetting
 
 		Dim setVal As RegistryKey
 
-		' Opens SOFTWARE for writing, makes sure the ValneTec subkey exists, then reopens it
+		' Opens SOFTWARE for writing, makes sure the SmartMark6 subkey exists, then reopens it
 		' writable. This needs write access to HKEY_LOCAL_MACHINE.
 		setVal = Registry.LocalMachine
 		setVal = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-		setVal.CreateSubKey("ValneTec")
-		setVal = Registry.LocalMachine.OpenSubKey("Software\ValneTec", True)
+		setVal.CreateSubKey("SmartMark6")
+		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		' An empty name falls back to the default name.
 		If txtUsername.Text = "" Then
@@ -209,8 +209,8 @@ Public Class frmSetting
 
 		setVal = Registry.LocalMachine
 		setVal = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-		setVal.CreateSubKey("ValneTec")
-		setVal = Registry.LocalMachine.OpenSubKey("Software\ValneTec", True)
+		setVal.CreateSubKey("SmartMark6")
+		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		' A missing value reads as "None" and selects the default: random style, and Yes for every
 		' Yes/No option.
@@ -352,7 +352,7 @@ Public Class frmSetting
 	End Sub
 
 	Private Sub btnProxyTest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnProxyTest.Click
-		If Frm1.IsConnectionAvailable("http://update.example/Update.dat", txtProxyAddress.Text, CShort(txtProxyPort.Text), True) = False Then
+		If Frm1.IsConnectionAvailable("http://update.example/Update.dat", txtProxyAddress.Text, CUShort(txtProxyPort.Text), True) = False Then
 			MsgBox("連線失敗!", MsgBoxStyle.Critical, "測試")
 		Else
 			MsgBox("連線成功!", MsgBoxStyle.Information, "測試")
