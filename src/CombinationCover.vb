@@ -72,43 +72,70 @@ Friend Module CombinationCover
     ''' Greedy covering over positions 1 to balls. Each uncovered match-subset S carries w(S), the
     ''' number of drawn-subsets not yet hit that hold S. The next ticket starts from the S with the
     ''' largest w and grows one position at a time by the largest sum of w it adds, until every
-    ''' drawn-subset shares match positions with some ticket.
+    ''' drawn-subset shares match positions with some ticket. Inside, positions count from 0.
     ''' </summary>
     Private Class CoverBuilder
         Private ReadOnly v, t, m As Integer
-        Private ReadOnly bn(,) As Integer
+        ' bc(k)(x) is x choose k; a set a(0) < .. < a(k-1) has the rank bc(1)(a(0)) + .. + bc(k)(a(k-1)).
+        Private ReadOnly bc()() As Integer
         Private ReadOnly covered() As Boolean
         Private ReadOnly w() As Integer
         Private ReadOnly bucket()() As Integer
         Private ReadOnly bucketCount() As Integer
         Private top As Integer
-        ' Scratch for the drawn-subsets being walked: the match-subset in front, then the others.
-        Private ReadOnly d(7), u(7), idx(7), sorted(7) As Integer
+        ' The drawn-subset being walked (ascending), the positions that may still join it at each
+        ' level, and how many drawn-subsets holding the current match-subset are left to find.
+        Private ReadOnly cur(7), idx(7), part(63) As Integer
+        Private ReadOnly cand(7)() As Integer
+        Private ReadOnly candCount(7) As Integer
         Private remaining As Integer
+        ' comb(k)(n) lists the k-subsets of the indices 0 .. n-1, k indices each.
+        Private ReadOnly comb(6)()() As Integer
 
         Public Sub New(ByVal balls As Integer, ByVal match As Integer, ByVal drawn As Integer)
-            Dim i, j As Integer
+            Dim i, k, n As Integer
             v = balls
             t = match
             m = drawn
-            ReDim bn(v, 6)
-            For i = 0 To v
-                bn(i, 0) = 1
-                For j = 1 To 6
-                    If i > 0 Then bn(i, j) = bn(i - 1, j - 1) + bn(i - 1, j)
-                Next j
-            Next i
-            ReDim covered(bn(v, t) - 1)
-            ReDim w(bn(v, t) - 1)
-            top = bn(v - t, m - t)
+            ReDim bc(6)
+            For k = 0 To 6
+                bc(k) = New Integer(v) {}
+                For i = 0 To v
+                    If k = 0 Then
+                        bc(k)(i) = 1
+                    ElseIf i > 0 Then
+                        bc(k)(i) = bc(k - 1)(i - 1) + bc(k)(i - 1)
+                    End If
+                Next i
+            Next k
+            For k = 0 To 6
+                comb(k) = New Integer(6)() {}
+                For n = k To 6
+                    Dim list As New List(Of Integer)
+                    FirstComb(k)
+                    Do
+                        For i = 0 To k - 1
+                            list.Add(idx(i))
+                        Next i
+                    Loop While NextOf(idx, k, n)
+                    comb(k)(n) = list.ToArray()
+                Next n
+            Next k
+            n = bc(t)(v)
+            ReDim covered(n - 1)
+            ReDim w(n - 1)
+            For k = 0 To 7
+                cand(k) = New Integer(v) {}
+            Next k
+            top = bc(m - t)(v - t)
             ReDim bucket(top)
             ReDim bucketCount(top)
-            bucket(top) = New Integer(bn(v, t) - 1) {}
-            For i = 0 To bn(v, t) - 1
+            bucket(top) = New Integer(n - 1) {}
+            For i = 0 To n - 1
                 w(i) = top
-                bucket(top)(i) = bn(v, t) - 1 - i
+                bucket(top)(i) = n - 1 - i
             Next i
-            bucketCount(top) = bn(v, t)
+            bucketCount(top) = n
         End Sub
 
         Public Function Build(ByVal fixedSet As List(Of Byte())) As List(Of Byte())
@@ -117,7 +144,7 @@ Friend Module CombinationCover
             Dim i, n, x, best, bestX, gain, s As Integer
             For Each f As Byte() In fixedSet
                 For i = 0 To 5
-                    ticket(i) = f(i)
+                    ticket(i) = f(i) - 1
                 Next i
                 Array.Sort(ticket)
                 AddTicket(ticket)
@@ -125,11 +152,11 @@ Friend Module CombinationCover
             Do
                 s = PopLargest()
                 If s < 0 Then Exit Do
-                Unrank(s, t, ticket)
+                Unrank(s, ticket)
                 For n = t To 5
                     best = -1
                     bestX = 0
-                    For x = 1 To v
+                    For x = 0 To v - 1
                         If Array.IndexOf(ticket, x, 0, n) < 0 Then
                             gain = GainOf(ticket, n, x)
                             If gain > best Then
@@ -139,12 +166,12 @@ Friend Module CombinationCover
                         End If
                     Next x
                     ticket(n) = bestX
+                    Array.Sort(ticket, 0, n + 1)
                 Next n
-                Array.Sort(ticket)
                 AddTicket(ticket)
                 Dim b(5) As Byte
                 For i = 0 To 5
-                    b(i) = ticket(i)
+                    b(i) = ticket(i) + 1
                 Next i
                 result.Add(b)
             Loop
@@ -172,115 +199,175 @@ Friend Module CombinationCover
             Return -1
         End Function
 
-        ' Sum of w over the uncovered match-subsets that x makes with ticket(0 .. n-1).
-        Private Function GainOf(ByVal ticket() As Integer, ByVal n As Integer, ByVal x As Integer) As Integer
+        ' Sum of w over the uncovered match-subsets that x makes with the ascending a(0 .. n-1).
+        Private Function GainOf(ByVal a() As Integer, ByVal n As Integer, ByVal x As Integer) As Integer
             Dim sum As Integer = 0
             Dim r As Integer
-            If n < t - 1 Then Return 0
-            FirstComb(t - 1)
-            Do
-                r = RankWith(ticket, t - 1, x)
+            Dim c() As Integer = comb(t - 1)(n)
+            For k As Integer = 0 To c.Length - 1 Step t - 1
+                r = RankWith(a, c, k, x)
                 If Not covered(r) Then sum = sum + w(r)
-            Loop While NextComb(t - 1, n)
+            Next k
             Return sum
         End Function
 
         ' Marks the ticket's match-subsets covered, first taking every drawn-subset it newly hits
         ' off the w of the match-subsets that subset holds.
         Private Sub AddTicket(ByVal ticket() As Integer)
-            Dim sub6(5) As Integer
             Dim r, i As Integer
             Dim outer(7) As Integer
             For i = 0 To t - 1
                 outer(i) = i
             Next i
             Do
+                r = 0
                 For i = 0 To t - 1
-                    d(i) = ticket(outer(i))
-                    sub6(i) = d(i)
+                    cur(i) = ticket(outer(i))
+                    r = r + bc(i + 1)(cur(i))
                 Next i
-                r = Rank(sub6, t)
                 If Not covered(r) Then
                     remaining = w(r)
-                    If remaining > 0 Then Walk(t, 1)
+                    ' When drawn equals match the only drawn-subset holding S is S itself.
+                    If remaining > 0 AndAlso m > t Then
+                        Dim c() As Integer = comb(t - 1)(t)
+                        Dim cnt As Integer = 0
+                        For x As Integer = 0 To v - 1
+                            If Array.IndexOf(cur, x, 0, t) < 0 Then
+                                Dim hit As Boolean = False
+                                For k As Integer = 0 To c.Length - 1 Step t - 1
+                                    If covered(RankWith(cur, c, k, x)) Then
+                                        hit = True
+                                        Exit For
+                                    End If
+                                Next k
+                                If Not hit Then
+                                    cand(0)(cnt) = x
+                                    cnt = cnt + 1
+                                    ' With one position to add, each candidate is a drawn-subset.
+                                    If m = t + 1 Then
+                                        candCount(0) = cnt
+                                        Walk(t, 0, cnt - 1)
+                                        If remaining <= 0 Then Exit For
+                                    End If
+                                End If
+                            End If
+                        Next x
+                        candCount(0) = cnt
+                        If m > t + 1 Then Walk(t, 0, 0)
+                    End If
                     covered(r) = True
                 End If
             Loop While NextOf(outer, t, 6)
         End Sub
 
-        ' Walks the drawn-subsets that hold d(0 .. t-1) and no covered match-subset.
-        Private Sub Walk(ByVal n As Integer, ByVal start As Integer)
-            Dim x, i As Integer
+        ' Walks the drawn-subsets that hold cur(0 .. n-1) and no covered match-subset, adding one
+        ' of the candidates of this level from first on. Each candidate makes no covered
+        ' match-subset with cur; the next level keeps those that make none with the added one too.
+        Private Sub Walk(ByVal n As Integer, ByVal level As Integer, ByVal first As Integer)
+            Dim x, y, i, j, k, r, ci, cnt As Integer
+            Dim c() As Integer
             If n = m Then
-                For i = 0 To m - 1
-                    sorted(i) = d(i)
+                ' part(i * 8 + j) is what cur(j) adds to a rank in place i.
+                For i = 0 To t - 1
+                    For j = i To m - t + i
+                        part(i * 8 + j) = bc(i + 1)(cur(j))
+                    Next j
                 Next i
-                Array.Sort(sorted, 0, m)
-                FirstComb(t)
-                Do
+                c = comb(t)(m)
+                For k = 0 To c.Length - 1 Step t
+                    r = 0
                     For i = 0 To t - 1
-                        u(i) = sorted(idx(i))
+                        r = r + part(i * 8 + c(k + i))
                     Next i
-                    w(Rank(u, t)) -= 1
-                Loop While NextComb(t, m)
+                    w(r) -= 1
+                Next k
                 remaining = remaining - 1
                 Return
             End If
-            For x = start To v
-                If Array.IndexOf(d, x, 0, t) < 0 Then
-                    d(n) = x
-                    If Not CoveredWith(n, x) Then Walk(n + 1, x + 1)
+            c = comb(t - 2)(n)
+            For ci = first To candCount(level) - 1
+                x = cand(level)(ci)
+                cnt = 0
+                If n + 1 < m Then
+                    For cj As Integer = ci + 1 To candCount(level) - 1
+                        y = cand(level)(cj)
+                        Dim hit As Boolean = False
+                        For k = 0 To c.Length - 1 Step t - 2
+                            If covered(RankWith2(c, k, x, y)) Then
+                                hit = True
+                                Exit For
+                            End If
+                        Next k
+                        If Not hit Then
+                            cand(level + 1)(cnt) = y
+                            cnt = cnt + 1
+                        End If
+                    Next cj
+                    candCount(level + 1) = cnt
+                End If
+                If n + 1 = m OrElse cnt >= m - n - 1 Then
+                    j = n
+                    While j > 0 AndAlso cur(j - 1) > x
+                        cur(j) = cur(j - 1)
+                        j = j - 1
+                    End While
+                    cur(j) = x
+                    Walk(n + 1, level + 1, 0)
+                    For i = j To n - 1
+                        cur(i) = cur(i + 1)
+                    Next i
                     If remaining <= 0 Then Return
                 End If
-            Next x
+            Next ci
         End Sub
 
-        ' Whether x and some match-1 of d(0 .. n-1) form a covered match-subset.
-        Private Function CoveredWith(ByVal n As Integer, ByVal x As Integer) As Boolean
-            FirstComb(t - 1)
-            Do
-                If covered(RankWith(d, t - 1, x)) Then Return True
-            Loop While NextComb(t - 1, n)
-            Return False
-        End Function
-
-        ' Rank of the set a(idx(0)), .., a(idx(k-1)) and x.
-        Private Function RankWith(ByVal a() As Integer, ByVal k As Integer, ByVal x As Integer) As Integer
-            Dim i, j, y As Integer
-            For i = 0 To k - 1
-                u(i) = a(idx(i))
-            Next i
-            u(k) = x
-            For i = 1 To k
-                y = u(i)
-                j = i - 1
-                While j >= 0 AndAlso u(j) > y
-                    u(j + 1) = u(j)
-                    j = j - 1
-                End While
-                u(j + 1) = y
-            Next i
-            Return Rank(u, k + 1)
-        End Function
-
-        ' Colex rank of the ascending positions a(0 .. k-1).
-        Private Function Rank(ByVal a() As Integer, ByVal k As Integer) As Integer
+        ' Rank of cur(c(k)), .., cur(c(k+t-3)) with x and y, x below y.
+        Private Function RankWith2(ByVal c() As Integer, ByVal k As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
             Dim r As Integer = 0
-            For i As Integer = 0 To k - 1
-                r = r + bn(a(i) - 1, i + 1)
+            Dim belowX As Integer = 0, belowY As Integer = 0
+            Dim e As Integer
+            For i As Integer = 0 To t - 3
+                e = cur(c(k + i))
+                If e < x Then
+                    r = r + bc(i + 1)(e)
+                    belowX = belowX + 1
+                    belowY = belowY + 1
+                ElseIf e < y Then
+                    r = r + bc(i + 2)(e)
+                    belowY = belowY + 1
+                Else
+                    r = r + bc(i + 3)(e)
+                End If
             Next i
-            Return r
+            Return r + bc(belowX + 1)(x) + bc(belowY + 2)(y)
         End Function
 
-        Private Sub Unrank(ByVal r As Integer, ByVal k As Integer, ByVal a() As Integer)
+        ' Rank of a(c(k)), .., a(c(k+t-2)) and x, from the ascending a.
+        Private Function RankWith(ByVal a() As Integer, ByVal c() As Integer, ByVal k As Integer, ByVal x As Integer) As Integer
+            Dim r As Integer = 0
+            Dim below As Integer = 0
+            Dim e As Integer
+            For i As Integer = 0 To t - 2
+                e = a(c(k + i))
+                If e < x Then
+                    r = r + bc(i + 1)(e)
+                    below = below + 1
+                Else
+                    r = r + bc(i + 2)(e)
+                End If
+            Next i
+            Return r + bc(below + 1)(x)
+        End Function
+
+        Private Sub Unrank(ByVal r As Integer, ByVal a() As Integer)
             Dim x As Integer
-            For i As Integer = k To 1 Step -1
+            For i As Integer = t To 1 Step -1
                 x = i - 1
-                While bn(x + 1, i) <= r
+                While bc(i)(x + 1) <= r
                     x = x + 1
                 End While
-                a(i - 1) = x + 1
-                r = r - bn(x, i)
+                a(i - 1) = x
+                r = r - bc(i)(x)
             Next i
         End Sub
 
@@ -289,10 +376,6 @@ Friend Module CombinationCover
                 idx(i) = i
             Next i
         End Sub
-
-        Private Function NextComb(ByVal k As Integer, ByVal n As Integer) As Boolean
-            Return NextOf(idx, k, n)
-        End Function
 
         ' Steps the k ascending indices below n to the next combination.
         Private Shared Function NextOf(ByVal a() As Integer, ByVal k As Integer, ByVal n As Integer) As Boolean
