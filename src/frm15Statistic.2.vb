@@ -44,8 +44,8 @@ Partial Public Class frm15Statistic
         Me.Top = Frm1.Top + (Frm1.Height / 2) - (Me.Height / 2)
         If Me.Top < 1 Or Me.Bottom > Screen.PrimaryScreen.Bounds.Height Then Me.Top = (Screen.PrimaryScreen.Bounds.Height / 2 - Me.Height / 2)
 
-        ' Shows the window before the statistics below are computed, so it is already visible
-        ' while they fill in.
+        ' The window is not on screen until Load returns, so the statistics below are posted to run
+        ' after it, with the window visible while they fill in.
         Me.Show()
         ' Instance2 must have set Frm2 before this. The filter window stays disabled until the
         ' Closed handler re-enables it.
@@ -60,7 +60,7 @@ Partial Public Class frm15Statistic
                 lblMaxCount.Text = "最多出現次數: "
                 btnSumPercentage.Text = "小%"
                 btnSumPercentage_2.Text = "大%"
-                Call sumSmallLargeStatistic()
+                Me.BeginInvoke(New MethodInvoker(AddressOf sumSmallLargeStatistic))
 
             Case "連續總和雙單統計"
                 lblA.Text = "最高連續雙記錄: "
@@ -68,7 +68,7 @@ Partial Public Class frm15Statistic
                 lblMaxCount.Text = "最多出現次數: "
                 btnSumPercentage.Text = "雙%"
                 btnSumPercentage_2.Text = "單%"
-                Call sumEvenOddStatistic()
+                Me.BeginInvoke(New MethodInvoker(AddressOf sumEvenOddStatistic))
 
         End Select
 

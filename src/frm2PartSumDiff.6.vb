@@ -20,12 +20,12 @@ Partial Public Class frm2PartSumDiff
         If (Me.Left < 1) Or (Me.Right > Screen.PrimaryScreen.Bounds.Width) Then Me.Left = CInt(Screen.PrimaryScreen.Bounds.Width / 2 - Me.Width / 2)
         Me.Top = CInt(Frm1.Top + Frm1.Height / 2 - Me.Height / 2)
         If (Me.Top < 1) Or (Me.Bottom > Screen.PrimaryScreen.Bounds.Height) Then Me.Top = CInt(Screen.PrimaryScreen.Bounds.Height / 2 - Me.Height / 2)
-        ' Load runs before the form first appears, and the calculation runs inside Load, so the
-        ' form is shown here to stay visible while it runs.
+        ' Load runs before the form first appears, so the calculation is posted to run after it,
+        ' with the form visible while it runs.
         Me.Show()
         ' The filter window stays disabled until this form's Closed handler enables it again.
         Frm2.Enabled = False
-        distanceStatistic()
+        Me.BeginInvoke(New MethodInvoker(AddressOf distanceStatistic))
     End Sub
 
     Private Sub frmSumStatistic_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed

@@ -35,8 +35,8 @@ Partial Public Class frmHeadTail
             Me.Top = Screen.PrimaryScreen.Bounds.Height / 2 - Me.Height / 2
         End If
 
-        ' The statistic runs inside Load, so the form is shown first to stay visible while the run
-        ' executes.
+        ' The form is not on screen until Load returns, so the statistic is posted to run after it,
+        ' with the form visible while the run executes.
         Me.Show()
         ' Frm2 must be set through Instance2 before Load. It stays disabled until this form
         ' closes.
@@ -50,13 +50,13 @@ Partial Public Class frmHeadTail
                 Me.lblMax.Text = "最高總和記錄:"
                 Me.lblMin.Text = "最低總和記錄:"
                 Me.lblMaxCount.Text = "最多出現次數:"
-                distanceStatistic()
+                Me.BeginInvoke(New MethodInvoker(AddressOf distanceStatistic))
 
             Case "有三段相距總和3出現過嗎?"
                 Me.lblMax.Text = "最高總和記錄:"
                 Me.lblMin.Text = "最低總和記錄:"
                 Me.lblMaxCount.Text = "最多出現次數:"
-                threePartDiffSumStatistic()
+                Me.BeginInvoke(New MethodInvoker(AddressOf threePartDiffSumStatistic))
 
         End Select
 

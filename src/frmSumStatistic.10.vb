@@ -30,13 +30,13 @@ Partial Public Class frmSumStatistic
             Me.Top = (Screen.PrimaryScreen.Bounds.Height / 2) - (Me.Height / 2)
         End If
 
-        ' sumStatistic runs inside Load, so Load does not return until it ends. Showing first
-        ' keeps the dialog visible while it runs.
+        ' A window is not on screen until Load returns, so sumStatistic is posted to run after it;
+        ' the dialog is then visible while it runs.
         Me.Show()
         ' Re-enabled in the Closed handler.
         Frm2.Enabled = False
 
-        sumStatistic()
+        Me.BeginInvoke(New MethodInvoker(AddressOf sumStatistic))
     End Sub
 
     Private Sub frmSumStatistic_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
