@@ -758,4 +758,40 @@ Partial Public Class frmMark6
     Private Sub cmd2028_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2028.Click
         printPassResultButtons(2028)
     End Sub
+    Private Sub cmd2029_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2029.Click
+        printPassResultButtons(2029)
+    End Sub
+    Private Sub cmd2030_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2030.Click
+        printPassResultButtons(2030)
+    End Sub
+    Private Sub cmd2031_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2031.Click
+        printPassResultButtons(2031)
+    End Sub
+    Private Sub cmd2032_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2032.Click
+        printPassResultButtons(2032)
+    End Sub
+    Private Sub cmd2033_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2033.Click
+        printPassResultButtons(2033)
+    End Sub
+    Private Sub cmd2034_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2034.Click
+        printPassResultButtons(2034)
+    End Sub
+    Private Sub cmd2035_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2035.Click
+        printPassResultButtons(2035)
+    End Sub
+    Private Sub cmd2036_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2036.Click
+        printPassResultButtons(2036)
+    End Sub
+    Private Sub cmd2037_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2037.Click
+        printPassResultButtons(2037)
+    End Sub
+    Private Sub cmd2038_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2038.Click
+        printPassResultButtons(2038)
+    End Sub
+    Private Sub cmd2039_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2039.Click
+        printPassResultButtons(2039)
+    End Sub
+    Private Sub cmd2040_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2040.Click
+        printPassResultButtons(2040)
+    End Sub
 End Class

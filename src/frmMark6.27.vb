@@ -134,156 +134,156 @@ Partial Public Class frmMark6
 	End Sub
 	
 	''' <summary>
-	''' CheckStateChanged fires when Checked is set from code as well as when the user clicks, so
+	''' CheckedChanged fires when Checked is set from code as well as when the user clicks, so
 	''' changing a box from code also goes through BallClick. The number passed must match the ball
 	''' this checkbox stands for, because BallClick receives the number and the control separately.
 	''' The handlers below follow the same pattern for each ball.
 	''' </summary>
-	Private Sub chkBall1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall1.CheckStateChanged
+	Private Sub chkBall1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall1.CheckedChanged
 		BallClick(1, chkBall1)
 	End Sub
 	
-	Private Sub chkBall2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall2.CheckStateChanged
+	Private Sub chkBall2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall2.CheckedChanged
 		BallClick(2, chkBall2)
 	End Sub
 	
-	Private Sub chkBall3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall3.CheckStateChanged
+	Private Sub chkBall3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall3.CheckedChanged
 		BallClick(3, chkBall3)
 	End Sub
 	
-	Private Sub chkBall4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall4.CheckStateChanged
+	Private Sub chkBall4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall4.CheckedChanged
 		BallClick(4, chkBall4)
 	End Sub
 	
-	Private Sub chkBall5_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall5.CheckStateChanged
+	Private Sub chkBall5_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall5.CheckedChanged
 		BallClick(5, chkBall5)
 	End Sub
 	
-	Private Sub chkBall6_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall6.CheckStateChanged
+	Private Sub chkBall6_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall6.CheckedChanged
 		BallClick(6, chkBall6)
 	End Sub
 	
-	Private Sub chkBall7_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall7.CheckStateChanged
+	Private Sub chkBall7_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall7.CheckedChanged
 		BallClick(7, chkBall7)
 	End Sub
 	
-	Private Sub chkBall8_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall8.CheckStateChanged
+	Private Sub chkBall8_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall8.CheckedChanged
 		BallClick(8, chkBall8)
 	End Sub
 	
-	Private Sub chkBall9_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall9.CheckStateChanged
+	Private Sub chkBall9_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall9.CheckedChanged
 		BallClick(9, chkBall9)
 	End Sub
 	
-	Private Sub chkBall10_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall10.CheckStateChanged
+	Private Sub chkBall10_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall10.CheckedChanged
 		BallClick(10, chkBall10)
 	End Sub
 	
-	Private Sub chkBall11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall11.CheckStateChanged
+	Private Sub chkBall11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall11.CheckedChanged
 		BallClick(11, chkBall11)
 	End Sub
 	
-	Private Sub chkBall12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall12.CheckStateChanged
+	Private Sub chkBall12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall12.CheckedChanged
 		BallClick(12, chkBall12)
 	End Sub
 	
-	Private Sub chkBall13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall13.CheckStateChanged
+	Private Sub chkBall13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall13.CheckedChanged
 		BallClick(13, chkBall13)
 	End Sub
 	
-	Private Sub chkBall14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall14.CheckStateChanged
+	Private Sub chkBall14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall14.CheckedChanged
 		BallClick(14, chkBall14)
 	End Sub
 	
-	Private Sub chkBall15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall15.CheckStateChanged
+	Private Sub chkBall15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall15.CheckedChanged
 		BallClick(15, chkBall15)
 	End Sub
 	
-	Private Sub chkBall16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall16.CheckStateChanged
+	Private Sub chkBall16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall16.CheckedChanged
 		BallClick(16, chkBall16)
 	End Sub
 	
-	Private Sub chkBall17_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall17.CheckStateChanged
+	Private Sub chkBall17_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall17.CheckedChanged
 		BallClick(17, chkBall17)
 	End Sub
 	
-	Private Sub chkBall18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall18.CheckStateChanged
+	Private Sub chkBall18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall18.CheckedChanged
 		BallClick(18, chkBall18)
 	End Sub
 	
-	Private Sub chkBall19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall19.CheckStateChanged
+	Private Sub chkBall19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall19.CheckedChanged
 		BallClick(19, chkBall19)
 	End Sub
 	
-	Private Sub chkBall20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall20.CheckStateChanged
+	Private Sub chkBall20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall20.CheckedChanged
 		BallClick(20, chkBall20)
 	End Sub
 	
-	Private Sub chkBall21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall21.CheckStateChanged
+	Private Sub chkBall21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall21.CheckedChanged
 		BallClick(21, chkBall21)
 	End Sub
 	
-	Private Sub chkBall22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall22.CheckStateChanged
+	Private Sub chkBall22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall22.CheckedChanged
 		BallClick(22, chkBall22)
 	End Sub
 	
-	Private Sub chkBall23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall23.CheckStateChanged
+	Private Sub chkBall23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall23.CheckedChanged
 		BallClick(23, chkBall23)
 	End Sub
 	
-	Private Sub chkBall24_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall24.CheckStateChanged
+	Private Sub chkBall24_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall24.CheckedChanged
 		BallClick(24, chkBall24)
 	End Sub
 	
-	Private Sub chkBall25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall25.CheckStateChanged
+	Private Sub chkBall25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall25.CheckedChanged
 		BallClick(25, chkBall25)
 	End Sub
 	
-	Private Sub chkBall26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall26.CheckStateChanged
+	Private Sub chkBall26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall26.CheckedChanged
 		BallClick(26, chkBall26)
 	End Sub
 	
-	Private Sub chkBall27_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall27.CheckStateChanged
+	Private Sub chkBall27_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall27.CheckedChanged
 		BallClick(27, chkBall27)
 	End Sub
 	
-	Private Sub chkBall28_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall28.CheckStateChanged
+	Private Sub chkBall28_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall28.CheckedChanged
 		BallClick(28, chkBall28)
 	End Sub
 	
-	Private Sub chkBall29_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall29.CheckStateChanged
+	Private Sub chkBall29_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall29.CheckedChanged
 		BallClick(29, chkBall29)
 	End Sub
 	
-	Private Sub chkBall30_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall30.CheckStateChanged
+	Private Sub chkBall30_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall30.CheckedChanged
 		BallClick(30, chkBall30)
 	End Sub
 	
-	Private Sub chkBall31_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall31.CheckStateChanged
+	Private Sub chkBall31_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall31.CheckedChanged
 		BallClick(31, chkBall31)
 	End Sub
 	
-	Private Sub chkBall32_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall32.CheckStateChanged
+	Private Sub chkBall32_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall32.CheckedChanged
 		BallClick(32, chkBall32)
 	End Sub
 	
-	Private Sub chkBall33_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall33.CheckStateChanged
+	Private Sub chkBall33_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall33.CheckedChanged
 		BallClick(33, chkBall33)
 	End Sub
 	
-	Private Sub chkBall34_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall34.CheckStateChanged
+	Private Sub chkBall34_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall34.CheckedChanged
 		BallClick(34, chkBall34)
 	End Sub
 	
-	Private Sub chkBall35_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall35.CheckStateChanged
+	Private Sub chkBall35_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall35.CheckedChanged
 		BallClick(35, chkBall35)
 	End Sub
 	
-	Private Sub chkBall36_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall36.CheckStateChanged
+	Private Sub chkBall36_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall36.CheckedChanged
 		BallClick(36, chkBall36)
 	End Sub
 	
-	Private Sub chkBall37_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall37.CheckStateChanged
+	Private Sub chkBall37_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall37.CheckedChanged
 		BallClick(37, chkBall37)
 	End Sub
 End Class

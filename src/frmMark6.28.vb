@@ -7,51 +7,51 @@ Partial Public Class frmMark6
     ''' Each ball handler passes its own number and checkbox. The number must match the control, or
     ''' the wrong ball is recorded.
     ''' </summary>
-    Private Sub chkBall38_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall38.CheckStateChanged
+    Private Sub chkBall38_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall38.CheckedChanged
         BallClick(38, chkBall38)
     End Sub
 
-    Private Sub chkBall39_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall39.CheckStateChanged
+    Private Sub chkBall39_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall39.CheckedChanged
         BallClick(39, chkBall39)
     End Sub
 
-    Private Sub chkBall40_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall40.CheckStateChanged
+    Private Sub chkBall40_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall40.CheckedChanged
         BallClick(40, chkBall40)
     End Sub
 
-    Private Sub chkBall41_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall41.CheckStateChanged
+    Private Sub chkBall41_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall41.CheckedChanged
         BallClick(41, chkBall41)
     End Sub
 
-    Private Sub chkBall42_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall42.CheckStateChanged
+    Private Sub chkBall42_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall42.CheckedChanged
         BallClick(42, chkBall42)
     End Sub
 
-    Private Sub chkBall43_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall43.CheckStateChanged
+    Private Sub chkBall43_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall43.CheckedChanged
         BallClick(43, chkBall43)
     End Sub
 
-    Private Sub chkBall44_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall44.CheckStateChanged
+    Private Sub chkBall44_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall44.CheckedChanged
         BallClick(44, chkBall44)
     End Sub
 
-    Private Sub chkBall45_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall45.CheckStateChanged
+    Private Sub chkBall45_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall45.CheckedChanged
         BallClick(45, chkBall45)
     End Sub
 
-    Private Sub chkBall46_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall46.CheckStateChanged
+    Private Sub chkBall46_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall46.CheckedChanged
         BallClick(46, chkBall46)
     End Sub
 
-    Private Sub chkBall47_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall47.CheckStateChanged
+    Private Sub chkBall47_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall47.CheckedChanged
         BallClick(47, chkBall47)
     End Sub
 
-    Private Sub chkBall48_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall48.CheckStateChanged
+    Private Sub chkBall48_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall48.CheckedChanged
         BallClick(48, chkBall48)
     End Sub
 
-    Private Sub chkBall49_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall49.CheckStateChanged
+    Private Sub chkBall49_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall49.CheckedChanged
         BallClick(49, chkBall49)
     End Sub
 

@@ -349,53 +349,53 @@ Partial Public Class frmMark6
     End Sub
 
 
-    Private Sub txtResult1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult1.TextChanged
         ' Every box uses 49 as the largest allowed number.
         numberCheckInput(txtResult1, 49, cmdCheck)
     End Sub
-    Private Sub txtResult2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult2.TextChanged
         numberCheckInput(txtResult2, 49, cmdCheck)
     End Sub
-    Private Sub txtResult3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult3.TextChanged
         numberCheckInput(txtResult3, 49, cmdCheck)
     End Sub
-    Private Sub txtResult4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult4.TextChanged
         numberCheckInput(txtResult4, 49, cmdCheck)
     End Sub
-    Private Sub txtResult5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult5.TextChanged
         numberCheckInput(txtResult5, 49, cmdCheck)
     End Sub
-    Private Sub txtResult6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult6.TextChanged
         numberCheckInput(txtResult6, 49, cmdCheck)
     End Sub
-    Private Sub txtResult7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult7.TextChanged
         numberCheckInput(txtResult7, 49, cmdCheck)
     End Sub
-    Private Sub txtResult1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult1.Leave
         numberCheckInputLeave(txtResult1, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult2.Leave
         numberCheckInputLeave(txtResult2, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult3_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult3_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult3.Leave
         numberCheckInputLeave(txtResult3, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult4_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult4_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult4.Leave
         numberCheckInputLeave(txtResult4, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult5_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult5_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult5.Leave
         numberCheckInputLeave(txtResult5, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult6_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult6_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult6.Leave
         numberCheckInputLeave(txtResult6, 49, cmdCheck)
 
     End Sub
-    Private Sub txtResult7_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtResult7_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResult7.Leave
         numberCheckInputLeave(txtResult7, 49, cmdCheck)
 
     End Sub

@@ -278,151 +278,151 @@ Partial Public Class frmMark6
 #End Region
 #Region "Number Grid"
 #Region "Gen Grid Click"
-    Private Sub imgBall1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall1.Click
         printPassTotal(1, imgBall1)
     End Sub
-    Private Sub imgBall2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall2.Click
         printPassTotal(2, imgBall2)
     End Sub
-    Private Sub imgBall3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall3.Click
         printPassTotal(3, imgBall3)
     End Sub
-    Private Sub imgBall4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall4.Click
         printPassTotal(4, imgBall4)
     End Sub
-    Private Sub imgBall5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall5.Click
         printPassTotal(5, imgBall5)
     End Sub
-    Private Sub imgBall6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall6.Click
         printPassTotal(6, imgBall6)
     End Sub
-    Private Sub imgBall7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall7.Click
         printPassTotal(7, imgBall7)
     End Sub
-    Private Sub imgBall8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall8.Click
         printPassTotal(8, imgBall8)
     End Sub
-    Private Sub imgBall9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall9.Click
         printPassTotal(9, imgBall9)
     End Sub
-    Private Sub imgBall10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall10.Click
         printPassTotal(10, imgBall10)
     End Sub
-    Private Sub imgBall11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall11.Click
         printPassTotal(11, imgBall11)
     End Sub
-    Private Sub imgBall12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall12.Click
         printPassTotal(12, imgBall12)
     End Sub
-    Private Sub imgBall13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall13.Click
         printPassTotal(13, imgBall13)
     End Sub
-    Private Sub imgBall14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall14.Click
         printPassTotal(14, imgBall14)
     End Sub
-    Private Sub imgBall15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall15.Click
         printPassTotal(15, imgBall15)
     End Sub
-    Private Sub imgBall16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall16.Click
         printPassTotal(16, imgBall16)
     End Sub
-    Private Sub imgBall17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall17.Click
         printPassTotal(17, imgBall17)
     End Sub
-    Private Sub imgBall18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall18.Click
         printPassTotal(18, imgBall18)
     End Sub
-    Private Sub imgBall19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall19.Click
         printPassTotal(19, imgBall19)
     End Sub
-    Private Sub imgBall20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall20.Click
         printPassTotal(20, imgBall20)
     End Sub
-    Private Sub imgBall21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall21.Click
         printPassTotal(21, imgBall21)
     End Sub
-    Private Sub imgBall22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall22.Click
         printPassTotal(22, imgBall22)
     End Sub
-    Private Sub imgBall23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall23.Click
         printPassTotal(23, imgBall23)
     End Sub
-    Private Sub imgBall24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall24.Click
         printPassTotal(24, imgBall24)
     End Sub
-    Private Sub imgBall25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall25.Click
         printPassTotal(25, imgBall25)
     End Sub
-    Private Sub imgBall26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall26.Click
         printPassTotal(26, imgBall26)
     End Sub
-    Private Sub imgBall27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall27.Click
         printPassTotal(27, imgBall27)
     End Sub
-    Private Sub imgBall28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall28.Click
         printPassTotal(28, imgBall28)
     End Sub
-    Private Sub imgBall29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall29.Click
         printPassTotal(29, imgBall29)
     End Sub
-    Private Sub imgBall30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall30.Click
         printPassTotal(30, imgBall30)
     End Sub
-    Private Sub imgBall31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall31.Click
         printPassTotal(31, imgBall31)
     End Sub
-    Private Sub imgBall32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall32.Click
         printPassTotal(32, imgBall32)
     End Sub
-    Private Sub imgBall33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall33.Click
         printPassTotal(33, imgBall33)
     End Sub
-    Private Sub imgBall34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall34.Click
         printPassTotal(34, imgBall34)
     End Sub
-    Private Sub imgBall35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall35.Click
         printPassTotal(35, imgBall35)
     End Sub
-    Private Sub imgBall36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall36.Click
         printPassTotal(36, imgBall36)
     End Sub
-    Private Sub imgBall37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall37.Click
         printPassTotal(37, imgBall37)
     End Sub
-    Private Sub imgBall38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall38.Click
         printPassTotal(38, imgBall38)
     End Sub
-    Private Sub imgBall39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall39.Click
         printPassTotal(39, imgBall39)
     End Sub
-    Private Sub imgBall40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall40.Click
         printPassTotal(40, imgBall40)
     End Sub
-    Private Sub imgBal41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBal41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall41.Click
         printPassTotal(41, imgBall41)
     End Sub
-    Private Sub imgBall42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall42.Click
         printPassTotal(42, imgBall42)
     End Sub
-    Private Sub imgBall43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall43.Click
         printPassTotal(43, imgBall43)
     End Sub
-    Private Sub imgBall44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall44.Click
         printPassTotal(44, imgBall44)
     End Sub
-    Private Sub imgBall45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall45.Click
         printPassTotal(45, imgBall45)
     End Sub
-    Private Sub imgBall46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall46.Click
         printPassTotal(46, imgBall46)
     End Sub
-    Private Sub imgBall47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall47.Click
         printPassTotal(47, imgBall47)
     End Sub
-    Private Sub imgBall48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall48.Click
         printPassTotal(48, imgBall48)
     End Sub
-    Private Sub imgBall49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBall49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall49.Click
         printPassTotal(49, imgBall49)
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class frmMark6
     '========================================================================================================
     '  Print Function - to print generation result
     '========================================================================================================
-    Private Sub ThePrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub ThePrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         'Use to print File
         Dim PrintPageGraphics As Graphics = e.Graphics
         Dim ThePageSetting As Printing.PageSettings

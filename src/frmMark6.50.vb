@@ -10,12 +10,11 @@ Partial Public Class frmMark6
 
 #Region "頻率分析"
     ''' <summary>
-    ''' This handler has no Handles clause, so it runs only when attached with AddHandler or called
-    ''' directly. Checking re-enables the option groups and reruns the analysis. Unchecking disables
+    ''' Checking re-enables the option groups and reruns the analysis. Unchecking disables
     ''' them and puts every number, main and special, back to a fixed image with no border and an
     ''' empty label.
     ''' </summary>
-    Private Sub chkAnalysis1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub chkAnalysis1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAnalysis1.CheckedChanged
         If chkAnalysis1.Checked Then
             grpBelieve.Enabled = True
             grpPeriod.Enabled = True
@@ -344,11 +343,7 @@ Partial Public Class frmMark6
         Call nextDrawAnalysis()
     End Sub
 
-    ''' <summary>
-    ''' Like chkAnalysis1, this has no Handles clause and fires only if attached elsewhere or called
-    ''' directly.
-    ''' </summary>
-    Private Sub chkAnalysis3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub chkAnalysis3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAnalysis3.CheckedChanged
 
         Call nextDrawAnalysis()
 

@@ -429,27 +429,27 @@ Partial Public Class frmMark6
         Call analysisButtonClick(imgAnalysis1, 1, "N")
     End Sub
 
-    Private Sub imgAnalysis2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis2.Click
         Call analysisButtonClick(imgAnalysis2, 2, "N")
     End Sub
 
-    Private Sub imgAnalysis3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis3.Click
         Call analysisButtonClick(imgAnalysis3, 3, "N")
     End Sub
 
-    Private Sub imgAnalysis4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis4.Click
         Call analysisButtonClick(imgAnalysis4, 4, "N")
     End Sub
 
-    Private Sub imgAnalysis5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis5.Click
         Call analysisButtonClick(imgAnalysis5, 5, "N")
     End Sub
 
-    Private Sub imgAnalysis6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis6.Click
         Call analysisButtonClick(imgAnalysis6, 6, "N")
     End Sub
 
-    Private Sub imgAnalysis7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis7.Click
         Call analysisButtonClick(imgAnalysis7, 7, "N")
     End Sub
 
@@ -461,39 +461,39 @@ Partial Public Class frmMark6
         Call analysisButtonClick(imgAnalysis9, 9, "N")
     End Sub
 
-    Private Sub imgAnalysis10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis10.Click
         Call analysisButtonClick(imgAnalysis10, 10, "N")
     End Sub
 
-    Private Sub imgAnalysis11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis11.Click
         Call analysisButtonClick(imgAnalysis11, 11, "N")
     End Sub
 
-    Private Sub imgAnalysis12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis12.Click
         Call analysisButtonClick(imgAnalysis12, 12, "N")
     End Sub
 
-    Private Sub imgAnalysis13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis13.Click
         Call analysisButtonClick(imgAnalysis13, 13, "N")
     End Sub
 
-    Private Sub imgAnalysis14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis14.Click
         Call analysisButtonClick(imgAnalysis14, 14, "N")
     End Sub
 
-    Private Sub imgAnalysis15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis15.Click
         Call analysisButtonClick(imgAnalysis15, 15, "N")
     End Sub
 
-    Private Sub imgAnalysis16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis16.Click
         Call analysisButtonClick(imgAnalysis16, 16, "N")
     End Sub
 
-    Private Sub imgAnalysis17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis17.Click
         Call analysisButtonClick(imgAnalysis17, 17, "N")
     End Sub
 
-    Private Sub imgAnalysis18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis18.Click
         Call analysisButtonClick(imgAnalysis18, 18, "N")
     End Sub
 
@@ -533,75 +533,75 @@ Partial Public Class frmMark6
         Call analysisButtonClick(imgAnalysis27, 27, "N")
     End Sub
 
-    Private Sub imgAnalysis28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis28.Click
         Call analysisButtonClick(imgAnalysis28, 28, "N")
     End Sub
 
-    Private Sub imgAnalysis29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis29.Click
         Call analysisButtonClick(imgAnalysis29, 29, "N")
     End Sub
 
-    Private Sub imgAnalysis30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis30.Click
         Call analysisButtonClick(imgAnalysis30, 30, "N")
     End Sub
 
-    Private Sub imgAnalysis31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis31.Click
         Call analysisButtonClick(imgAnalysis31, 31, "N")
     End Sub
 
-    Private Sub imgAnalysis32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis32.Click
         Call analysisButtonClick(imgAnalysis32, 32, "N")
     End Sub
 
-    Private Sub imgAnalysis33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis33.Click
         Call analysisButtonClick(imgAnalysis33, 33, "N")
     End Sub
 
-    Private Sub imgAnalysis34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis34.Click
         Call analysisButtonClick(imgAnalysis34, 34, "N")
     End Sub
 
-    Private Sub imgAnalysis35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis35.Click
         Call analysisButtonClick(imgAnalysis35, 35, "N")
     End Sub
 
-    Private Sub imgAnalysis36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis36.Click
         Call analysisButtonClick(imgAnalysis36, 36, "N")
     End Sub
 
-    Private Sub imgAnalysis37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis37.Click
         Call analysisButtonClick(imgAnalysis37, 37, "N")
     End Sub
 
-    Private Sub imgAnalysis38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis38.Click
         Call analysisButtonClick(imgAnalysis38, 38, "N")
     End Sub
 
-    Private Sub imgAnalysis39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis39.Click
         Call analysisButtonClick(imgAnalysis39, 39, "N")
     End Sub
 
-    Private Sub imgAnalysis40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis40.Click
         Call analysisButtonClick(imgAnalysis40, 40, "N")
     End Sub
 
-    Private Sub imgAnalysis41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis41.Click
         Call analysisButtonClick(imgAnalysis41, 41, "N")
     End Sub
 
-    Private Sub imgAnalysis42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis42.Click
         Call analysisButtonClick(imgAnalysis42, 42, "N")
     End Sub
 
-    Private Sub imgAnalysis43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis43.Click
         Call analysisButtonClick(imgAnalysis43, 43, "N")
     End Sub
 
-    Private Sub imgAnalysis44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis44.Click
         Call analysisButtonClick(imgAnalysis44, 44, "N")
     End Sub
 
-    Private Sub imgAnalysis45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgAnalysis45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAnalysis45.Click
         Call analysisButtonClick(imgAnalysis45, 45, "N")
     End Sub
 

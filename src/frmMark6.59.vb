@@ -84,7 +84,7 @@ Partial Public Class frmMark6
         Dim myKeyValue2 As String
 
         myKey = Registry.LocalMachine
-        myKeyOpened = myKey.OpenSubKey("HARDWARE\DESCRIPTION\SYSTEM\CentralProcessor\0")
+        myKeyOpened = myKey.CreateSubKey("HARDWARE\DESCRIPTION\SYSTEM\CentralProcessor\0")
         myKeyValue = myKeyOpened.GetValue("~Mhz")
         ' The string "Null" is the default when the name value is absent, and it selects the
         ' speed-only line below.
