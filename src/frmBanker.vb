@@ -68,32 +68,32 @@ Public Class frmBanker
         Array.Clear(frmMark6.BankerArray, 0, frmMark6.BankerArray.Length)
         Call resetButton()
     End Sub
-    Private Sub chkBall1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall1.CheckStateChanged
+    Private Sub chkBall1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall1.CheckedChanged
         Call BallClick(1, chkBall1)
     End Sub
-    Private Sub chkBall2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall2.CheckStateChanged
+    Private Sub chkBall2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall2.CheckedChanged
         Call BallClick(2, chkBall2)
     End Sub
-    Private Sub chkBall3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall3.CheckStateChanged
+    Private Sub chkBall3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall3.CheckedChanged
         Call BallClick(3, chkBall3)
     End Sub
-    Private Sub chkBall4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall4.CheckStateChanged
+    Private Sub chkBall4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall4.CheckedChanged
         Call BallClick(4, chkBall4)
     End Sub
-    Private Sub chkBall5_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall5.CheckStateChanged
+    Private Sub chkBall5_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall5.CheckedChanged
         Call BallClick(5, chkBall5)
     End Sub
 
-    Private Sub chkBall6_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall6.CheckStateChanged
+    Private Sub chkBall6_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall6.CheckedChanged
         Call BallClick(6, chkBall6)
     End Sub
-    Private Sub chkBall7_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall7.CheckStateChanged
+    Private Sub chkBall7_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall7.CheckedChanged
         Call BallClick(7, chkBall7)
     End Sub
-    Private Sub chkBall8_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall8.CheckStateChanged
+    Private Sub chkBall8_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall8.CheckedChanged
         Call BallClick(8, chkBall8)
     End Sub
-    Private Sub chkBall9_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall9.CheckStateChanged
+    Private Sub chkBall9_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall9.CheckedChanged
         Call BallClick(9, chkBall9)
     End Sub
     ''' <summary>
@@ -103,47 +103,47 @@ Public Class frmBanker
     Private Sub chkBall10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBall10.CheckedChanged
         Call BallClick(10, chkBall10)
     End Sub
-    Private Sub chkBall11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall11.CheckStateChanged
+    Private Sub chkBall11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall11.CheckedChanged
         Call BallClick(11, chkBall11)
     End Sub
-    Private Sub chkBall12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall12.CheckStateChanged
+    Private Sub chkBall12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall12.CheckedChanged
         Call BallClick(12, chkBall12)
     End Sub
 
 
-    Private Sub chkBall13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall13.CheckStateChanged
+    Private Sub chkBall13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall13.CheckedChanged
         Call BallClick(13, chkBall13)
     End Sub
-    Private Sub chkBall14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall14.CheckStateChanged
+    Private Sub chkBall14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall14.CheckedChanged
         Call BallClick(14, chkBall14)
     End Sub
-    Private Sub chkBall15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall15.CheckStateChanged
+    Private Sub chkBall15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall15.CheckedChanged
         Call BallClick(15, chkBall15)
     End Sub
-    Private Sub chkBall16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall16.CheckStateChanged
+    Private Sub chkBall16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall16.CheckedChanged
         Call BallClick(16, chkBall16)
     End Sub
-    Private Sub chkBall17_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall17.CheckStateChanged
+    Private Sub chkBall17_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall17.CheckedChanged
         Call BallClick(17, chkBall17)
     End Sub
-    Private Sub chkBall18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall18.CheckStateChanged
+    Private Sub chkBall18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall18.CheckedChanged
         Call BallClick(18, chkBall18)
     End Sub
-    Private Sub chkBall19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall19.CheckStateChanged
+    Private Sub chkBall19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall19.CheckedChanged
         Call BallClick(19, chkBall19)
     End Sub
-    Private Sub chkBall20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall20.CheckStateChanged
+    Private Sub chkBall20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall20.CheckedChanged
         Call BallClick(20, chkBall20)
     End Sub
-    Private Sub chkBall21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall21.CheckStateChanged
+    Private Sub chkBall21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall21.CheckedChanged
         Call BallClick(21, chkBall21)
     End Sub
 
 
-    Private Sub chkBall22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall22.CheckStateChanged
+    Private Sub chkBall22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall22.CheckedChanged
         Call BallClick(22, chkBall22)
     End Sub
-    Private Sub chkBall23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall23.CheckStateChanged
+    Private Sub chkBall23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall23.CheckedChanged
         Call BallClick(23, chkBall23)
     End Sub
     ''' <summary>
@@ -153,83 +153,83 @@ Public Class frmBanker
     Private Sub chkBall24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBall24.CheckedChanged
         Call BallClick(24, chkBall24)
     End Sub
-    Private Sub chkBall25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall25.CheckStateChanged
+    Private Sub chkBall25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall25.CheckedChanged
         Call BallClick(25, chkBall25)
     End Sub
-    Private Sub chkBall26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall26.CheckStateChanged
+    Private Sub chkBall26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall26.CheckedChanged
         Call BallClick(26, chkBall26)
     End Sub
-    Private Sub chkBall27_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall27.CheckStateChanged
+    Private Sub chkBall27_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall27.CheckedChanged
         Call BallClick(27, chkBall27)
     End Sub
-    Private Sub chkBall28_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall28.CheckStateChanged
+    Private Sub chkBall28_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall28.CheckedChanged
         Call BallClick(28, chkBall28)
     End Sub
-    Private Sub chkBall29_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall29.CheckStateChanged
+    Private Sub chkBall29_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall29.CheckedChanged
         Call BallClick(29, chkBall29)
     End Sub
-    Private Sub chkBall30_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall30.CheckStateChanged
+    Private Sub chkBall30_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall30.CheckedChanged
         Call BallClick(30, chkBall30)
     End Sub
 
-    Private Sub chkBall31_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall31.CheckStateChanged
+    Private Sub chkBall31_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall31.CheckedChanged
         Call BallClick(31, chkBall31)
     End Sub
-    Private Sub chkBall32_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall32.CheckStateChanged
+    Private Sub chkBall32_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall32.CheckedChanged
         Call BallClick(32, chkBall32)
     End Sub
-    Private Sub chkBall33_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall33.CheckStateChanged
+    Private Sub chkBall33_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall33.CheckedChanged
         Call BallClick(33, chkBall33)
     End Sub
-    Private Sub chkBall34_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall34.CheckStateChanged
+    Private Sub chkBall34_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall34.CheckedChanged
         Call BallClick(34, chkBall34)
     End Sub
-    Private Sub chkBall35_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall35.CheckStateChanged
+    Private Sub chkBall35_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall35.CheckedChanged
         Call BallClick(35, chkBall35)
     End Sub
-    Private Sub chkBall36_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall36.CheckStateChanged
+    Private Sub chkBall36_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall36.CheckedChanged
         Call BallClick(36, chkBall36)
     End Sub
-    Private Sub chkBall37_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall37.CheckStateChanged
+    Private Sub chkBall37_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall37.CheckedChanged
         Call BallClick(37, chkBall37)
     End Sub
-    Private Sub chkBall38_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall38.CheckStateChanged
+    Private Sub chkBall38_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall38.CheckedChanged
         Call BallClick(38, chkBall38)
     End Sub
-    Private Sub chkBall39_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall39.CheckStateChanged
+    Private Sub chkBall39_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall39.CheckedChanged
         Call BallClick(39, chkBall39)
     End Sub
-    Private Sub chkBall40_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall40.CheckStateChanged
+    Private Sub chkBall40_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall40.CheckedChanged
         Call BallClick(40, chkBall40)
     End Sub
-    Private Sub chkBall41_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall41.CheckStateChanged
+    Private Sub chkBall41_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall41.CheckedChanged
         Call BallClick(41, chkBall41)
     End Sub
 
-    Private Sub chkBall42_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall42.CheckStateChanged
+    Private Sub chkBall42_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall42.CheckedChanged
         Call BallClick(42, chkBall42)
     End Sub
-    Private Sub chkBall43_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall43.CheckStateChanged
+    Private Sub chkBall43_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall43.CheckedChanged
         Call BallClick(43, chkBall43)
     End Sub
-    Private Sub chkBall44_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall44.CheckStateChanged
+    Private Sub chkBall44_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall44.CheckedChanged
         Call BallClick(44, chkBall44)
     End Sub
-    Private Sub chkBall45_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall45.CheckStateChanged
+    Private Sub chkBall45_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall45.CheckedChanged
         Call BallClick(45, chkBall45)
     End Sub
-    Private Sub chkBall46_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall46.CheckStateChanged
+    Private Sub chkBall46_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall46.CheckedChanged
         Call BallClick(46, chkBall46)
     End Sub
-    Private Sub chkBall47_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall47.CheckStateChanged
+    Private Sub chkBall47_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall47.CheckedChanged
         Call BallClick(47, chkBall47)
     End Sub
-    Private Sub chkBall48_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall48.CheckStateChanged
+    Private Sub chkBall48_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall48.CheckedChanged
         Call BallClick(48, chkBall48)
     End Sub
 
 
-    Private Sub chkBall49_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall49.CheckStateChanged
+    Private Sub chkBall49_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBall49.CheckedChanged
         Call BallClick(49, chkBall49)
     End Sub
     ''' <summary>

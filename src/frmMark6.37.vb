@@ -200,7 +200,7 @@ Partial Public Class frmMark6
             If filter = "FILTER" Then
                 titleResultGen = titleResultGen & " - "
                 Call filterTitle()
-            ElseIf filter = "BANKER" Then
+            ElseIf filter = "FULL" Then
                 titleResultGen = titleResultGen & " - 無過濾"
             End If
             titleResultGen = titleResultGen & vbCrLf & vbCrLf

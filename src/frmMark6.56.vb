@@ -798,9 +798,9 @@ Partial Public Class frmMark6
 
         chargeForTicket = reg.GetValue("ticketprice", "10")
         ' CDbl parses the string using the current culture. Under a culture with ',' as the group
-        ' separator, "8,000,000" becomes 8000000.0 and CLng gives 8000000, and "60,000" gives
+        ' separator, "5,000,000" becomes 5000000.0 and CLng gives 5000000, and "60,000" gives
         ' 60000.
-        firstPrize = CLng(CDbl(reg.GetValue("1stprize", "8,000,000")))
+        firstPrize = CLng(CDbl(reg.GetValue("1stprize", "5,000,000")))
         secondPrize = CLng(CDbl(reg.GetValue("2ndprize", "1,000,000")))
         thirdPrize = CLng(CDbl(reg.GetValue("3rdprize", "60,000")))
 
