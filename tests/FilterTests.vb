@@ -1,0 +1,259 @@
+Imports System.ComponentModel
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+Imports Project1
+
+' The filter window as the main window opens it, its save, reset and cancel paths, a statistic
+' window opened from it, and the statistic rules the windows rest on.
+Public Class FilterTests
+
+    Private Const FiltersKey As String = "Software\SmartMark6\Filters"
+
+    Private Shared Sub Click(ByVal b As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' Runs the test body with the Filters key as it was before: every value written is undone.
+    Private Shared Sub WithFiltersKept(ByVal body As Action)
+        Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey(FiltersKey)
+        Dim kept As New Dictionary(Of String, Object)
+        For Each n As String In key.GetValueNames()
+            kept(n) = key.GetValue(n)
+        Next
+        For Each n As String In kept.Keys
+            key.DeleteValue(n)
+        Next
+        key.Close()
+        Try
+            body()
+        Finally
+            key = Registry.LocalMachine.CreateSubKey(FiltersKey)
+            For Each n As String In key.GetValueNames()
+                If Not kept.ContainsKey(n) Then key.DeleteValue(n)
+            Next
+            For Each kv In kept
+                key.SetValue(kv.Key, kv.Value)
+            Next
+            key.Close()
+        End Try
+    End Sub
+
+    Private Shared Function Stored(ByVal name As String) As Object
+        Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey(FiltersKey)
+        Stored = key.GetValue(name)
+        key.Close()
+    End Function
+
+    ' The main window's filter button: a new frmFilter given the main window and shown.
+    Private Shared Function OpenFilter(ByVal main As frmMark6) As frmFilter
+        Click(main.btnFilterSetting)
+        Return Application.OpenForms.OfType(Of frmFilter)().Last()
+    End Function
+
+    <Fact>
+    Public Sub SaveKeepsEachPresetAndGenerationHonoursIt()
+        WithFiltersKept(
+            Sub()
+                Dim main As New frmMark6
+                Dim f As frmFilter = OpenFilter(main)
+                Assert.False(main.btnFilterSetting.Enabled)
+
+                f.optFilterSetting2.Checked = True
+                f.optEvenOdd4.Checked = True
+                f.optFilterSetting3.Checked = True
+                f.optSuccessive4.Checked = True
+                f.optSuccessiveColor3.Checked = True
+                f.nudSumMin.Value = 100
+                ' Going back to preset 2 shows its own choices, not preset 3's.
+                f.optFilterSetting2.Checked = True
+                Assert.True(f.optEvenOdd4.Checked)
+                Assert.True(f.optSuccessive0.Checked)
+                Assert.Equal(21D, f.nudSumMin.Value)
+                f.optFilterSetting3.Checked = True
+                Click(f.btnSave)
+
+                Assert.True(f.IsDisposed)
+                Assert.True(main.btnFilterSetting.Enabled)
+                Assert.Equal("4", Stored("(02)filterEvenOdd"))
+                Assert.Equal("4", Stored("(03)filterSuccessive"))
+                Assert.Equal("3", Stored("(03)filterSuccessiveColor"))
+                Assert.Equal("100", Stored("(03)filterSumMin"))
+                Assert.Equal("0", Stored("(03)filterEvenOdd"))
+                Assert.Equal("3", Stored("activeFilter"))
+
+                ' Generation reads the active preset back and drops a ticket with four in a row.
+                main.chkFilter.Checked = True
+                GetType(frmMark6).GetMethod("readFilterRegistry", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, Nothing)
+                Assert.False(main.checkfilterAll(10, 11, 12, 13, 20, 30))
+                Assert.True(main.checkfilterAll(1, 2, 5, 20, 30, 44))
+
+                ' Opening the window again shows the saved preset 3.
+                f = OpenFilter(main)
+                Assert.True(f.optFilterSetting3.Checked)
+                Assert.True(f.optSuccessive4.Checked)
+                Assert.Equal(100D, f.nudSumMin.Value)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetShowsDefaultsAndCancelWritesNothing()
+        WithFiltersKept(
+            Sub()
+                Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey(FiltersKey)
+                key.SetValue("activeFilter", "1")
+                key.SetValue("(01)filterColorRed", "2")
+                key.SetValue("(01)filterSumMax", "200")
+                key.Close()
+
+                Dim main As New frmMark6
+                Dim f As frmFilter = OpenFilter(main)
+                Assert.True(f.optColorRed2.Checked)
+                Assert.Equal(200D, f.nudSumMax.Value)
+
+                Click(f.btnReset)
+                Assert.True(f.optColorRed0.Checked)
+                Assert.Equal(279D, f.nudSumMax.Value)
+                Assert.True(f.chkSideNumberCount3.Checked)
+
+                Click(f.btnCancel)
+                Assert.True(f.IsDisposed)
+                Assert.True(main.btnFilterSetting.Enabled)
+                Assert.Equal("2", Stored("(01)filterColorRed"))
+                Assert.Equal("200", Stored("(01)filterSumMax"))
+            End Sub)
+    End Sub
+
+    ' Number of draws and the largest count of primes among the six main numbers of a draw.
+    Private Shared Sub PrimeDraws(ByVal main As frmMark6, ByRef six As Integer, ByRef most As Integer)
+        Dim primes As New HashSet(Of Short)(New Short() {2, 3, 5, 7, 11, 13, 17, 19, 23, 29, 31, 37, 41, 43, 47})
+        Dim rows(157, 8) As Short, count As Short
+        For y As Short = 1976 To 2026
+            main.loadpass(y, rows, count, "SORT")
+            For i As Integer = 1 To count
+                Dim p As Integer = 0
+                For c As Integer = 1 To 6
+                    If primes.Contains(rows(i, c)) Then p += 1
+                Next
+                If p = 6 Then six += 1
+                If p > most Then most = p
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StatisticButtonRunsItsWindowAndGivesTheButtonBack()
+        WithFiltersKept(
+            Sub()
+                ' The window's worker reports through the UI thread's message queue, as under Application.Run.
+                Dim context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+                Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                Dim main As New frmMark6
+                ' The ball style the main window's Load picks; the window shows each draw's balls.
+                main.imageButtonOn = main.ImageStyle1On
+                main.imageButtonOff = main.ImageStyle1Off
+                Dim f As frmFilter = OpenFilter(main)
+                Click(f.btnPrimeCountStatistic)
+                Dim r As frmRepeat = Application.OpenForms.OfType(Of frmRepeat)().Last()
+                Assert.Equal("有6個質數同時出現過嗎?", r.compareType)
+                Assert.False(f.btnPrimeCountStatistic.Enabled)
+                Assert.False(f.Enabled)
+
+                Dim worker As BackgroundWorker = r.bgwSuccessiveStatistic
+                Dim limit As Date = Now.AddMinutes(2)
+                While (worker.IsBusy OrElse r.cmdPause.Enabled) AndAlso Now < limit
+                    Application.DoEvents()
+                End While
+                Dim six, most As Integer
+                PrimeDraws(main, six, most)
+                If six = 0 Then
+                    Assert.Contains("最多" & most & "個質數同時出現!", r.rtbStatistic.Text)
+                Else
+                    Assert.Contains("有" & six & "次6個質數同時出現!", r.rtbStatistic.Text)
+                End If
+
+                r.Close()
+                Threading.SynchronizationContext.SetSynchronizationContext(context)
+                Assert.True(f.btnPrimeCountStatistic.Enabled)
+                Assert.True(f.Enabled)
+                f.Close()
+            End Sub)
+    End Sub
+
+    ' Runs a statistic class as its window does, on a BackgroundWorker; each progress report hands
+    ' the state over and lets the class go on.
+    Private Shared Sub Run(ByVal work As Action(Of BackgroundWorker, DoWorkEventArgs), ByVal report As Action(Of Object))
+        Dim w As New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
+        AddHandler w.DoWork, Sub(s, e) work(w, e)
+        AddHandler w.ProgressChanged, Sub(s, e) report(e.UserState)
+        w.RunWorkerAsync()
+        While w.IsBusy
+            Application.DoEvents()
+        End While
+    End Sub
+
+    ' A draw counts as a repeat when its sum equals the sum of one of the lastDrawCount draws before
+    ' it; the very first draw only starts the history.
+    <Fact>
+    Public Sub RepeatStatisticCountsSumsSeenInTheLastDraws()
+        Dim main As New frmMark6
+        Dim c As New classRepeatStatistic
+        c.Instance1(main)
+        c.type = "總和"
+        c.lastDrawCount = 3
+        Dim last As classRepeatStatistic.CurrentState = Nothing
+        Run(AddressOf c.repeatStatistic, Sub(u)
+                                             last = u
+                                             c.stopProcess = False
+                                         End Sub)
+
+        Dim sums As New List(Of Integer)
+        Dim rows(157, 8) As Short, count As Short
+        Dim repeats, others As Integer
+        For y As Short = 1976 To 2026
+            main.loadpass(y, rows, count, "SORT")
+            For i As Integer = 1 To count
+                Dim s As Integer = rows(i, 1) + rows(i, 2) + rows(i, 3) + rows(i, 4) + rows(i, 5) + rows(i, 6)
+                If sums.Count > 0 Then
+                    If sums.Skip(Math.Max(0, sums.Count - 3)).Contains(s) Then repeats += 1 Else others += 1
+                End If
+                sums.Add(s)
+            Next
+        Next
+        Assert.Equal(repeats, CInt(last.winFirstArray(0, 0)))
+        Assert.Equal(others, CInt(last.winFirstArray(0, 1)))
+        Assert.Equal(CLng(repeats + others), last.compareCount)
+    End Sub
+
+    ' Small sums are those below the middle of the balls in play: 111 for 36 balls up to 151 for 49
+    ' (so 150 is small); the row of each era changes after the era's last draw.
+    <Fact>
+    Public Sub LargeSmallStatisticUsesEachEraMiddle()
+        Dim main As New frmMark6
+        Dim c As New classLargeSmallStatistic
+        c.Instance1(main)
+        Dim last As classLargeSmallStatistic.CurrentState = Nothing
+        Run(AddressOf c.largeSmallStatistic, Sub(u)
+                                                 last = u
+                                                 c.stopProcess = False
+                                             End Sub)
+
+        Dim middle() As Integer = {0, 111, 123, 129, 138, 144, 151}
+        Dim small(6), large(6) As Integer
+        Dim era As Integer = 1
+        Dim rows(157, 8) As Short, count As Short
+        For y As Short = 1976 To 2026
+            main.loadpass(y, rows, count, "SORT")
+            For i As Integer = 1 To count
+                Dim s As Integer = rows(i, 1) + rows(i, 2) + rows(i, 3) + rows(i, 4) + rows(i, 5) + rows(i, 6)
+                If s < middle(era) Then small(era) += 1 Else large(era) += 1
+                If (y = 1983 And i = 64) Or (y = 1987 And i = 78) Or (y = 1990 And i = 7) Or (y = 1996 And i = 45) Or (y = 2002 And i = 52) Then era += 1
+            Next
+        Next
+        For era = 1 To 6
+            Assert.Equal(small(era), CInt(last.winFirstArray(era, 0)))
+            Assert.Equal(large(era), CInt(last.winFirstArray(era, 1)))
+        Next
+    End Sub
+End Class
