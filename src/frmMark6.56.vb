@@ -734,7 +734,8 @@ Partial Public Class frmMark6
             sTempStringNews = ""
         End If ' show next draw information 
 
-        reg.Close()
+        ' Left open: under Mono, closing a key cuts off every other open handle to it as well, such
+        ' as the one frmSetting goes on saving through after calling this.
 
         If sTempStringNews = "" Then
             grpNews.Text = "最新消息"

@@ -20,7 +20,7 @@ Partial Public Class frmMark6
         ' stored value, or none, goes on to the download.
         If netKey.GetValue("shownews", "None") = "n" Then
             updateNews = str2 & "你選擇不顯示最新消息!"
-            netKey.Close()
+            ' Left open, as in the other branch: under Mono, closing it would cut off frmSetting's handle.
         Else
             ' The reachability check runs first, so an offline start shows str1 without trying the
             ' request.
