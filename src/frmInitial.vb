@@ -69,6 +69,9 @@ Public Class frmInitial
         loadingMessage("更新攪珠結果 檢查中!", False)
         ' A missing value reads as "None" and counts as yes, so the update runs unless the setting
         ' holds something other than "y".
+        ' Under Mono a handle on this key stops working once another handle on it is closed, as
+        ' the steps above do, so it is opened again before each read.
+        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If regkey.GetValue("autoupdate", "None") = "None" Or regkey.GetValue("autoupdate", "None") = "y" Then
             Frm1.liveUpdate("A")
             loadingMessage("...完成!", True)
@@ -81,6 +84,7 @@ Public Class frmInitial
 
         '--最新版本 檢查
         loadingMessage("最新版本 檢查中!", False)
+        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If regkey.GetValue("autochecknewversion", "None") = "None" Or regkey.GetValue("autochecknewversion", "None") = "y" Then
             Frm1.checkNewVersion("A")
             loadingMessage("...完成!", True)
@@ -95,6 +99,7 @@ Public Class frmInitial
         loadingMessage("下期資訊 讀取中!", False)
         ' This always runs; the "shownextdrawinfo" setting only changes the message shown.
         Frm1.nextDrawInformation()
+        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If regkey.GetValue("shownextdrawinfo", "None") = "n" Then
             loadingMessage("...你選擇不取得下期資訊!", True)
         Else
@@ -108,6 +113,7 @@ Public Class frmInitial
         loadingMessage("最新消息 讀取中!", False)
         ' Always runs; "shownews" only picks the message.
         Frm1.getNews()
+        regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If regkey.GetValue("shownews", "None") = "n" Then
             loadingMessage("...你選擇不顯示最新消息!", True)
         Else

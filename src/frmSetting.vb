@@ -135,6 +135,9 @@ Public Class frmSetting
 			setVal.SetValue("shownextdrawinfo", "n")
 			Frm1.nextDrawInformation()
 		End If
+		' Under Mono a handle on this key stops working once another handle on it is closed, as these
+		' calls do, so it is opened again.
+		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		' Same pattern as above: getNews is called only on a change.
 		If optShowNewsYes.Checked = True And setVal.GetValue("shownews", "None") <> "y" Then
@@ -144,6 +147,7 @@ Public Class frmSetting
 			setVal.SetValue("shownews", "n")
 			Frm1.getNews()
 		End If
+		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		If optShowSummaryYes.Checked = True Then
 			setVal.SetValue("showsummary", "y")

@@ -54,14 +54,14 @@ Partial Public Class frmSmart
     ''' <summary>
     ''' The styles that have a set for the number of balls picked are offered, none of them chosen.
     ''' </summary>
-    Private Sub chkBall_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-        chkBall1.CheckStateChanged, chkBall2.CheckStateChanged, chkBall3.CheckStateChanged, chkBall4.CheckStateChanged, chkBall5.CheckStateChanged, chkBall6.CheckStateChanged, chkBall7.CheckStateChanged, _
-        chkBall8.CheckStateChanged, chkBall9.CheckStateChanged, chkBall10.CheckStateChanged, chkBall11.CheckStateChanged, chkBall12.CheckStateChanged, chkBall13.CheckStateChanged, chkBall14.CheckStateChanged, _
-        chkBall15.CheckStateChanged, chkBall16.CheckStateChanged, chkBall17.CheckStateChanged, chkBall18.CheckStateChanged, chkBall19.CheckStateChanged, chkBall20.CheckStateChanged, chkBall21.CheckStateChanged, _
-        chkBall22.CheckStateChanged, chkBall23.CheckStateChanged, chkBall24.CheckStateChanged, chkBall25.CheckStateChanged, chkBall26.CheckStateChanged, chkBall27.CheckStateChanged, chkBall28.CheckStateChanged, _
-        chkBall29.CheckStateChanged, chkBall30.CheckStateChanged, chkBall31.CheckStateChanged, chkBall32.CheckStateChanged, chkBall33.CheckStateChanged, chkBall34.CheckStateChanged, chkBall35.CheckStateChanged, _
-        chkBall36.CheckStateChanged, chkBall37.CheckStateChanged, chkBall38.CheckStateChanged, chkBall39.CheckStateChanged, chkBall40.CheckStateChanged, chkBall41.CheckStateChanged, chkBall42.CheckStateChanged, _
-        chkBall43.CheckStateChanged, chkBall44.CheckStateChanged, chkBall45.CheckStateChanged, chkBall46.CheckStateChanged, chkBall47.CheckStateChanged, chkBall48.CheckStateChanged, chkBall49.CheckStateChanged
+    Private Sub chkBall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        chkBall1.CheckedChanged, chkBall2.CheckedChanged, chkBall3.CheckedChanged, chkBall4.CheckedChanged, chkBall5.CheckedChanged, chkBall6.CheckedChanged, chkBall7.CheckedChanged, _
+        chkBall8.CheckedChanged, chkBall9.CheckedChanged, chkBall10.CheckedChanged, chkBall11.CheckedChanged, chkBall12.CheckedChanged, chkBall13.CheckedChanged, chkBall14.CheckedChanged, _
+        chkBall15.CheckedChanged, chkBall16.CheckedChanged, chkBall17.CheckedChanged, chkBall18.CheckedChanged, chkBall19.CheckedChanged, chkBall20.CheckedChanged, chkBall21.CheckedChanged, _
+        chkBall22.CheckedChanged, chkBall23.CheckedChanged, chkBall24.CheckedChanged, chkBall25.CheckedChanged, chkBall26.CheckedChanged, chkBall27.CheckedChanged, chkBall28.CheckedChanged, _
+        chkBall29.CheckedChanged, chkBall30.CheckedChanged, chkBall31.CheckedChanged, chkBall32.CheckedChanged, chkBall33.CheckedChanged, chkBall34.CheckedChanged, chkBall35.CheckedChanged, _
+        chkBall36.CheckedChanged, chkBall37.CheckedChanged, chkBall38.CheckedChanged, chkBall39.CheckedChanged, chkBall40.CheckedChanged, chkBall41.CheckedChanged, chkBall42.CheckedChanged, _
+        chkBall43.CheckedChanged, chkBall44.CheckedChanged, chkBall45.CheckedChanged, chkBall46.CheckedChanged, chkBall47.CheckedChanged, chkBall48.CheckedChanged, chkBall49.CheckedChanged
         Dim i, n As Short
         Dim opt As RadioButton
 
