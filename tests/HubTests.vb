@@ -11,6 +11,7 @@ Public Class HubTests
     Private ReadOnly hub As New frmMain
     ' The settings key as it was, so that tests which write it can put it back.
     Private ReadOnly kept As New Dictionary(Of String, Object)
+    Private ReadOnly shown As New List(Of Form)
 
     Public Sub New()
         Using key = Registry.LocalMachine.CreateSubKey("Software\SmartMark6")
@@ -21,7 +22,7 @@ Public Class HubTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot hub.Mark6).ToList()
+        For Each f In shown.Where(Function(x) Not x.IsDisposed)
             f.Close()
         Next
         hub.Dispose()
@@ -43,8 +44,11 @@ Public Class HubTests
         End Using
     End Sub
 
-    Private Shared Function Opened(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Single()
+    ' The window a handler has just opened.
+    Private Function Opened(Of T As Form)() As T
+        Dim f = Application.OpenForms.OfType(Of T)().Last()
+        shown.Add(f)
+        Return f
     End Function
 
     Private Shared Function Percent(ByVal lbl As Label) As Double
