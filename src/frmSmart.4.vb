@@ -4,10 +4,6 @@ Partial Public Class frmSmart
     Inherits System.Windows.Forms.Form
 
     Private Const TICKETSPERPAGE As Integer = 1000
-    ''' <summary>
-    ''' The largest ticket set the Combination classes hold (49 balls, style 3).
-    ''' </summary>
-    Private Const MAXTICKETS As Integer = 151846
     Private ResultGenArray(1, 7) As Byte
     Private TotalTickets As Integer
     Private currentResultGenPage As Integer = 1
@@ -113,9 +109,9 @@ Partial Public Class frmSmart
                 comb = Activator.CreateInstance(m.DeclaringType)
                 If TypeOf comb Is Combination01 Then comb.Instance2(Me) Else comb.Instance(Mark6)
             End If
-            ' The tickets argument only sizes the array, so the first part is given room for any set.
-            tickets = MAXTICKETS
-            If m.GetParameters()(0).ParameterType Is GetType(Short) Then tickets = Short.MaxValue - 1
+            ' The tickets argument only sizes the array (a computed set grows it when it needs more
+            ' rows), so every part is given the most that a Short parameter holds.
+            tickets = Short.MaxValue - 1
             m.Invoke(comb, New Object() {Convert.ChangeType(tickets, m.GetParameters()(0).ParameterType)})
         Next m
         If comb IsNot Nothing Then comb.Close()

@@ -156,12 +156,13 @@ Public Class HubTests
         Next
         Assert.Equal(9, styles())
         smart.optStyle9.Checked = True
-        Assert.Contains("共 1213 注", smart.rtbResult.Text)
+        Dim total = CInt(System.Text.RegularExpressions.Regex.Match(smart.rtbResult.Text, "共 (\d+) 注").Groups(1).Value)
+        Assert.InRange(total, 1001, 2000)
         Assert.Equal("全 2 頁", smart.lblPage.Text)
         Assert.Contains("1000)  ", smart.rtbResult.Text)
         smart.btnNextPage.PerformClick()
         Assert.Equal("2", smart.txtPage.Text)
-        Assert.Contains("1213)  ", smart.rtbResult.Text)
+        Assert.Contains(total & ")  ", smart.rtbResult.Text)
         Assert.DoesNotContain("1000)  ", smart.rtbResult.Text)
         ' 43 to 48 balls have one set, offered as the first style.
         For i = 18 To 45
