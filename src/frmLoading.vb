@@ -72,6 +72,9 @@ Public Class frmLoading
         Frm1.nextDrawInformation()
         ' nextDrawInformation runs whatever the saved choice is; a value of "n" only changes the
         ' message shown.
+        ' The steps close their own handles to this key, and under Mono that empties RegKey, so
+        ' it is opened again before each read.
+        RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If RegKey.GetValue("shownextdrawinfo", "None") = "n" Then
             loadingMessage("...你選擇不取得下期資訊!", True)
         Else
@@ -81,6 +84,7 @@ Public Class frmLoading
 
         loadingMessage("更新攪珠結果 檢查中!", False)  'i = 6
         ' A missing value reads as "None" and counts as yes, so results update by default.
+        RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If RegKey.GetValue("autoupdate", "None") = "None" Or RegKey.GetValue("autoupdate", "None") = "y" Then
             Frm1.liveUpdate("A")
             loadingMessage("...完成!", True)
@@ -91,6 +95,7 @@ Public Class frmLoading
 
         loadingMessage("最新版本 檢查中!", False)  'i = 7
         ' A missing value counts as yes, so the version check runs by default.
+        RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If RegKey.GetValue("autochecknewversion", "None") = "None" Or RegKey.GetValue("autochecknewversion", "None") = "y" Then
             Frm1.checkNewVersion("A")
             loadingMessage("...完成!", True)
@@ -103,6 +108,7 @@ Public Class frmLoading
         Frm1.getNews()
         ' getNews runs whatever the saved choice is; a value of "n" only changes the message
         ' shown.
+        RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         If RegKey.GetValue("shownews", "None") = "n" Then
             loadingMessage("...你選擇不顯示最新消息!", True)
         Else

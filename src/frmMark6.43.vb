@@ -174,7 +174,8 @@ Partial Public Class frmMark6
         loadpass(today, ResultPassArray, numberDraw, "SORT")
         printPassResult(today, 0, rtbPassResult)
         optSortNumber.Checked = True
-
+        ' printPassResult closed its own handle to this key, which under Mono empties this one.
+        myRegkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         ' GetValue returns "None" when the "sum" value is absent, so a first run uses the 6-number
         ' range. Any stored value other than "6" selects the 7-number range.

@@ -791,6 +791,9 @@ Partial Public Class frmMark6
         loadBallImage()
 
         lblTotalBalls.Text = "0"
+        ' Under Mono an open key loses its values once another handle to it is closed, as
+        ' welcomeMessage does when the count above changes, so the key is opened again.
+        reg = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         ' The labels show the stored strings as they are, so separators in the registry values
         ' appear unchanged.
