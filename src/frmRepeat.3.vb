@@ -22,7 +22,9 @@ Partial Public Class frmRepeat
         If Me.Top < 1 Or Me.Bottom > Screen.PrimaryScreen.Bounds.Height Then Me.Top = Screen.PrimaryScreen.Bounds.Height / 2 - (Me.Height / 2)
 
         ' Shown before the check starts so the dialog is already visible while the check runs from
-        ' inside Load.
+        ' inside Load. Under Mono, Load runs before the window is mapped and a nested Show changes
+        ' nothing, so the form is hidden first and Show then maps it, as a nested Show does on .NET.
+        Me.Hide()
         Me.Show()
 
         clearBalls()

@@ -336,8 +336,9 @@ Partial Public Class frmRepeat
                     statisticGroup = statisticGroup + 1
                 Loop 'statisticGroup
 
-                year1 = year1 + 1
             End If
+            ' A year without stored draws is passed over too, or the loop would load it forever.
+            year1 = year1 + 1
 
         Loop ' 逐年比較
 

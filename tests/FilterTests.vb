@@ -256,4 +256,38 @@ Public Class FilterTests
             Assert.Equal(large(era), CInt(last.winFirstArray(era, 1)))
         Next
     End Sub
+
+    ' The repeat-all-records statistic resumes from the Repeat.dat it saved, passes over years that
+    ' hold no draws, and saves again when every pair of draws has been compared.
+    <Fact>
+    Public Sub RepeatAllRecordsResumesAndSkipsYearsWithoutDraws()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "filtertests" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim result As String = ""
+        Dim done As Boolean = False
+        Dim run As New Threading.Thread(
+            Sub()
+                Dim main As New frmMark6
+                main.programPath = dir & IO.Path.DirectorySeparatorChar
+                Dim n As Long = main.totalNumberOfDraws("1_36")
+                ' Saved after draw 30 of 2019 was compared with draw 28 of 2020; 2019 holds no draws.
+                IO.File.WriteAllText(IO.Path.Combine(dir, "Repeat.dat"), String.Join(vbCrLf, "N", "2019", "30", "2020", "28", CStr(n * (n - 1) / 2 - 1), "3", "0", "9", "8", "7", "0", "0", "0", "0", ""), Text.Encoding.Default)
+                Dim f As New frmFilter
+                f.Instance(main)
+                f.Show()
+                Click(f.btnRepeatAllRecordStatistic)
+                result = Application.OpenForms.OfType(Of frmRepeat)().Last().rtbStatistic.Text
+                done = True
+            End Sub)
+        run.IsBackground = True
+        run.SetApartmentState(Threading.ApartmentState.STA)
+        run.Start()
+        Assert.True(run.Join(60000))
+        Assert.True(done)
+        Assert.StartsWith("計算完成!", result)
+        Dim saved() As String = IO.File.ReadAllLines(IO.Path.Combine(dir, "Repeat.dat"), Text.Encoding.Default)
+        Assert.Equal("2020", saved(1))
+        Assert.Equal("30", saved(2))
+        IO.Directory.Delete(dir, True)
+    End Sub
 End Class
