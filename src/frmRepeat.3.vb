@@ -92,6 +92,7 @@ Partial Public Class frmRepeat
                 cmdCancel.Location = New Point(cmdPause.Location.X, cmdPause.Location.Y)
                 cmdCancel.Size = New Size(140, 32)
                 cmdCancel.Text = "        停止和儲存結果"
+                Frm1.liveUpdateRepeat()
                 compareRepeatAllRecordStatistic()
 
             Case "相隔期數大過分隔位中過6個號碼嗎?"
