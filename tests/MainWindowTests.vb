@@ -6,9 +6,10 @@ Imports Project1
 
 ''' <summary>
 ''' The main window as the program starts it: the form My.Forms makes, started by frmLoading as
-''' frmMark6_Load does behind its expiry check, on a thread of its own with a message loop (so the
-''' file and print dialogs can be answered). The timing box after a run, the news and the
-''' version check are switched off in the registry for the run and restored afterwards.
+''' frmMark6_Load does behind its expiry check. It lives on one thread of its own that runs the
+''' tests' steps in turn; it pumps no messages between steps, so it leaves the X events of other
+''' tests' windows alone. The timing box after a run, the news and the version check are switched
+''' off in the registry for the run and restored afterwards.
 ''' </summary>
 Public Class MainWindow
     Implements IDisposable
@@ -17,6 +18,7 @@ Public Class MainWindow
     ''' <summary>The result boxes as the start-up leaves them.</summary>
     Public ReadOnly StartPass, StartResult, LoadingText As String
     Private ReadOnly uiThread As Thread
+    Private ReadOnly steps As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private Shared ReadOnly startValues As String() = {"showsummary", "shownews", "autochecknewversion"}
 
@@ -37,11 +39,12 @@ Public Class MainWindow
                             loading.Instance(m)
                             loading.Show()
                             m.tmrNews.Enabled = True
-                            Dim h = m.Handle
                             pass = m.rtbPassResult.Text
                             result = m.rtbResult.Text
                             started.Set()
-                            Application.Run(New ApplicationContext())
+                            For Each stepToRun In steps.GetConsumingEnumerable()
+                                stepToRun()
+                            Next
                         End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
@@ -53,8 +56,20 @@ Public Class MainWindow
         LoadingText = loadingLog
     End Sub
 
+    ''' <summary>Runs a step on the window's thread and hands back what it threw.</summary>
     Public Sub Ui(ByVal a As Action)
-        Main.Invoke(a)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEvent(False)
+        steps.Add(Sub()
+                      Try
+                          a()
+                      Catch ex As Exception
+                          failure = ex
+                      End Try
+                      done.Set()
+                  End Sub)
+        done.WaitOne()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>Raises an event of a control as the user does (OnClick, OnEnter), through the handlers joined to it.</summary>
@@ -143,10 +158,9 @@ Public Class MainWindow
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui(Sub()
-               Project1.My.MyProject.Forms.frmMark6 = Nothing
-               Application.ExitThread()
-           End Sub)
+        Ui(Sub() Project1.My.MyProject.Forms.frmMark6 = Nothing)
+        steps.CompleteAdding()
+        uiThread.Join()
         Dim key = Registry.LocalMachine.CreateSubKey("Software\SmartMark6")
         For Each name In startValues
             If saved(name) Is Nothing Then key.DeleteValue(name, False) Else key.SetValue(name, saved(name))
