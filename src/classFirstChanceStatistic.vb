@@ -99,6 +99,7 @@ Public Class classFirstChanceStatistic
 
                         'pause process
                         Do
+                            System.Threading.Thread.Sleep(1)
                         Loop While stopProcess = True
 
                         ' Next report comes no sooner than twice pause, e.g. 40 ms with pause 20.
@@ -136,6 +137,7 @@ Public Class classFirstChanceStatistic
 
         'pause process
         Do
+            System.Threading.Thread.Sleep(1)
         Loop While stopProcess = True
 
     End Sub

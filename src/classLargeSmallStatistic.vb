@@ -156,6 +156,7 @@ Public Class classLargeSmallStatistic
                                 stopProcess = True
                                 worker.ReportProgress(0, state)
                                 While (stopProcess = True)
+                                    System.Threading.Thread.Sleep(1)
                                 End While
                                 ' The next report waits until Now passes this time plus speed, so
                                 ' with speed 20 reports come roughly 40 ms apart.
@@ -203,6 +204,7 @@ Public Class classLargeSmallStatistic
         stopProcess = True
         worker.ReportProgress(0, state)
         While (stopProcess = True)
+            System.Threading.Thread.Sleep(1)
         End While
 
     End Sub

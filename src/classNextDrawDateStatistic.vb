@@ -167,6 +167,7 @@ Public Class classNextDrawDateStatistic
                                 stopProcess = True
                                 worker.ReportProgress(0, state)
                                 While (stopProcess = True)
+                                    System.Threading.Thread.Sleep(1)
                                 End While
                                 oldDate = Now.AddMilliseconds(speed)
                             End If
@@ -214,6 +215,7 @@ Public Class classNextDrawDateStatistic
         stopProcess = True
         worker.ReportProgress(0, state)
         While (stopProcess = True)
+            System.Threading.Thread.Sleep(1)
         End While
 
     End Sub

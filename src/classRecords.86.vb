@@ -271,6 +271,7 @@ Public Class classRepeatStatistic
                         ' back to False. Without this wait, the report could show counts from a
                         ' later draw.
                         While stopProcess = True
+                            System.Threading.Thread.Sleep(1)
                         End While
                         ' The next report needs Now to pass this new time plus interval. With
                         ' interval 20, reports come at most once every 40 ms.
@@ -308,6 +309,7 @@ Public Class classRepeatStatistic
         stopProcess = True
         worker.ReportProgress(0, myCurrent)
         While stopProcess = True
+            System.Threading.Thread.Sleep(1)
         End While
     End Sub
 End Class
@@ -463,6 +465,7 @@ Public Class classSeparateMostStatistic
                         stopProcess = True
                         worker.ReportProgress(0, myCurrent)
                         While stopProcess = True
+                            System.Threading.Thread.Sleep(1)
                         End While
                         progressStartTime = Now.AddMilliseconds(interval)
                     End If
@@ -487,6 +490,7 @@ Public Class classSeparateMostStatistic
         stopProcess = True
         worker.ReportProgress(0, myCurrent)
         While stopProcess = True
+            System.Threading.Thread.Sleep(1)
         End While
     End Sub
 End Class

@@ -1617,10 +1617,11 @@ Public Class classSuccessiveStatistic
                     stopProcess = True
                     worker.ReportProgress(0, state)
 
-                    ' This busy wait has no timeout. If nothing on the form side clears
+                    ' This wait has no timeout. If nothing on the form side clears
                     ' stopProcess, the worker stays in this loop and never looks at
                     ' CancellationPending or locker again.
                     Do
+                        System.Threading.Thread.Sleep(1)
                     Loop Until stopProcess = False
 
                     ' The time spent waiting for the form is not counted against the next
@@ -1676,6 +1677,7 @@ Public Class classSuccessiveStatistic
         worker.ReportProgress(0, state)
 
         Do
+            System.Threading.Thread.Sleep(1)
         Loop Until stopProcess = False
     End Sub
 

@@ -90,6 +90,7 @@ Public Class classSumEvenOddStatistic
                                 ' currentState object goes out with every report, so it is not
                                 ' changed again until that happens.
                                 Do While (stopProcess = True)
+                                    System.Threading.Thread.Sleep(1)
                                 Loop
                                 ' With showItem = 20, the next report comes at least 40 ms after
                                 ' this point.
@@ -139,6 +140,7 @@ Public Class classSumEvenOddStatistic
         stopProcess = True
         worker.ReportProgress(0, currentState)
         Do While (stopProcess = True)
+            System.Threading.Thread.Sleep(1)
         Loop
 
     End Sub
