@@ -265,6 +265,8 @@ Public Class FilterTests
         IO.Directory.CreateDirectory(dir)
         Dim result As String = ""
         Dim done As Boolean = False
+        ' The first control stays the runner thread's: Mono posts every worker's reports there.
+        WindowsFormsSynchronizationContext.AutoInstall = True
         Dim run As New Threading.Thread(
             Sub()
                 Dim main As New frmMark6

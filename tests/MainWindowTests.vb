@@ -32,6 +32,9 @@ Public Class MainWindow
         Dim m As frmMark6 = Nothing
         Dim pass As String = Nothing, result As String = Nothing, loadingLog As String = Nothing
         Dim started As New ManualResetEvent(False)
+        ' Mono hands every worker's reports to the thread that made the process's first control;
+        ' that stays the runner's thread, which pumps them in the statistic tests.
+        WindowsFormsSynchronizationContext.AutoInstall = True
         uiThread = New Thread(Sub()
                             m = Project1.My.MyProject.Forms.frmMark6
                             Dim loading As New frmLoading
