@@ -178,201 +178,57 @@ Partial Public Class classRecords
 
     End Sub
     Public Sub loadpass2004(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2005(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2006(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2007(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2008(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2009(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2010(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2011(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2012(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2013(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2014(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2015(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2016(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2017(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2018(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2019(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2023(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
     Public Sub loadpass2024(ByRef inputArray As System.Array)
-
-        inputArray(1, 1) = 0
-        inputArray(1, 2) = 0
-        inputArray(1, 3) = 0
-        inputArray(1, 4) = 0
-        inputArray(1, 5) = 0
-        inputArray(1, 6) = 0
-        inputArray(1, 7) = 0
-
+        loadpass2026(inputArray)
     End Sub
 End Class
