@@ -411,25 +411,19 @@ Partial Public Class frmFilter
     ''' frmYesNoStatistic and calculate50Statistic frmHeadTail.
     ''' </summary>
     Private Sub calculateStatistic(ByVal s As String, ByVal b As Button)
-        Dim frmStatisticObj As New frmRepeat
-        b.Enabled = False
-        frmStatisticObj.compareType = s
-        frmStatisticObj.buttonToResume = b
-        frmStatisticObj.Instance1(Frm1)
-        frmStatisticObj.Instance2(Me)
-        frmStatisticObj.Show()
+        showStatistic(New frmRepeat, s, b)
     End Sub
     Private Sub calculateABStatistic(ByVal s As String, ByVal b As Button)
-        Dim frmStatisticObj As New frmYesNoStatistic
-        b.Enabled = False
-        frmStatisticObj.compareType = s
-        frmStatisticObj.buttonToResume = b
-        frmStatisticObj.Instance1(Frm1)
-        frmStatisticObj.Instance2(Me)
-        frmStatisticObj.Show()
+        showStatistic(New frmYesNoStatistic, s, b)
     End Sub
     Private Sub calculate50Statistic(ByVal s As String, ByVal b As Button)
-        Dim frmStatisticObj As New frmHeadTail
+        showStatistic(New frmHeadTail, s, b)
+    End Sub
+    ''' <summary>
+    ''' Shows a statistic window (frmRepeat, frmYesNoStatistic, frmHeadTail or frm15Statistic, which
+    ''' share these members) on question s, with b disabled until the window hands it back.
+    ''' </summary>
+    Private Sub showStatistic(ByVal frmStatisticObj As Object, ByVal s As String, ByVal b As Button)
         b.Enabled = False
         frmStatisticObj.compareType = s
         frmStatisticObj.buttonToResume = b
@@ -531,22 +525,10 @@ Partial Public Class frmFilter
     ''' The run statistics of sums open frm15Statistic, which also hands the button back on close.
     ''' </summary>
     Private Sub btnLargeSmallStatistic2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLargeSmallStatistic2.Click
-        Dim frm15StatisticObj As New frm15Statistic
-        btnLargeSmallStatistic2.Enabled = False
-        frm15StatisticObj.compareType = "連續總和大小統計"
-        frm15StatisticObj.buttonToResume = btnLargeSmallStatistic2
-        frm15StatisticObj.Instance1(Frm1)
-        frm15StatisticObj.Instance2(Me)
-        frm15StatisticObj.Show()
+        showStatistic(New frm15Statistic, "連續總和大小統計", btnLargeSmallStatistic2)
     End Sub
     Private Sub btnSumEvenOddStatistic2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSumEvenOddStatistic2.Click
-        Dim frm15StatisticObj As New frm15Statistic
-        btnSumEvenOddStatistic2.Enabled = False
-        frm15StatisticObj.compareType = "連續總和雙單統計"
-        frm15StatisticObj.buttonToResume = btnSumEvenOddStatistic2
-        frm15StatisticObj.Instance1(Frm1)
-        frm15StatisticObj.Instance2(Me)
-        frm15StatisticObj.Show()
+        showStatistic(New frm15Statistic, "連續總和雙單統計", btnSumEvenOddStatistic2)
     End Sub
     ''' <summary>
     ''' frmSumStatistic and frm2PartSumDiff enable these two buttons again themselves on close.
