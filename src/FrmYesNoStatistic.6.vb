@@ -82,6 +82,8 @@ Partial Public Class frmYesNoStatistic
                 End If
             Next
 
+            ' The scanned year is fully played, so d becomes its draw count for the range check below.
+            d = numberDraw
         ElseIf d > 1 Then
             d = d - 1
 
