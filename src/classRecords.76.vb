@@ -72,7 +72,7 @@ Partial Public Class classRecords
         inputArray(58) = "05/29"
         inputArray(59) = "05/31"
         inputArray(60) = "06/02"
-        inputArray(61) = "06/02"
+        inputArray(61) = "06/05"
         inputArray(62) = "06/07"
         inputArray(63) = "06/09"
         inputArray(64) = "06/12"
