@@ -116,7 +116,7 @@ Partial Public Class classRecords
 		inputArray(6, 14) = "85,123.8"
 		inputArray(7, 0) = "56,956,207"
 		inputArray(7, 1) = "0"
-		inputArray(7, 2) = "0-"
+		inputArray(7, 2) = "0"
 		inputArray(7, 3) = "1,932,270"
 		inputArray(7, 4) = "1.5"
 		inputArray(7, 5) = "106,600"
