@@ -136,7 +136,9 @@ Partial Public Class frm15Statistic
             ' Seconds left are the remaining items divided by the items done since the last
             ' recalculation. This runs only when the clock's second changes. For example, maxCount
             ' 1000, count 400 and lastCount 300 give 600 / 100 = 6 seconds.
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then
+                time = (maxCount - count) / Math.Abs(count - lastCount)
+            End If
             lastCount = count
         End If
 
