@@ -217,7 +217,7 @@ Partial Public Class frm2PartSumDiff
             ' Remaining seconds are estimated from the items done since the clock second last
             ' changed. For example, maxCount 1000, count 400 and lastCount 300 give 600 / 100 = 6
             ' seconds.
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then time = (maxCount - count) / Math.Abs(count - lastCount)
             lastCount = count
         End If
 
