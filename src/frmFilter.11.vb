@@ -16,10 +16,11 @@ Partial Public Class frmFilter
         ' Opening with writable set to True asks for write access under HKEY_LOCAL_MACHINE, which
         ' Windows normally grants only to elevated processes.
         RegSoftwareSmartMark6 = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-        ' Creating the subkey first means the open on the next line finds it even on a first run.
+        ' Creating the subkey first means the open below finds it even on a first run.
         ' CreateSubKey returns the existing key when it is already there, so repeat runs leave
         ' stored values alone.
-        RegSoftwareSmartMark6.CreateSubKey("SmartMark6\Filters")
+        RegSoftwareSmartMark6.CreateSubKey("SmartMark6\Filters").Close()
+        RegSoftwareSmartMark6.Close()
         ' Registry key names are case-insensitive, so "Software" here names the same key as
         ' "SOFTWARE" above.
         RegSoftwareSmartMark6 = Registry.LocalMachine.OpenSubKey("Software\SmartMark6\Filters", True)
