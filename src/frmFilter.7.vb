@@ -706,7 +706,7 @@ Partial Public Class frmFilter
         Me.nud2PartSumDiffMax.Name = "nud2PartSumDiffMax"
         Me.nud2PartSumDiffMax.Size = New System.Drawing.Size(40, 20)
         Me.nud2PartSumDiffMax.TabIndex = 2
-        Me.nud2PartSumDiffMax.Value = New Decimal(New Integer() {48, 0, 0, 0})
+        Me.nud2PartSumDiffMax.Value = New Decimal(New Integer() {138, 0, 0, 0})
         '
         'TabPage8
         '
