@@ -236,7 +236,7 @@ Partial Public Class frmHeadTail
         ' 3500 gives 6000 / 500 = 12 seconds left.
         If lastCalculateSec <> DateTime.Now.Second Then
             lastCalculateSec = DateTime.Now.Second
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then time = (maxCount - count) / Math.Abs(count - lastCount)
             lastCount = count
         End If
 
