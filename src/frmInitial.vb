@@ -44,7 +44,8 @@ Public Class frmInitial
         regkey = Microsoft.Win32.Registry.LocalMachine
         regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         ' Creating the key first lets the next OpenSubKey find it.
-        regkey.CreateSubKey("SmartMark6")
+        regkey.CreateSubKey("SmartMark6").Close()
+        regkey.Close()
         regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         '--程式顯示
