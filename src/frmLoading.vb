@@ -42,7 +42,8 @@ Public Class frmLoading
         RegKey = Microsoft.Win32.Registry.LocalMachine
         RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         ' Leaves an existing key as it is, so this is safe to repeat on every start.
-        RegKey.CreateSubKey("SmartMark6")
+        RegKey.CreateSubKey("SmartMark6").Close()
+        RegKey.Close()
         RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         ' Load runs before the form first appears, so it is shown here to make progress visible.
