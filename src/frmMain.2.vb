@@ -438,13 +438,16 @@ Partial Public Class frmMain
         Dim regkey As RegistryKey
         regkey = Registry.LocalMachine
         regkey = regkey.OpenSubKey("SOFTWARE", True)
-        regkey.CreateSubKey("SmartMark6")
+        regkey.CreateSubKey("SmartMark6").Close()
+        regkey.Close()
 
         regkey = Registry.LocalMachine
         regkey = regkey.OpenSubKey("Software\SmartMark6", True)
 
         Dim strFirstLine As String = ""
         Dim strNextDrawInfo As String = ""
+
+        Try
 
         ' A missing value counts as "y". Any other value leaves only the plain title.
         If regkey.GetValue("shownextdrawinfo", "None") = "None" Or regkey.GetValue("shownextdrawinfo", "None") = "y" Then
@@ -477,7 +480,7 @@ Partial Public Class frmMain
                 ' bonus amount, "(", estimated first prize, ")", closing time, "$". Lines of 35
                 ' characters or fewer are ignored. If a later separator is missing, Mid gets a
                 ' negative length or CShort gets non-numeric text, and an exception is thrown.
-                If strFirstLine.Length > 35 AndAlso InStr(1, strFirstLine, ">") <> 0 Then
+                If strFirstLine IsNot Nothing AndAlso strFirstLine.Length > 35 AndAlso InStr(1, strFirstLine, ">") <> 0 Then
                     locationCommaYear = InStr(1, strFirstLine, ">") + 1
                     strNextDrawInfo = strNextDrawInfo & "下期於 " & Mid(strFirstLine, locationCommaYear, 4) & "年"
 
@@ -530,7 +533,9 @@ Partial Public Class frmMain
         Else
             strNextDrawInfo = ""
         End If
-        regkey.Close()
+        Finally
+            regkey.Close()
+        End Try
         ' With nothing parsed, the group box shows only the plain title.
         If strNextDrawInfo = "" Then
             grpNews.Text = "最新消息"
