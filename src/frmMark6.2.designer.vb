@@ -577,7 +577,7 @@ Partial Class frmMark6
         Me.chkBall24.Name = "chkBall24"
         Me.chkBall24.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.chkBall24.Size = New System.Drawing.Size(41, 33)
-        Me.chkBall24.TabIndex = 76
+        Me.chkBall24.TabIndex = 46
         Me.chkBall24.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.chkBall24.UseVisualStyleBackColor = False
         '
