@@ -128,7 +128,8 @@ Partial Public Class frmMark6
         ' Creating the subkey first lets the OpenSubKey below find it on a first run. Without it,
         ' OpenSubKey would return Nothing and every GetValue would fail. Both calls need write
         ' access to HKLM\SOFTWARE.
-        registryWriteKey.CreateSubKey("SmartMark6\Filters")
+        registryWriteKey.CreateSubKey("SmartMark6\Filters").Close()
+        registryWriteKey.Close()
         ' Registry key names are case-insensitive, so "Software" here and "SOFTWARE" above name
         ' the same key.
         registryWriteKey = Registry.LocalMachine.OpenSubKey("Software\SmartMark6\Filters", True)
