@@ -150,7 +150,7 @@ Partial Public Class frmMark6
 
                 ' Lower tiers are printed only from the year and draw number in these conditions.
                 ' Earlier draws have no such column.
-                If (y = 1983 And i >= 8) Or y > 1990 Then
+                If (y = 1983 And i >= 8) Or y > 1983 Then
                     tmpStringWins = "五獎 $"
                     If PassPrizeArray(i, 9) <> "0" Then
                         tmpStringWins = tmpStringWins & PassPrizeArray(i, 9)
@@ -315,7 +315,7 @@ Partial Public Class frmMark6
             End If
             ' Prepending puts the newest draw at the top of the output while the counting still
             ' runs oldest first.
-            tmpAll = tmpOther & tmpAll
+            If ResultPassArray(i, 1) <> 0 Then tmpAll = tmpOther & tmpAll
         Next i
         rtnValue = rtnValue & tmpAll
 
