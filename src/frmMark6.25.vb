@@ -440,9 +440,10 @@ Partial Public Class frmMark6
             updateStatusBar("填上顏色 計算中: ", id, num, "注")
             id = id + 1
         Loop
-        ' Unlike the draw colouring, the text is not restored here, so colours applied before the
-        ' cancel remain and only the option is cleared.
+        ' As with the draw colouring, the text is restored and the option cleared together, so no
+        ' colours applied before the cancel remain.
         If cancelGeneration Then
+            RTB.Text = RTF
             chkColorWinTickets.Checked = False
         End If
         tabMark6.Enabled = True
