@@ -811,7 +811,7 @@ Partial Public Class frmMark6
             checkflag = False
         ElseIf filterValue = "1" And type = "MONTH" And monthFlag Then
             checkflag = False
-        ElseIf filterValue = "1" And type = "DAY" And dayFlag Then
+        ElseIf filterValue = "1" And type = "DAY" And (dayFlag Or (monthFlag And nextDrawMonth = nextDrawDay)) Then
             checkflag = False
         Else
             checkflag = True

@@ -597,6 +597,10 @@ Public Class MainWindowTests
                  Assert.False(f.checkfilterMultiple("3", 3, 6, 9, 20, 30, 40))
                  Assert.False(f.checkfilterLastDigitCount("3", 1, 11, 21, 5, 6, 7))
                  Assert.True(f.checkfilterLastDigitCount("4", 1, 11, 21, 5, 6, 7))
+                 ' On 12 December the day is 12 as well as the month.
+                 f.nextDrawMonth = 12 : f.nextDrawDay = 12
+                 Assert.False(f.checkfilterNextDrawDate("1", 1, 2, 3, 4, 5, 12, "DAY"))
+                 f.nextDrawMonth = 0 : f.nextDrawDay = 0
                  ' With the filter off every ticket passes.
                  f.chkFilter.Checked = False
                  Assert.True(f.checkfilterAll(1, 2, 3, 4, 5, 6))
