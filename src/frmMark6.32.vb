@@ -104,7 +104,7 @@ Partial Public Class frmMark6
             End If
 
 
-            For ticketCount = 1 To TotalTickets
+            For ticketCount = 1 To UBound(ResultGenArray, 1)
                 ResultGenArray(ticketCount, 0) = 0
                 ResultGenArray(ticketCount, 1) = 0
             Next ticketCount
