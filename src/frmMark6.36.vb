@@ -354,7 +354,10 @@ Partial Public Class frmMark6
                 totalHourMinuteSecond = startTime.Subtract(DateTime.Now)
 
                 'Create Key
-                .OpenSubKey("SOFTWARE", True).CreateSubKey("SmartMark6")
+                With .OpenSubKey("SOFTWARE", True)
+                    .CreateSubKey("SmartMark6").Close()
+                    .Close()
+                End With
 
                 'Read Registry Key & Value
                 With .OpenSubKey("Software\SmartMark6", True)
@@ -369,6 +372,8 @@ Partial Public Class frmMark6
 
 
                         MsgBox(totalComputeTime, MsgBoxStyle.Information, "" & lblTotalBalls.Text & "個號碼" & gType & " 計算完成")
+                    Else
+                        .Close()
                     End If
                 End With
             End With
