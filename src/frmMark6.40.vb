@@ -67,7 +67,7 @@ Partial Public Class frmMark6
 		
 		numberOfPrizeDraw = 0
 		totalWinCheckPage = 1
-		totalLoseCheckPage = 1
+		totalLoseCheckPage = totalResultGenPage
 		hideCheckPageButton()
 		If optShowWinLose.Checked Or optLoseTickets.Checked Then
 			totalResultCheckPage = totalResultGenPage
@@ -444,7 +444,8 @@ Partial Public Class frmMark6
 		regStartTime = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
 		' The subkey is created before it is reopened for writing, so the next OpenSubKey finds
 		' it.
-		regStartTime.CreateSubKey("SmartMark6")
+		regStartTime.CreateSubKey("SmartMark6").Close()
+		regStartTime.Close()
 		regStartTime = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 		
 		' A missing username value returns "None" and selects the generic greeting. A stored name

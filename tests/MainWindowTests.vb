@@ -383,6 +383,23 @@ Public Class MainWindowTests
                  Assert.Equal("七獎: " & tiers.Count(Function(x) x = 7), f.lbl7th.Text)
                  ' A ticket cost 5 a draw in these years.
                  Assert.Equal("本金$ " & FormatNumber(period.Count * 28 * 5, 0), f.lblPrincipal.Text)
+
+                 ' 1716 tickets that all lose against the draw fill two pages of losing tickets.
+                 Dim first = Draws(2003)(0)
+                 w.Pick(Enumerable.Range(1, 49).Where(Function(b) Not first.Contains(CShort(b))).Take(13).ToArray())
+                 f.optFull.Checked = True
+                 MainWindow.Raise(f.cboStartYear, "OnEnter")
+                 f.cboStartYear.SelectedItem = "2003年"
+                 f.cboEndYear.SelectedItem = "2003年"
+                 MainWindow.Raise(f.cboEndDraw, "OnEnter")
+                 f.cboEndDraw.SelectedItem = "001期"
+                 MainWindow.Raise(f.cboStartDraw, "OnEnter")
+                 f.cboStartDraw.SelectedItem = "001期"
+                 MainWindow.Raise(f.cmdCheckPeriod)
+                 Assert.Equal("七獎: 0", f.lbl7th.Text)
+                 f.optLoseTickets.Checked = True
+                 Assert.Equal(2, CInt(MainWindow.Field(f, "totalResultCheckPage")))
+                 f.optShowWinLose.Checked = True
              End Sub)
     End Sub
 
