@@ -2,9 +2,8 @@ Partial Public Class frmMark6
     Inherits System.Windows.Forms.Form
 
     Public Sub getProgramPath()
-        ' GetCurrentDirectory returns the process working directory, which depends on how the
-        ' program was launched and is not necessarily the executable's folder.
-        programPath = System.IO.Directory.GetCurrentDirectory & "\"
+        ' StartupPath is the executable's folder, whatever the working directory at launch.
+        programPath = System.Windows.Forms.Application.StartupPath & "\"
     End Sub
     Public Sub initialNud() 'initial all NumericUpDown
         ' The year floor of 2009 keeps each NumericUpDown maximum at or above 2009.
@@ -30,7 +29,8 @@ Partial Public Class frmMark6
         myRegkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True) 'Software
         ' CreateSubKey also opens the subkey if it already exists, so repeat starts keep the
         ' stored values.
-        myRegkey.CreateSubKey("SmartMark6") 'SmartMark6
+        myRegkey.CreateSubKey("SmartMark6").Close() 'SmartMark6
+        myRegkey.Close()
 
         myRegkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True) 'SmartMark6
 
@@ -192,6 +192,7 @@ Partial Public Class frmMark6
             lblLarge.Text = "175至322"
             optSum7.Checked = True
         End If
+        myRegkey.Close()
         cboCheckYear.SelectedIndex = 0
         cboCheckDraw.SelectedIndex = 0
         cboRed.SelectedIndex = 0

@@ -211,7 +211,7 @@ Public Class HubTests
         loading.Instance(hub)
         loading.Show()
         Assert.True(loading.IsDisposed)
-        Assert.Equal(Directory.GetCurrentDirectory() & "\", hub.programPath)
+        Assert.Equal(Application.StartupPath & "\", hub.programPath)
         Assert.Equal("最新消息", hub.grpNews.Text)
         Assert.NotNull(hub.imageButtonOn)
 
