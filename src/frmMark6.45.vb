@@ -134,7 +134,7 @@ Partial Public Class frmMark6
             Dim fsw As New StreamWriter(fs, System.Text.Encoding.Default)
 
             ' The format comes from the last three characters of the chosen name, not from the
-            ' filter index. An extension other than mk6, txt, csv or rtf matches no case.
+            ' filter index. An extension other than mk6, txt, csv or rtf leaves the file empty.
             fileType = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.Length - 3, 3)
             fileType = fileType.ToLower()
 
@@ -193,6 +193,11 @@ Partial Public Class frmMark6
                     fsw.Close()
                     fs.Close()
                     RTB.SaveFile(SaveFileDialog1.FileName)
+
+                Case Else
+                    fsw.Close()
+                    fs.Close()
+                    resetStatusBar()
 
             End Select
             Me.tabMark6.Enabled = True
@@ -651,6 +656,8 @@ Partial Public Class frmMark6
                 tabMark6.Enabled = True
 
             Else
+                tr.Close()
+                ts.Close()
                 MsgBox(OpenFileDialog1.FileName & " 檔案有問題!", MsgBoxStyle.Exclamation, "提示")
             End If
         End If
