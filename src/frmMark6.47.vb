@@ -190,6 +190,7 @@ Partial Public Class frmMark6
             End If
             If chkAnalysis2.CheckState = CheckState.Checked Then
                 result(2, 0) = 1
+                specialresult(2, 0) = 1
 
                 total1_36 = totalNumberOfDraws("1_36")
                 total3749 = totalNumberOfDraws("37_40")
