@@ -536,7 +536,7 @@ Partial Public Class frmMark6
             txtResult6.Text = ""
             txtResult7.Text = ""
 
-        ElseIf ResultPassArray(cboCheckDraw.SelectedIndex, 1) <> 0 Then
+        ElseIf ResultPassArray(intCheckDraw - cboCheckDraw.SelectedIndex, 1) <> 0 Then
 
             ' The boxes are cleared before they are filled, so a box is left empty if a later
             ' assignment throws.

@@ -359,6 +359,23 @@ Public Class MainWindowTests
                  Assert.Equal(tiers.Count(Function(x) x = 0), lines.Count)
                  Assert.All(lines, Sub(l) Assert.EndsWith("[唔中]", l))
                  f.optShowWinLose.Checked = True
+
+                 ' A year that holds only its newest draw lists it first, and has no result for the draws before.
+                 Dim records = GetType(frmMark6).GetField("lastestRecords", BindingFlags.NonPublic Or BindingFlags.Instance)
+                 Dim old = records.GetValue(f)
+                 Try
+                     records.SetValue(f, "2026-002-45-03-30-12-07-21-40|")
+                     f.cboCheckYear.SelectedItem = "2026年"
+                     Dim caption = MainWindow.AnswerMessage()
+                     f.cboCheckDraw.SelectedIndex = 1
+                     Assert.Equal("3", f.txtResult1.Text)
+                     Assert.Equal("40", f.txtResult7.Text)
+                     f.cboCheckDraw.SelectedIndex = 2
+                     Assert.Equal("提示", caption())
+                     Assert.Equal("", f.txtResult1.Text)
+                 Finally
+                     records.SetValue(f, old)
+                 End Try
              End Sub)
     End Sub
 
