@@ -249,6 +249,7 @@ Partial Public Class frmMark6
             ' the same form, or every check reports a new version. Any difference, earlier or
             ' later, counts as new.
             LATEST = myHttpWebResponse.LastModified.Year & "/" & myHttpWebResponse.LastModified.Month & "/" & myHttpWebResponse.LastModified.Day
+            myHttpWebResponse.Close()
             If LATEST <> LASTRELEASE Then
                 If updateStyle = "M" Then
                     MsgBox("請到 亞米路聰明組合 主頁" & vbCrLf & "http://www.drawupdates.example/index.html" & vbCrLf & "下載最新版本!", MsgBoxStyle.Information, "網上檢查最新版本")
