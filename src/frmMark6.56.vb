@@ -623,6 +623,7 @@ Partial Public Class frmMark6
         ' GetValue calls would fail on.
         reg = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         reg.CreateSubKey("SmartMark6")
+        reg.Close()
         reg = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         Dim sTempString, sURL As String
@@ -708,10 +709,12 @@ Partial Public Class frmMark6
                         iReturn2 = InStr(iReturn, sTempString, "(") - 1
                         ' An exact "0" in the jackpot field selects the no-jackpot wording. Any
                         ' other text, including "00", is shown after a '$'.
-                        If Mid(sTempString, iReturn, iReturn2 - iReturn + 1) = "0" Then
-                            sTempStringNews = sTempStringNews & "舉行! 無多寶!"
-                        Else
-                            sTempStringNews = sTempStringNews & "舉行! 多寶 $" & Mid(sTempString, iReturn, iReturn2 - iReturn + 1) & "!"
+                        If iReturn2 >= 0 Then
+                            If Mid(sTempString, iReturn, iReturn2 - iReturn + 1) = "0" Then
+                                sTempStringNews = sTempStringNews & "舉行! 無多寶!"
+                            Else
+                                sTempStringNews = sTempStringNews & "舉行! 多寶 $" & Mid(sTempString, iReturn, iReturn2 - iReturn + 1) & "!"
+                            End If
                         End If
                         ' This searches for '(' from the start of the line again. The estimate is
                         ' the text between '(' and ')', and the deadline is the text between ')'
@@ -761,7 +764,8 @@ Partial Public Class frmMark6
 
         reg = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         ' CreateSubKey makes sure the key exists, so the reopened key is not Nothing.
-        reg.CreateSubKey("SmartMark6")
+        reg.CreateSubKey("SmartMark6").Close()
+        reg.Close()
         reg = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         ' A missing or "0" ballstyle picks a style at random on every load, and the pick is not
@@ -827,7 +831,8 @@ Partial Public Class frmMark6
         reg = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         ' CreateSubKey ensures the Filters key exists before it is reopened, for the same reason
         ' as above.
-        reg.CreateSubKey("SmartMark6\Filters")
+        reg.CreateSubKey("SmartMark6\Filters").Close()
+        reg.Close()
         reg = Registry.LocalMachine.OpenSubKey("Software\SmartMark6\Filters", True)
 
         ' When no active filter is stored, filter 1 is used. The group title starts with that
