@@ -23,7 +23,7 @@ Partial Public Class frmMark6
                     'service release. 
                     os = "Windows 95"
                 Case 10
-                    If osInfo.Version.Revision.ToString() = "2222A" Then
+                    If osInfo.Version.Build.ToString() = "2222" Then
                         os = "Windows 98 Second Edition"
                     Else
                         os = "Windows 98"
@@ -526,9 +526,11 @@ Partial Public Class frmMark6
         ' changes, whether it becomes checked or unchecked, and the key is created if needed.
         Dim myKey As RegistryKey = Registry.LocalMachine
         myKey = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-        myKey.CreateSubKey("SmartMark6")
+        myKey.CreateSubKey("SmartMark6").Close()
+        myKey.Close()
         myKey = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         myKey.SetValue("sum", "6")
+        myKey.Close()
 
         If optSum6.Checked And (optSort.Checked Or optOrder.Checked) Then
 
@@ -583,9 +585,11 @@ Partial Public Class frmMark6
 
         Dim myKey As RegistryKey = Registry.LocalMachine
         myKey = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-        myKey.CreateSubKey("SmartMark6")
+        myKey.CreateSubKey("SmartMark6").Close()
+        myKey.Close()
         myKey = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
         myKey.SetValue("sum", "7")
+        myKey.Close()
         If optSum7.Checked And (optSort.Checked Or optOrder.Checked) Then
 
             ' The labels are switched and the view redrawn only while they still show the
