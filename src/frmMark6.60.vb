@@ -152,8 +152,8 @@ Partial Public Class frmMark6
             ' at end of file.
             While Not EOF(1) And x <= 132
                 curLine = LineInput(1)
-                ' Substring throws on any line shorter than four characters.
-                If curLine.Substring(0, 4) = "2006" Then
+                ' Lines shorter than four characters do not match.
+                If curLine.StartsWith("2006", StringComparison.Ordinal) Then
                     tmpLine = "'" & CStr(x) & ")" & vbCrLf
                     ' The numbers are read from fixed columns 9, 12, 15 up to 27. Each is two
                     ' characters wide and they sit three apart, giving seven per draw.
@@ -165,8 +165,8 @@ Partial Public Class frmMark6
                     tmpLine = tmpLine & "InputArray(" & CStr(x) & ", 6) = " & curLine.Substring(24, 2) & vbCrLf
                     tmpLine = tmpLine & "InputArray(" & CStr(x) & ", 7) = " & curLine.Substring(27, 2) & vbCrLf
                     x = x + 1
+                    tmpStr = tmpStr & tmpLine
                 End If
-                tmpStr = tmpStr & tmpLine
             End While
             FileClose(1)
         End If
