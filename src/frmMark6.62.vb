@@ -99,8 +99,9 @@ Partial Public Class frmMark6
         Me.initStatusBar(True)
         If File.Exists(filePath) Then
             ' File number 1 is shared by all three passes, so each pass must close it before the
-            ' next opens it. The close is reached only when the loop ends without an exception.
+            ' next opens it. The close is reached also when the loop ends with an exception.
             FileOpen(1, filePath, OpenMode.Input)
+            Try
             While Not EOF(1)
                 strLine = LineInput(1)
                 ' And evaluates every operand, so every line in the file, not only matching ones,
@@ -124,10 +125,13 @@ Partial Public Class frmMark6
                     result = successiveStr + result
                 End If
             End While
-            FileClose(1)
+            Finally
+                FileClose(1)
+            End Try
         End If
         If File.Exists(filePath) Then
             FileOpen(1, filePath, OpenMode.Input)
+            Try
             While Not EOF(1)
                 strLine = LineInput(1)
                 If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR Then
@@ -137,10 +141,13 @@ Partial Public Class frmMark6
                     result = successiveStr + result
                 End If
             End While
-            FileClose(1)
+            Finally
+                FileClose(1)
+            End Try
         End If
         If File.Exists(filePath) Then
             FileOpen(1, filePath, OpenMode.Input)
+            Try
             While Not EOF(1)
                 strLine = LineInput(1)
                 ' Matching lines without a dollar sign are left out of this pass only. They still
@@ -215,7 +222,9 @@ Partial Public Class frmMark6
                     result = successiveStr + result
                 End If
             End While
-            FileClose(1)
+            Finally
+                FileClose(1)
+            End Try
         End If
         ' If Update.dat does not exist, result is still the empty string and that is what gets
         ' shown.
