@@ -255,7 +255,7 @@ Partial Public Class frmRepeat
         ' example, maxCount 1000, count 400 and lastCount 300 give 600 / 100 = 6 seconds left.
         If lastCalculateSec <> DateTime.Now.Second Then
             lastCalculateSec = DateTime.Now.Second
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then time = (maxCount - count) / Math.Abs(count - lastCount)
             lastCount = count
         End If
 
