@@ -270,7 +270,9 @@ Partial Public Class frmSumStatistic
             ' Recomputed only when the wall-clock second changes, so the rate is measured over
             ' about one second. Example: maxCount 1000, count 400, lastCount 300 gives 600 / 100 =
             ' 6 seconds left.
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then
+                time = (maxCount - count) / Math.Abs(count - lastCount)
+            End If
             lastCount = count
         End If
 
