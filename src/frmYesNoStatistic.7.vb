@@ -147,7 +147,7 @@ Partial Public Class frmYesNoStatistic
         ' Display the percentage as an integer from 1 to 100.
         If lastCalculateSec <> Date.Now.Second Then
             lastCalculateSec = Date.Now.Second
-            time = (maxCount - count) / Math.Abs(count - lastCount)
+            If count <> lastCount Then time = (maxCount - count) / Math.Abs(count - lastCount)
             lastCount = count
         End If
         percentage = count / maxCount
