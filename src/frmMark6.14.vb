@@ -265,7 +265,7 @@ Partial Public Class frmMark6
         Me.chkBall10.Name = "chkBall10"
         Me.chkBall10.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.chkBall10.Size = New System.Drawing.Size(41, 33)
-        Me.chkBall10.TabIndex = 77
+        Me.chkBall10.TabIndex = 32
         Me.chkBall10.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.chkBall10.UseVisualStyleBackColor = False
         '
