@@ -230,6 +230,7 @@ Partial Public Class frmNextDrawPredition
 
             If chkAnalysis2.CheckState = System.Windows.Forms.CheckState.Checked Then
                 probabilityArray(2, 0) = 1
+                probabilitySpecialArray(2, 0) = 1
                 ' One divisor is fetched per band of numbers. In the 36_49 mode each number is
                 ' divided by the figure for its band: 1–36, 37–40, 41–42, 43–45, 46–47 or 48–49.
                 intTotalNumber1 = totalNumberOfDraws("1_36")
