@@ -376,7 +376,8 @@ Partial Public Class frmMain
         ' created.
         regkey = Registry.LocalMachine
         regkey = regkey.OpenSubKey("SOFTWARE", True)
-        regkey.CreateSubKey("SmartMark6")
+        regkey.CreateSubKey("SmartMark6").Close()
+        regkey.Close()
 
         regkey = Registry.LocalMachine
         regkey = regkey.OpenSubKey("Software\SmartMark6", True)

@@ -31,7 +31,8 @@ Partial Public Class frmMark6
             key = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
             ' CreateSubKey makes sure the key exists, so the OpenSubKey on the next line does not
             ' return Nothing.
-            key.CreateSubKey("SmartMark6")
+            key.CreateSubKey("SmartMark6").Close()
+            key.Close()
             key = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
             ' A missing value or "6" selects a six-ball sum. Any other stored value selects a
             ' seven-ball sum that includes the special ball.

@@ -245,7 +245,8 @@ Partial Public Class frmMark6
                 regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
                 ' Creating the key first means the following OpenSubKey finds it even on the first
                 ' run.
-                regKey.CreateSubKey("SmartMark6")
+                regKey.CreateSubKey("SmartMark6").Close()
+                regKey.Close()
                 regKey = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
                 ' A missing value reads as "None", so the summary shows unless showsummary is set
@@ -254,6 +255,8 @@ Partial Public Class frmMark6
                     regKey.Close()
                     strTitleSummary = CStr(BankerArray(0)) & TitleMark6 & CStr(num(0)) & "腳 計算完成"
                     MsgBox(checkCPU() & vbCrLf & checkOSVersion() & vbCrLf & "總計算時間: " & MiliSeconds.Duration.ToString.Substring(0, 8), MsgBoxStyle.Information, strTitleSummary)
+                Else
+                    regKey.Close()
                 End If
             End If
         End If

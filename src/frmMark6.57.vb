@@ -14,6 +14,7 @@ Partial Public Class frmMark6
         netKey = Microsoft.Win32.Registry.LocalMachine
         netKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
         netKey.CreateSubKey("SmartMark6")
+        netKey.Close()
         netKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
         ' A missing value returns "None", so only an explicit "n" turns the news off. Any other

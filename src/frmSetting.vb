@@ -63,7 +63,8 @@ Public Class frmSetting
 		' writable. This needs write access to HKEY_LOCAL_MACHINE.
 		setVal = Registry.LocalMachine
 		setVal = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-		setVal.CreateSubKey("SmartMark6")
+		setVal.CreateSubKey("SmartMark6").Close()
+		setVal.Close()
 		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		' An empty name falls back to the default name.
@@ -213,7 +214,8 @@ Public Class frmSetting
 
 		setVal = Registry.LocalMachine
 		setVal = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-		setVal.CreateSubKey("SmartMark6")
+		setVal.CreateSubKey("SmartMark6").Close()
+		setVal.Close()
 		setVal = Registry.LocalMachine.OpenSubKey("Software\SmartMark6", True)
 
 		' A missing value reads as "None" and selects the default: random style, and Yes for every
