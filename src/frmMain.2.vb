@@ -512,11 +512,13 @@ Partial Public Class frmMain
                     locationCommaMultipleBonus = InStr(locationCommaDay, strFirstLine, ">") + 1
                     Location = InStr(locationCommaMultipleBonus, strFirstLine, "(") - 1
                     ' A bonus of exactly "0" is shown as no multiple bonus.
-                    If Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) = "0" Then
+                    If Location >= 0 Then
+                        If Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) = "0" Then
 
-                        strNextDrawInfo = strNextDrawInfo & "舉行! 無多寶!"
-                    Else
-                        strNextDrawInfo = strNextDrawInfo & "舉行! 多寶 $" & Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) & "!"
+                            strNextDrawInfo = strNextDrawInfo & "舉行! 無多寶!"
+                        Else
+                            strNextDrawInfo = strNextDrawInfo & "舉行! 多寶 $" & Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) & "!"
+                        End If
                     End If
 
                     ' The first prize and closing time are added only when "(" is present. The
