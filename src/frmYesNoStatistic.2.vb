@@ -1,5 +1,0 @@
-Partial Public Class frmYesNoStatistic
-    Inherits System.Windows.Forms.Form
-
-
-End Class
