@@ -1,4 +1,0 @@
-Partial Public Class frmSeperateGraph
-    Inherits System.Windows.Forms.Form
-
-End Class
