@@ -1,4 +1,0 @@
-Partial Public Class frmTwoInSameDraw
-    Inherits System.Windows.Forms.Form
-
-End Class
