@@ -28,7 +28,7 @@ Partial Public Class frm2PartSumDiff
         Me.BeginInvoke(New MethodInvoker(AddressOf distanceStatistic))
     End Sub
 
-    Private Sub frmSumStatistic_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub frm2PartSumDiff_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         Frm2.Enabled = True
         Frm2.btn2PartSumDiffStatistic.Enabled = True
     End Sub

@@ -62,7 +62,7 @@ Partial Public Class frmHeadTail
 
     End Sub
 
-    Private Sub frmSumStatistic_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub frmHeadTail_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
 
         ' The run may still be looping when the form closes, so the flag tells it to stop.
         ' buttonToResume must be assigned before closing.

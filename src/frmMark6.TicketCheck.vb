@@ -398,7 +398,7 @@ Partial Public Class frmMark6
     Private Sub imgBall40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall40.Click
         printPassTotal(40, imgBall40)
     End Sub
-    Private Sub imgBal41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall41.Click
+    Private Sub imgBall41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall41.Click
         printPassTotal(41, imgBall41)
     End Sub
     Private Sub imgBall42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBall42.Click
