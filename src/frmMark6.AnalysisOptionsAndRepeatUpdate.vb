@@ -457,7 +457,7 @@ Partial Public Class frmMark6
 
             ' Only years 1976 to 2026 are loaded. The first four characters of the selected item
             ' must be digits, or CShort throws.
-            If CShort(Mid(CStr(cboCheckYear.SelectedItem), 1, 4)) >= 1976 And CShort(Mid(CStr(cboCheckYear.SelectedItem), 1, 4)) <= 2026 Then
+            If CShort(Mid(CStr(cboCheckYear.SelectedItem), 1, 4)) >= 1976 And CShort(Mid(CStr(cboCheckYear.SelectedItem), 1, 4)) <= RECENTYEAR Then
                 loadpass(CShort(Mid(CStr(cboCheckYear.SelectedItem), 1, 4)), ResultPassArray, numberDraw, "SORT")
             End If
 

@@ -248,7 +248,7 @@ Partial Public Class frmMark6
         End If
         ' Both loops stop as soon as one draw shares filterCount numbers, leaving repeatCount at
         ' that draw's count. Otherwise it holds the count of the last draw scanned.
-        Do While roundCount <= 2026 And repeatCount < filterCount And cancelGeneration = False
+        Do While roundCount <= RECENTYEAR And repeatCount < filterCount And cancelGeneration = False
             loadpass(roundCount, ResultPassArray, numberDraw, "SORT")
             j = 1
             Do While j <= numberDraw And repeatCount < filterCount And cancelGeneration = False

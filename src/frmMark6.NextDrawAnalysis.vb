@@ -92,7 +92,7 @@ Partial Public Class frmMark6
 			End If
 			' Years after 2026 are never read here, and years with no draws are skipped by the
 			' numberDraw test.
-			For y = 2002 To 2026
+			For y = 2002 To RECENTYEAR
 				Call loadpass((y), ResultPassArray, numberDraw, "SORT")
 				If y = 2002 Then
 					' This starts at draw 53 because draws 1 to 52 of 2002 are counted only by the
@@ -119,7 +119,7 @@ Partial Public Class frmMark6
 			' ends at 3, one in the latest draw ends at 0, and one never drawn ends at 10. Only
 			' 2024 to 2026 are read, so a gap can be no larger than the draw count of that window.
 			' The bonus counter restarts only on column 7.
-			For y = 2024 To 2026
+			For y = 2024 To RECENTYEAR
 				Call loadpass((y), ResultPassArray, numberDraw, "SORT")
 				If numberDraw > 0 Then
 					For j = 1 To numberDraw
@@ -993,7 +993,7 @@ Partial Public Class frmMark6
                 result(7, 0) = 1
                 specialresult(7, 0) = 1
 
-                For y = 2002 To 2026
+                For y = 2002 To RECENTYEAR
 
                     Call loadpass((y), ResultPassArray, numberDraw, "SORT")
 

@@ -66,7 +66,7 @@ Partial Public Class frmMark6
             Case "ALL"
                 ' The year range is fixed, so draws of years outside 1976 to 2026 are never
                 ' counted, and years with no draws add nothing.
-                For j = 1976 To 2026
+                For j = 1976 To RECENTYEAR
                     loadpass(j, ResultPassArray, numberDraw, "SORT")
                     If numberDraw > 0 Then
                         For i = 1 To numberDraw
@@ -186,7 +186,7 @@ Partial Public Class frmMark6
             Case "49"
                 ' The "49" period starts at draw 53 of 2002 and takes every draw up to the end of
                 ' 2026.
-                For j = 2002 To 2026
+                For j = 2002 To RECENTYEAR
                     loadpass(j, ResultPassArray, numberDraw, "SORT")
                     If j = 2002 Then
                         startpass = 53 '已分析了
@@ -230,7 +230,7 @@ Partial Public Class frmMark6
                 ' start is one past the last draw and nothing is counted.
                 totalCount_20 = numberDraw - totalCount_20 + 1
                 '使用最近的的比賽次數
-                For j = totalCount_Cond To 2026
+                For j = totalCount_Cond To RECENTYEAR
                     ' The first year is reloaded here and counted from the computed start index;
                     ' later years are taken whole.
                     loadpass(j, ResultPassArray, numberDraw, "SORT")
@@ -262,7 +262,7 @@ Partial Public Class frmMark6
         ' number in the latest draw shows 0, and one last seen in the draw before shows 1. A
         ' number not drawn in these years shows the count of draws in them, because column 3 was
         ' cleared above.
-        Do While i <= 2026
+        Do While i <= RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw
@@ -291,7 +291,7 @@ Partial Public Class frmMark6
         Loop
 
         ' 頭尾數
-        For i = 2024 To 2026
+        For i = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw
@@ -309,7 +309,7 @@ Partial Public Class frmMark6
         Next i
 
         ' 從第一個開始，相加兩個號碼的一半，再取差
-        For i = 2024 To 2026
+        For i = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw
@@ -324,7 +324,7 @@ Partial Public Class frmMark6
         Next i
 
         ' 總和 總和尾數
-        For i = 2024 To 2026
+        For i = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw
@@ -342,7 +342,7 @@ Partial Public Class frmMark6
         Next i
 
         ' 總和間隔
-        For i = 2024 To 2026
+        For i = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw
@@ -357,7 +357,7 @@ Partial Public Class frmMark6
         Next i
 
         ' 特別號碼
-        For i = 2024 To 2026
+        For i = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 For totalCount_Cond = 1 To numberDraw

@@ -127,7 +127,7 @@ Partial Public Class frmMark6
 			End If
 			Dim fromYear As Short = 1976
 			' Scans 1976 through 2026 only. Years with no draws loaded are skipped.
-			Do While fromYear <= 2026
+			Do While fromYear <= RECENTYEAR
 				Call loadPassDate(fromYear, ResultPassDateArray) 'load date
 				Call loadpass(fromYear, ResultPassArray, numberDraw, "SORT")
 				If numberDraw > 0 Then 'print passed result
@@ -145,7 +145,7 @@ Partial Public Class frmMark6
 		img12Animals.Image = ImageList12Animals.Images(12)
 		grpPassResult.Text = btnSameDrawNumber.Text & " (" & "顯示攪珠結果, 日期, 總和, 大小, 雙單, 生肖和攪出次序" & ")"
 		fromYear = 1976
-		Do While fromYear <= 2026
+		Do While fromYear <= RECENTYEAR
 			Call loadPassDate(fromYear, ResultPassDateArray) 'load date
 			Call loadpass(fromYear, ResultPassArray, numberDraw, s)
 			If numberDraw > 0 Then 'print passed result

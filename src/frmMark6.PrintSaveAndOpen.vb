@@ -692,7 +692,7 @@ Partial Public Class frmMark6
 
         ' numberDraw is read after each of the 19 loadpass calls, and a value of zero or below
         ' adds nothing.
-        For i = 2008 To 2026
+        For i = 2008 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
 
             If numberDraw > 0 Then

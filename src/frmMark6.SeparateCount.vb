@@ -223,7 +223,7 @@ Partial Public Class frmMark6
 		End If
 		
 		i = 2002
-		Do While i <= 2026
+		Do While i <= RECENTYEAR
 			
 			Call loadpass(i, ResultPassArray, numberDraw, "SORT")
 			

@@ -508,7 +508,7 @@ Partial Public Class frmMark6
         ' Each loadpass call overwrites ResultPassArray and numberDraw, so after the loop they
         ' hold the 2026 data whichever year is chosen. passYear ends as the latest year in the
         ' range that has draws.
-        For i As Int16 = 2024 To 2026
+        For i As Int16 = 2024 To RECENTYEAR
             loadpass(i, ResultPassArray, numberDraw, "SORT")
             If numberDraw > 0 Then
                 passYear = i

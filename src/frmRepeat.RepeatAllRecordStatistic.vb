@@ -135,7 +135,7 @@ Partial Public Class frmRepeat
         year1 = storedYear1
         ' The loop also stops once every pair has been counted, so a resumed run that had already
         ' finished does no further work.
-        Do While year1 <= 2026 And statisticSum < totalNumberOfPeriod And Not cancelGeneration
+        Do While year1 <= RECENTYEAR And statisticSum < totalNumberOfPeriod And Not cancelGeneration
             Frm1.loadpass(year1, ResultPassArray, numberOfDrawOfYear, "SORT")
 
             If numberOfDrawOfYear > 0 Then

@@ -176,7 +176,7 @@ Partial Public Class frmRepeat
 
         ' Years are walked from 1976 and stop after the last loaded draw of 2026. A year that
         ' loads zero draws, or a cancel request, also ends the loop.
-        Do While ((qq < 2026) Or (qq = 2026 And ss <= numberDraw)) And numberDraw > 0 And Not cancelGeneration
+        Do While ((qq < RECENTYEAR) Or (qq = RECENTYEAR And ss <= numberDraw)) And numberDraw > 0 And Not cancelGeneration
 
             ' For the first draws of 1976 there are fewer earlier draws than requested, so comBall
             ' shrinks to ss-1. For example, with a window of 3, draw 2 compares with one draw.

@@ -276,7 +276,7 @@ Partial Public Class frmSeperateGraph
             Next k
         End If
 
-        For k = 2002 To 2026
+        For k = 2002 To RECENTYEAR
             Frm1.loadpass(k, ResultPassArray, numberDraw, "SORT")
             ' A year with no loaded draws adds nothing and leaves every open run unchanged.
             If numberDraw > 0 Then

@@ -59,7 +59,7 @@ Partial Public Class frmTwoInSameDraw
         ' If no option is checked, 選擇時期 stays "". No case matches, so the cleared table is shown.
         Select Case 選擇時期
             Case "ALL"
-                For year As Short = 1976 To 2026
+                For year As Short = 1976 To RECENTYEAR
                     Frm1.loadpass(year, ResultPassArray, numberDraw, "SORT") 'The result change to passNumber size
                     ' Years up to 2026 that have no data give numberDraw 0 and are skipped, so
                     ' this range can run past the last stored year.
@@ -251,7 +251,7 @@ Partial Public Class frmTwoInSameDraw
                     Next
                 Next
             Case "49"
-                For year As Short = 2002 To 2026
+                For year As Short = 2002 To RECENTYEAR
                     Frm1.loadpass(year, ResultPassArray, numberDraw, "SORT") 'The result change to passNumber size
                     If numberDraw > 0 Then
                         If year = 2002 Then
@@ -303,7 +303,7 @@ Partial Public Class frmTwoInSameDraw
                 End If
             Case "LASTSOMETHING"
                 Frm1.loadpass(2026, ResultPassArray, numberDraw, "SORT") 'The result change to passNumber size
-                draw_temp = 2026
+                draw_temp = RECENTYEAR
                 ' N comes from nudLastSomething, whose Maximum initialNud sets from
                 ' Frm1.totalNumberOfDraws.
                 draw_first = nudLastSomething.Value
@@ -322,7 +322,7 @@ Partial Public Class frmTwoInSameDraw
                 ' Each year is loaded again here because ResultPassArray holds only the year
                 ' loaded last. draw_temp is the oldest year and is counted from draw_first; every
                 ' later year is counted in full.
-                For year As Short = draw_temp To 2026
+                For year As Short = draw_temp To RECENTYEAR
                     Frm1.loadpass(year, ResultPassArray, numberDraw, "SORT") 'The result change to passNumber size
                     If year = draw_temp Then
                         If numberDraw > 0 Then
