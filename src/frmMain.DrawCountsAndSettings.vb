@@ -449,93 +449,92 @@ Partial Public Class frmMain
         Dim strNextDrawInfo As String = ""
 
         Try
+            ' A missing value counts as "y". Any other value leaves only the plain title.
+            If regkey.GetValue("shownextdrawinfo", "None") = "None" Or regkey.GetValue("shownextdrawinfo", "None") = "y" Then
+                If IsConnectionAvailable("http://www.lottery-stats.example/Update.dat", proxyHostValue, proxyPortValue, False) Then
+                    Dim uriString As String = "http://www.lottery-stats.example/Update.dat"
 
-        ' A missing value counts as "y". Any other value leaves only the plain title.
-        If regkey.GetValue("shownextdrawinfo", "None") = "None" Or regkey.GetValue("shownextdrawinfo", "None") = "y" Then
-            If IsConnectionAvailable("http://www.lottery-stats.example/Update.dat", proxyHostValue, proxyPortValue, False) Then
-                Dim uriString As String = "http://www.lottery-stats.example/Update.dat"
+                    ' Create a new 'Uri' object with the uriString
+                    ' as the parameter
+                    Dim uri As New Uri(uriString)
+                    Dim request As HttpWebRequest = CType(WebRequest.Create(uri), HttpWebRequest)
 
-                ' Create a new 'Uri' object with the uriString
-                ' as the parameter
-                Dim uri As New Uri(uriString)
-                Dim request As HttpWebRequest = CType(WebRequest.Create(uri), HttpWebRequest)
-
-                request.Method = "GET"
-                ' The proxy is used only when loadSetting enabled it.
-                If enableProxyValue = "y" Then
-                    request.Proxy = New WebProxy(proxyHostValue, proxyPortValue)
-                End If
-
-                Dim response1 As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
-
-                ' Encoding.Default is the system ANSI code page, so the text is decoded with the
-                ' local Windows encoding.
-                Dim reader As New System.IO.StreamReader(response1.GetResponseStream, System.Text.Encoding.Default)
-
-                strFirstLine = reader.ReadLine()
-                response1.Close()
-
-                Dim locationCommaYear, locationCommaMonth, locationCommaDay, locationCommaMultipleBonus, locationCommaTop, locationCommaTime, Location As Short
-
-                ' Expected layout: text, ">", four-digit year, "/", month, "/", day, ">", multiple
-                ' bonus amount, "(", estimated first prize, ")", closing time, "$". Lines of 35
-                ' characters or fewer are ignored. If a later separator is missing, Mid gets a
-                ' negative length or CShort gets non-numeric text, and an exception is thrown.
-                If strFirstLine IsNot Nothing AndAlso strFirstLine.Length > 35 AndAlso InStr(1, strFirstLine, ">") <> 0 Then
-                    locationCommaYear = InStr(1, strFirstLine, ">") + 1
-                    strNextDrawInfo = strNextDrawInfo & "下期於 " & Mid(strFirstLine, locationCommaYear, 4) & "年"
-
-                    locationCommaMonth = InStr(locationCommaYear, strFirstLine, "/") + 1
-                    ' A single leading zero is dropped, so a month of "07" is shown as 7.
-                    If Mid(strFirstLine, locationCommaMonth, 1) = "0" Then
-                        locationCommaMonth += 1
+                    request.Method = "GET"
+                    ' The proxy is used only when loadSetting enabled it.
+                    If enableProxyValue = "y" Then
+                        request.Proxy = New WebProxy(proxyHostValue, proxyPortValue)
                     End If
-                    Location = InStr(locationCommaMonth, strFirstLine, "/") - 1
-                    strNextDrawInfo = strNextDrawInfo & Mid(strFirstLine, locationCommaMonth, Location - locationCommaMonth + 1) & "月"
 
-                    ' nextDrawMonth and nextDrawDay are set only when the line parses; otherwise
-                    ' they keep their earlier values.
-                    nextDrawMonth = CShort(Mid(strFirstLine, locationCommaMonth, Location - locationCommaMonth + 1))
+                    Dim response1 As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
 
-                    ' The search starts from the month position, so this finds the "/" that ends
-                    ' the month.
-                    locationCommaDay = InStr(locationCommaMonth, strFirstLine, "/") + 1
-                    If Mid(strFirstLine, locationCommaDay, 1) = "0" Then
-                        locationCommaDay += 1
-                    End If
-                    Location = InStr(locationCommaDay, strFirstLine, ">") - 1
-                    strNextDrawInfo = strNextDrawInfo & Mid(strFirstLine, locationCommaDay, Location - locationCommaDay + 1) & "日"
+                    ' Encoding.Default is the system ANSI code page, so the text is decoded with the
+                    ' local Windows encoding.
+                    Dim reader As New System.IO.StreamReader(response1.GetResponseStream, System.Text.Encoding.Default)
 
-                    nextDrawDay = CShort(Mid(strFirstLine, locationCommaDay, Location - locationCommaDay + 1))
+                    strFirstLine = reader.ReadLine()
+                    response1.Close()
 
-                    ' for multiple bonus
-                    locationCommaMultipleBonus = InStr(locationCommaDay, strFirstLine, ">") + 1
-                    Location = InStr(locationCommaMultipleBonus, strFirstLine, "(") - 1
-                    ' A bonus of exactly "0" is shown as no multiple bonus.
-                    If Location >= 0 Then
-                        If Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) = "0" Then
+                    Dim locationCommaYear, locationCommaMonth, locationCommaDay, locationCommaMultipleBonus, locationCommaTop, locationCommaTime, Location As Short
 
-                            strNextDrawInfo = strNextDrawInfo & "舉行! 無多寶!"
-                        Else
-                            strNextDrawInfo = strNextDrawInfo & "舉行! 多寶 $" & Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) & "!"
+                    ' Expected layout: text, ">", four-digit year, "/", month, "/", day, ">", multiple
+                    ' bonus amount, "(", estimated first prize, ")", closing time, "$". Lines of 35
+                    ' characters or fewer are ignored. If a later separator is missing, Mid gets a
+                    ' negative length or CShort gets non-numeric text, and an exception is thrown.
+                    If strFirstLine IsNot Nothing AndAlso strFirstLine.Length > 35 AndAlso InStr(1, strFirstLine, ">") <> 0 Then
+                        locationCommaYear = InStr(1, strFirstLine, ">") + 1
+                        strNextDrawInfo = strNextDrawInfo & "下期於 " & Mid(strFirstLine, locationCommaYear, 4) & "年"
+
+                        locationCommaMonth = InStr(locationCommaYear, strFirstLine, "/") + 1
+                        ' A single leading zero is dropped, so a month of "07" is shown as 7.
+                        If Mid(strFirstLine, locationCommaMonth, 1) = "0" Then
+                            locationCommaMonth += 1
+                        End If
+                        Location = InStr(locationCommaMonth, strFirstLine, "/") - 1
+                        strNextDrawInfo = strNextDrawInfo & Mid(strFirstLine, locationCommaMonth, Location - locationCommaMonth + 1) & "月"
+
+                        ' nextDrawMonth and nextDrawDay are set only when the line parses; otherwise
+                        ' they keep their earlier values.
+                        nextDrawMonth = CShort(Mid(strFirstLine, locationCommaMonth, Location - locationCommaMonth + 1))
+
+                        ' The search starts from the month position, so this finds the "/" that ends
+                        ' the month.
+                        locationCommaDay = InStr(locationCommaMonth, strFirstLine, "/") + 1
+                        If Mid(strFirstLine, locationCommaDay, 1) = "0" Then
+                            locationCommaDay += 1
+                        End If
+                        Location = InStr(locationCommaDay, strFirstLine, ">") - 1
+                        strNextDrawInfo = strNextDrawInfo & Mid(strFirstLine, locationCommaDay, Location - locationCommaDay + 1) & "日"
+
+                        nextDrawDay = CShort(Mid(strFirstLine, locationCommaDay, Location - locationCommaDay + 1))
+
+                        ' for multiple bonus
+                        locationCommaMultipleBonus = InStr(locationCommaDay, strFirstLine, ">") + 1
+                        Location = InStr(locationCommaMultipleBonus, strFirstLine, "(") - 1
+                        ' A bonus of exactly "0" is shown as no multiple bonus.
+                        If Location >= 0 Then
+                            If Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) = "0" Then
+
+                                strNextDrawInfo = strNextDrawInfo & "舉行! 無多寶!"
+                            Else
+                                strNextDrawInfo = strNextDrawInfo & "舉行! 多寶 $" & Mid(strFirstLine, locationCommaMultipleBonus, Location - locationCommaMultipleBonus + 1) & "!"
+                            End If
+                        End If
+
+                        ' The first prize and closing time are added only when "(" is present. The
+                        ' closing time runs up to the next "$".
+                        If InStr(1, strFirstLine, "(") <> 0 Then
+                            locationCommaTop = InStr(1, strFirstLine, "(") + 1
+                            Location = InStr(locationCommaTop, strFirstLine, ")") - 1
+                            strNextDrawInfo = strNextDrawInfo & " 預計頭獎 $" & Mid(strFirstLine, locationCommaTop, Location - locationCommaTop + 1) & "!"
+                            locationCommaTime = InStr(locationCommaTop, strFirstLine, ")") + 1
+                            Location = InStr(locationCommaTime, strFirstLine, "$") - 1
+                            strNextDrawInfo = strNextDrawInfo & " 截止時間 " & Mid(strFirstLine, locationCommaTime, Location - locationCommaTime + 1)
                         End If
                     End If
-
-                    ' The first prize and closing time are added only when "(" is present. The
-                    ' closing time runs up to the next "$".
-                    If InStr(1, strFirstLine, "(") <> 0 Then
-                        locationCommaTop = InStr(1, strFirstLine, "(") + 1
-                        Location = InStr(locationCommaTop, strFirstLine, ")") - 1
-                        strNextDrawInfo = strNextDrawInfo & " 預計頭獎 $" & Mid(strFirstLine, locationCommaTop, Location - locationCommaTop + 1) & "!"
-                        locationCommaTime = InStr(locationCommaTop, strFirstLine, ")") + 1
-                        Location = InStr(locationCommaTime, strFirstLine, "$") - 1
-                        strNextDrawInfo = strNextDrawInfo & " 截止時間 " & Mid(strFirstLine, locationCommaTime, Location - locationCommaTime + 1)
-                    End If
                 End If
+            Else
+                strNextDrawInfo = ""
             End If
-        Else
-            strNextDrawInfo = ""
-        End If
         Finally
             regkey.Close()
         End Try

@@ -102,29 +102,29 @@ Partial Public Class frmMark6
             ' next opens it. The close is reached also when the loop ends with an exception.
             FileOpen(1, filePath, OpenMode.Input)
             Try
-            While Not EOF(1)
-                strLine = LineInput(1)
-                ' And evaluates every operand, so every line in the file, not only matching ones,
-                ' needs at least 8 characters with digits at 0-3 and 5-7. Otherwise Substring or
-                ' CShort throws.
-                If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR Then
-                    ' The leading apostrophe makes the draw header a comment line in the generated
-                    ' code.
-                    successiveStr = "'" & strLine.Substring(5, 3) + ")" + vbCrLf
-                    ' Seven two-character numbers sit at fixed columns 9, 12, ... 27, three apart.
-                    ' A matched line must be at least 29 characters long.
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 1) = " & strLine.Substring(9, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 2) = " & strLine.Substring(12, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 3) = " & strLine.Substring(15, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 4) = " & strLine.Substring(18, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 5) = " & strLine.Substring(21, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 6) = " & strLine.Substring(24, 2) + vbCrLf
-                    successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 7) = " & strLine.Substring(27, 2) + vbCrLf
-                    ' Prepending reverses the order. Records 115 to 126 in ascending file order
-                    ' come out as 126 down to 115.
-                    result = successiveStr + result
-                End If
-            End While
+                While Not EOF(1)
+                    strLine = LineInput(1)
+                    ' And evaluates every operand, so every line in the file, not only matching ones,
+                    ' needs at least 8 characters with digits at 0-3 and 5-7. Otherwise Substring or
+                    ' CShort throws.
+                    If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR Then
+                        ' The leading apostrophe makes the draw header a comment line in the generated
+                        ' code.
+                        successiveStr = "'" & strLine.Substring(5, 3) + ")" + vbCrLf
+                        ' Seven two-character numbers sit at fixed columns 9, 12, ... 27, three apart.
+                        ' A matched line must be at least 29 characters long.
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 1) = " & strLine.Substring(9, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 2) = " & strLine.Substring(12, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 3) = " & strLine.Substring(15, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 4) = " & strLine.Substring(18, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 5) = " & strLine.Substring(21, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 6) = " & strLine.Substring(24, 2) + vbCrLf
+                        successiveStr = successiveStr & "inputArray(" & strLine.Substring(5, 3) & ", 7) = " & strLine.Substring(27, 2) + vbCrLf
+                        ' Prepending reverses the order. Records 115 to 126 in ascending file order
+                        ' come out as 126 down to 115.
+                        result = successiveStr + result
+                    End If
+                End While
             Finally
                 FileClose(1)
             End Try
@@ -132,15 +132,15 @@ Partial Public Class frmMark6
         If File.Exists(filePath) Then
             FileOpen(1, filePath, OpenMode.Input)
             Try
-            While Not EOF(1)
-                strLine = LineInput(1)
-                If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR Then
-                    ' This pass uses a single index per draw. The five characters from column 30
-                    ' are quoted, so a matched line needs at least 35 characters.
-                    successiveStr = "inputArray(" & strLine.Substring(5, 3) & ") = " & Chr(34) & strLine.Substring(30, 5) & Chr(34) + vbCrLf
-                    result = successiveStr + result
-                End If
-            End While
+                While Not EOF(1)
+                    strLine = LineInput(1)
+                    If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR Then
+                        ' This pass uses a single index per draw. The five characters from column 30
+                        ' are quoted, so a matched line needs at least 35 characters.
+                        successiveStr = "inputArray(" & strLine.Substring(5, 3) & ") = " & Chr(34) & strLine.Substring(30, 5) & Chr(34) + vbCrLf
+                        result = successiveStr + result
+                    End If
+                End While
             Finally
                 FileClose(1)
             End Try
@@ -148,80 +148,80 @@ Partial Public Class frmMark6
         If File.Exists(filePath) Then
             FileOpen(1, filePath, OpenMode.Input)
             Try
-            While Not EOF(1)
-                strLine = LineInput(1)
-                ' Matching lines without a dollar sign are left out of this pass only. They still
-                ' appear in the first two passes.
-                If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR AndAlso strLine.IndexOf("$") > -1 Then
-                    successiveStr = "'" & strLine.Substring(5, 3) & ")" + vbCrLf
-                    ' seperate the record to different part
-                    ' [$05:03:2007-001$|06-25-04-30-20-29-$|18-07-08-23-38-35-$|04-04-06-12-10-07-$|01-01-04-02-07-05-$|14-|]
-                    ' set ptr1
-                    ptr1 = InStr(1, strLine, "$") + 1
-                    ' If a delimiter is missing, InStr returns 0 and ptr2 becomes -1. Mid then
-                    ' throws on the negative length.
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 0) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                While Not EOF(1)
+                    strLine = LineInput(1)
+                    ' Matching lines without a dollar sign are left out of this pass only. They still
+                    ' appear in the first two passes.
+                    If CShort(strLine.Substring(0, 4)) = year And CShort(strLine.Substring(5, 3)) >= startPTR And CShort(strLine.Substring(5, 3)) <= endPTR AndAlso strLine.IndexOf("$") > -1 Then
+                        successiveStr = "'" & strLine.Substring(5, 3) & ")" + vbCrLf
+                        ' seperate the record to different part
+                        ' [$05:03:2007-001$|06-25-04-30-20-29-$|18-07-08-23-38-35-$|04-04-06-12-10-07-$|01-01-04-02-07-05-$|14-|]
+                        ' set ptr1
+                        ptr1 = InStr(1, strLine, "$") + 1
+                        ' If a delimiter is missing, InStr returns 0 and ptr2 becomes -1. Mid then
+                        ' throws on the negative length.
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 0) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ' Searching from ptr2, the character just before the closing dollar sign,
-                    ' finds that same sign. This puts ptr1 on the first character of the next
-                    ' segment.
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ' Each later segment gives two values: the text up to its first hyphen, then
-                    ' the rest up to the next dollar sign. For example, "|06-25-04-$" yields "|06"
-                    ' and "25-04-".
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 1) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 2) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ' Searching from ptr2, the character just before the closing dollar sign,
+                        ' finds that same sign. This puts ptr1 on the first character of the next
+                        ' segment.
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ' Each later segment gives two values: the text up to its first hyphen, then
+                        ' the rest up to the next dollar sign. For example, "|06-25-04-$" yields "|06"
+                        ' and "25-04-".
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 1) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 2) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 3) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 4) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 3) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 4) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 5) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 6) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 5) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 6) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 7) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 8) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 7) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 8) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 9) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 10) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 9) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 10) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 11) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ptr2 = InStr(ptr1, strLine, "$") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 12) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 11) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ptr2 = InStr(ptr1, strLine, "$") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 12) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
 
-                    ptr1 = InStr(ptr2, strLine, "$") + 1
-                    ptr2 = InStr(ptr1, strLine, "-") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 13) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    ptr1 = InStr(ptr2, strLine, "-") + 1
-                    ' The last value ends at the bar rather than a dollar sign. A bar directly
-                    ' after the hyphen gives an empty value.
-                    ptr2 = InStr(ptr1, strLine, "|") - 1
-                    successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 14) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
-                    result = successiveStr + result
-                End If
-            End While
+                        ptr1 = InStr(ptr2, strLine, "$") + 1
+                        ptr2 = InStr(ptr1, strLine, "-") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 13) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        ptr1 = InStr(ptr2, strLine, "-") + 1
+                        ' The last value ends at the bar rather than a dollar sign. A bar directly
+                        ' after the hyphen gives an empty value.
+                        ptr2 = InStr(ptr1, strLine, "|") - 1
+                        successiveStr = successiveStr + "inputArray(" & strLine.Substring(5, 3) & ", 14) = " & Chr(34) & Mid(strLine, ptr1, ptr2 - ptr1 + 1) & Chr(34) + vbCrLf
+                        result = successiveStr + result
+                    End If
+                End While
             Finally
                 FileClose(1)
             End Try
