@@ -165,7 +165,7 @@ Partial Public Class classRecords
 
         inputArray(78) = "09/07"
 
-        inputArray(79) = "09/07"
+        inputArray(79) = "09/09"
 
         inputArray(80) = "09/11"
 

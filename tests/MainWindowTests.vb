@@ -262,6 +262,10 @@ Public Class MainWindowTests
                  Assert.Contains("12月29日[星期二](030期) - 頭獎 $無派彩(0注中)", f.rtbPassResult.Text)
                  Assert.Contains("總投注額 $34,882,554", f.rtbPassResult.Text)
                  f.optSort.Checked = True
+                 ' Each of the 123 draws of 2021 shows a day of its own.
+                 MainWindow.Raise(f.cmd2021)
+                 Dim days = Text.RegularExpressions.Regex.Matches(f.rtbPassResult.Text, "\d+月\d+日\[").Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Value)
+                 Assert.Equal(123, days.Distinct().Count())
              End Sub)
     End Sub
 
