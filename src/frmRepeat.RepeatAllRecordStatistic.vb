@@ -286,11 +286,12 @@ Partial Public Class frmRepeat
                             updateStatusBar("比較中: ", statisticSum, totalNumberOfPeriod, "次")
 
                             '加入新的期數
-                            If (year1 = 1983) And statisticGroup = 64 Or
+                            ' Once, after the period's last draw is compared with the draw just before it.
+                            If ((year1 = 1983) And statisticGroup = 64 Or
                                     (year1 = 1987) And statisticGroup = 78 Or
                                     (year1 = 1990) And statisticGroup = 7 Or
                                     (year1 = 1996) And statisticGroup = 45 Or
-                                    (year1 = 2002) And statisticGroup = 52 Then
+                                    (year1 = 2002) And statisticGroup = 52) And year2 = year1 And group2 = passNumberOfRecord Then
                                 periodCount = periodCount + 1
                             End If
 
@@ -375,8 +376,9 @@ Partial Public Class frmRepeat
 
     Private Sub frmRepeat_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         ' Cancellation is only requested here; the event is set so a paused worker does not stay
-        ' blocked after the form has gone.
+        ' blocked after the form has gone, and the flag stops the repeat loop.
         bgwSuccessiveStatistic.CancelAsync()
+        cancelGeneration = True
         'by doevent
         'When the form closes, set the event so our thread can stop waiting.
         wcSuccessiveStatistic.locker.Set()

@@ -257,39 +257,67 @@ Public Class FilterTests
         Next
     End Sub
 
-    ' The repeat-all-records statistic resumes from the Repeat.dat it saved, passes over years that
-    ' hold no draws, and saves again when every pair of draws has been compared.
-    <Fact>
-    Public Sub RepeatAllRecordsResumesAndSkipsYearsWithoutDraws()
+    ' Runs the repeat-all-records statistic from the filter window's button, resuming from the
+    ' Repeat.dat lines that saved(pairs) gives, where pairs is the count of all pairs of draws; with
+    ' exitAfter > 0 the window's exit button is pressed that many ms into the run. Hands back the
+    ' result text and the Repeat.dat lines the run leaves, or throws what the run threw.
+    Private Shared Function RunRepeatAll(ByVal saved As Func(Of Long, String()), ByVal exitAfter As Integer, ByRef result As String) As String()
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "filtertests" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
-        Dim result As String = ""
-        Dim done As Boolean = False
+        Dim shown As String = Nothing
+        Dim failure As Exception = Nothing
         ' The first control stays the runner thread's: Mono posts every worker's reports there.
         WindowsFormsSynchronizationContext.AutoInstall = True
         Dim run As New Threading.Thread(
             Sub()
-                Dim main As New frmMark6
-                main.programPath = dir & IO.Path.DirectorySeparatorChar
-                Dim n As Long = main.totalNumberOfDraws("1_36")
-                ' Saved after draw 30 of 2019 was compared with draw 28 of 2020; 2019 holds no draws.
-                IO.File.WriteAllText(IO.Path.Combine(dir, "Repeat.dat"), String.Join(vbCrLf, "N", "2019", "30", "2020", "28", CStr(n * (n - 1) / 2 - 1), "3", "0", "9", "8", "7", "0", "0", "0", "0", ""), Text.Encoding.Default)
-                Dim f As New frmFilter
-                f.Instance(main)
-                f.Show()
-                Click(f.btnRepeatAllRecordStatistic)
-                result = Application.OpenForms.OfType(Of frmRepeat)().Last().rtbStatistic.Text
-                done = True
+                Try
+                    Dim main As New frmMark6
+                    main.programPath = dir & IO.Path.DirectorySeparatorChar
+                    Dim n As Long = main.totalNumberOfDraws("1_36")
+                    IO.File.WriteAllText(IO.Path.Combine(dir, "Repeat.dat"), String.Join(vbCrLf, saved(n * (n - 1) / 2)), Text.Encoding.Default)
+                    Dim f As New frmFilter
+                    f.Instance(main)
+                    f.Show()
+                    Dim r As frmRepeat = Nothing
+                    Dim t As New Timer With {.Interval = Math.Max(exitAfter, 1)}
+                    AddHandler t.Tick, Sub()
+                                           t.Stop()
+                                           r = Application.OpenForms.OfType(Of frmRepeat)().Last()
+                                           If exitAfter > 0 Then Click(r.cmdExit)
+                                       End Sub
+                    t.Start()
+                    Click(f.btnRepeatAllRecordStatistic)
+                    shown = r.rtbStatistic.Text
+                Catch ex As Exception
+                    failure = ex
+                End Try
             End Sub)
         run.IsBackground = True
         run.SetApartmentState(Threading.ApartmentState.STA)
         run.Start()
         Assert.True(run.Join(60000))
-        Assert.True(done)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+        result = shown
+        RunRepeatAll = IO.File.ReadAllLines(IO.Path.Combine(dir, "Repeat.dat"), Text.Encoding.Default)
+        IO.Directory.Delete(dir, True)
+    End Function
+
+    ' The repeat-all-records statistic resumes from the Repeat.dat it saved, passes over years that
+    ' hold no draws, saves again when every pair of draws has been compared, moves to the next
+    ' period's row once after the last draw of a period, and stops and saves when its window closes.
+    <Fact>
+    Public Sub RepeatAllRecordsResumesAndSkipsYearsWithoutDraws()
+        Dim result As String = ""
+        ' Saved after draw 30 of 2019 was compared with draw 28 of 2020; 2019 holds no draws.
+        Dim saved() As String = RunRepeatAll(Function(pairs) {"N", "2019", "30", "2020", "28", CStr(pairs - 1), "3", "0", "9", "8", "7", "0", "0", "0", "0", ""}, 0, result)
         Assert.StartsWith("計算完成!", result)
-        Dim saved() As String = IO.File.ReadAllLines(IO.Path.Combine(dir, "Repeat.dat"), Text.Encoding.Default)
         Assert.Equal("2020", saved(1))
         Assert.Equal("30", saved(2))
-        IO.Directory.Delete(dir, True)
+
+        ' Draw 64 of 1983, the last with 36 balls, compared with draws 50 to 63 of its year, then the
+        ' next draws until the exit button ends the run, which is kept for the next run.
+        saved = RunRepeatAll(Function(pairs) {"N", "1983", "64", "1983", "49", "1000", "3", "0", "9", "8", "7", "0", "0", "0", "0", ""}, 1000, result)
+        Assert.Equal("1983", saved(1))
+        Assert.True(CInt(saved(2)) > 64)
     End Sub
 End Class
